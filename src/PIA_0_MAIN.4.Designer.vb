@@ -1,0 +1,4 @@
+Partial Class PIA_0_MAIN
+    Inherits System.Windows.Forms.Form
+
+End Class
