@@ -367,9 +367,9 @@ Module PIA_PES
         oPercentuale.Importo = Importo
         PercentualeDoppiaTabellaF = oPercentuale.DoppiaPercentuale
 
-        ImportoSeparatore = oPercentuale.Item(0)
-        Percentuale1 = oPercentuale.Item(1)
-        Percentuale2 = oPercentuale.Item(2)
+        ImportoSeparatore = oPercentuale.Valore2(0)
+        Percentuale1 = oPercentuale.Valore2(1)
+        Percentuale2 = oPercentuale.Valore2(2)
     End Function
 
 End Module
