@@ -1,0 +1,76 @@
+''' <summary>
+''' Drives the program's modal windows from a test: each expected window type gets an action, run
+''' on the UI thread by a timer once that window is open (while the code under test waits in
+''' ShowDialog). Any message box is read into Messaggi and closed, so none is left open.
+''' </summary>
+Public Module Finestre
+    Private ReadOnly Attese As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private WithEvents Orologio As Timer
+    Private InAzione As Boolean
+    Public ReadOnly Messaggi As New List(Of String)
+
+    ''' <summary>Queues an action for the next open window of type T.</summary>
+    Public Sub Prevedi(Of T As Form)(ByVal Azione As Action(Of T))
+        SyncLock Attese
+            Attese.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Azione(DirectCast(f, T))))
+        End SyncLock
+        If Orologio Is Nothing Then
+            Orologio = New Timer With {.Interval = 50}
+            Orologio.Start()
+        End If
+    End Sub
+
+    ''' <summary>Forgets what was queued and read, before a test starts.</summary>
+    Public Sub Azzera()
+        SyncLock Attese
+            Attese.Clear()
+        End SyncLock
+        Messaggi.Clear()
+    End Sub
+
+    ''' <summary>True when every queued action has run.</summary>
+    Public ReadOnly Property TutteEseguite() As Boolean
+        Get
+            Return Attese.Count = 0
+        End Get
+    End Property
+
+    Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
+        Dim Aperte As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso Not f.IsDisposed Then Aperte.Add(f)
+        Next
+        For i As Integer = Aperte.Count - 1 To 0 Step -1
+            Dim f As Form = Aperte(i)
+            If f.GetType().Name.Contains("MessageBox") Then
+                ' Mono's message box paints its text: read it from the form's string fields.
+                Dim Testo As String = f.Text
+                For Each Campo In f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                    If Campo.FieldType Is GetType(String) Then Testo &= " " & CStr(Campo.GetValue(f))
+                Next
+                Messaggi.Add(Testo)
+                f.Close()
+                Exit Sub
+            End If
+            Dim Azione As Action(Of Form) = Nothing
+            SyncLock Attese
+                If Not InAzione AndAlso Attese.Count > 0 AndAlso Attese(0).Key Is f.GetType() AndAlso f.Modal Then
+                    Azione = Attese(0).Value
+                    Attese.RemoveAt(0)
+                End If
+            End SyncLock
+            If Azione IsNot Nothing Then
+                ' Run outside the Tick handler: a timer does not tick again while its handler runs.
+                InAzione = True
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        Azione(f)
+                                                    Finally
+                                                        InAzione = False
+                                                    End Try
+                                                End Sub))
+                Exit Sub
+            End If
+        Next
+    End Sub
+End Module
