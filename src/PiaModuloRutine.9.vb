@@ -589,6 +589,57 @@ Partial Module PiaModuloRutine
     End Function
 
 
+    '***********************************************************************************
+    ' CalcolaEStampaOnorarioContabilità()  Onorario di Tabella E sui lotti di Contabilita.tmp
+    '-----------------------------------------------------------------------------------
+    ' Legge i lotti contabili (classe, tariffa, tipo lavori, importo) scritti dai calcoli
+    ' PDL, ESL e INF, ne calcola l'onorario con PiaClasseOnorarioContabilità e ne stampa
+    ' la tabella in giFileOutput. Il file temporaneo viene poi eliminato.
+    ' Esito è False se la lettura o il calcolo falliscono o se l'onorario è nullo.
+    '-----------------------------------------------------------------------------------
+    Public Function CalcolaEStampaOnorarioContabilità(ByRef Esito As Boolean) As Double
+        Dim Calcolo As New PiaClasseOnorarioContabilità
+        Dim NumeroFile As Integer = FreeFile()
+        Dim Classe As String = "", Tariffa As String = "", TipoLavori As String = ""
+        Dim Importo As Double
+        Dim nLotti As Integer = 0
+        Dim Riga As String
+
+        Esito = False
+        CalcolaEStampaOnorarioContabilità = 0
+        Try
+            FileOpen(NumeroFile, gsCartellaPia & "Contabilita.tmp", OpenMode.Input)
+            Do While Not EOF(NumeroFile)
+                Input(NumeroFile, Classe)
+                Input(NumeroFile, Tariffa)
+                Input(NumeroFile, TipoLavori)
+                Input(NumeroFile, Importo)
+                ' La Tabella E distingue solo la Classe I (lavori edili) da tutte le altre
+                If Classe <> "1" Then Classe = "2"
+                nLotti += 1
+                Calcolo(nLotti) = New LottoContabile(Classe, Tariffa, TipoLavori, Importo)
+            Loop
+            FileClose(NumeroFile)
+            Kill(gsCartellaPia & "Contabilita.tmp")
+
+            Calcolo.NumeroLotti = nLotti
+            Calcolo.CalcoloSuImportoTotale = g_cont_ImportoCongiunto
+            CalcolaEStampaOnorarioContabilità = Calcolo.OnorarioContabilità
+            If CalcolaEStampaOnorarioContabilità = 0 Then Exit Function
+
+            ' La tabella è larga 81 colonne: la si stampa in corpo 8 e poi si torna al 10
+            Cambia_Font(giFileOutput, "nero", "courier new", 8)
+            For Each Riga In Calcolo.TestoOnorarioContabilità.Split(CChar(vbLf))
+                Stampa_Paragrafo(giFileOutput, 5, Riga)
+            Next
+            Cambia_Font(giFileOutput, "nero", "courier new", 10)
+            Esito = True
+        Catch
+            FileClose(NumeroFile)
+            CalcolaEStampaOnorarioContabilità = 0
+        End Try
+    End Function
+
     Public NotInheritable Class LottoContabile
 
         Private _Classe As String
