@@ -287,6 +287,26 @@ Partial Public NotInheritable Class PIA_4_2_Contabilità
     End Sub
   
 
+    Private Sub CalcolaOnorario_new()
+        ' Onorario di Tabella E sui lotti inseriti, con la percentuale dei compensi accessori
+        ' calcolata sull'importo totale dei lavori
+        Dim Calcolo As New PiaClasseOnorarioContabilità
+        Dim Importo As Double = cdImportoTotale.Valore
+        Dim Onorario, Percentuale As Double
+        Dim I As Integer
+        For I = 1 To nLottiInseriti
+            Calcolo(I) = DatiLotti(I)
+        Next I
+        Calcolo.NumeroLotti = nLottiInseriti
+        Calcolo.CalcoloSuImportoTotale = g_cont_ImportoCongiunto
+        Onorario = Calcolo.OnorarioContabilità
+        RiquadroOnorari.Text = Calcolo.TestoOnorarioContabilità
+        If gcaTipoDiPercentuale <> "CALABRIA" Then Percentuale = PercentualeCompensiAccessori(Importo)
+        cdOnorario.Valore = Onorario
+        cdPercentualeCA.Valore = Percentuale
+        cdOnorarioConCompensi.Valore = Onorario + ScriveONORARIO(0, "", Onorario, -2, Percentuale, 30, Stampa:=False)
+    End Sub
+
     Private Sub AGGIORNA_TARIFFE_ACCETTABILI(ByVal Lotti() As LottoContabile)
         ' Visualizza le tariffe accettabili senza contraddizione con i dati inseriti nei lotti precedenti
         Dim itemTariffa As Integer
