@@ -128,10 +128,10 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                     End If
 
                     ' Only tariff "5" can reach band 5. Other tariffs stop at band 4, so
-                    ' everything above Fasce(4) is charged at rate 5.
+                    ' everything above Fasce(4) is charged at rate 5. The band is found afresh
+                    ' for each lot, since the other class's lots climb their own bands.
+                    IndScaglio = 0
                     If mLotti(Indlot).Tariffa = "5" Then
-                        ' When the amount is below Fasce(1), no case matches and IndScaglio keeps
-                        ' its previous value, which is 0 for the first lot.
                         Select Case Imporoli
                             Case Is >= Fasce(5)
                                 IndScaglio = 5
@@ -228,14 +228,16 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                             sTronca(Ftarili(Indlot), -2) & "    x" & Space(15 - sTronca(Imporoli - Fasce(IndScaglio) - Errore, -2).Length) & _
                             sTronca(Imporoli - Fasce(IndScaglio) - Errore, -2) & " = " & Space(12 - sTronca(Onorario_Parziale, -2).Length) & _
                             sTronca(Onorario_Parziale, -2) & vbLf
-                        If mLotti(Indlot).ClasseContabile = "1" Then
-                            Errore_Lotto1 = Imporoli - Fasce(IndScaglio)
-                            Indscagl_x = Indscagl_2
-                        Else
-                            Errore_Lotto2 = Imporoli - Fasce(IndScaglio)
-                            Indscagl_y = Indscagl_2
-                        End If
                         Onorario_Totale += Onorario_Parziale
+                    End If
+                    ' The class keeps its reached band and the part of the next band already
+                    ' paid, which is 0 when the lot ends exactly on a band limit.
+                    If mLotti(Indlot).ClasseContabile = "1" Then
+                        Errore_Lotto1 = Imporoli - Fasce(IndScaglio)
+                        Indscagl_x = Indscagl_2
+                    Else
+                        Errore_Lotto2 = Imporoli - Fasce(IndScaglio)
+                        Indscagl_y = Indscagl_2
                     End If
                 Next Indlot
                 ' The TOTALI row shows the sum of both classes.

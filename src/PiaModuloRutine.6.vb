@@ -729,6 +729,9 @@ Partial Module PiaModuloRutine
 
 
         PartenteroNumero = Numero.ToString
+        ' Numeri molto piccoli o molto grandi escono in notazione esponenziale ("4,5E-13"): li si
+        ' riscrive in cifre fisse prima di cercare la virgola
+        If PartenteroNumero.Contains("E") Then PartenteroNumero = Numero.ToString("F20")
 
         ParteDecimale = ""
 

@@ -1,0 +1,114 @@
+Imports LORLANO
+
+''' <summary>
+''' Onorario per misure e contabilità (Tabella E): the form CALCOLI a VIDEO > ONORARIO CONTABILITÀ
+''' LAVORI, the fee note routine CalcolaEStampaOnorarioContabilità and the engine both rest on.
+''' Band rates are the class's Fosculti times the tariff factor (1.9044 for tariff 5), cut to five
+''' decimals: band 1 1.83965%, band 2 1.68634%, band 3 1.53304%, band 4 1.22643%; class 2 x 0.7.
+''' Each line's fee is cut to cents.
+''' </summary>
+<Collection("Programma")>
+Public Class ContabilitaTest
+
+    Private Shared Function Box(ByVal f As Form, ByVal Nome As String) As Control
+        Return f.Controls.Find(Nome, True)(0)
+    End Function
+
+    <Fact>
+    Public Sub Finestra_UnLottoDa10000_OnorarioECompensi()
+        Dim Tipo As String = gcaTipoDiPercentuale, Perc As Double = gcaPercentualeAssegnata
+        gcaTipoDiPercentuale = "ASSEGNATA" : gcaPercentualeAssegnata = 20
+        Dim Letti As New List(Of Double)
+        Finestre.Azzera()
+        Finestre.Prevedi(Of PIA_4_2_Contabilità)(
+            Sub(f)
+                CType(Box(f, "cboCLASSECONTABILE"), ComboBox).SelectedIndex = 0
+                CType(Box(f, "cdImportoLotto"), BoxNumerico.BoxNumerico).Text = "10000"
+                CType(Box(f, "SUCCESSIVO"), Button).PerformClick()
+                For Each Nome In {"cdImportoTotale", "cdOnorario", "cdPercentualeCA", "cdOnorarioConCompensi"}
+                    Letti.Add(CType(Box(f, Nome), BoxNumerico.BoxNumerico).Valore)
+                Next
+                CType(Box(f, "cmdESCI"), Button).PerformClick()
+            End Sub)
+        Try
+            Using Finestra As New PIA_4_2_Contabilità
+                Finestra.ShowDialog()
+            End Using
+        Finally
+            gcaTipoDiPercentuale = Tipo : gcaPercentualeAssegnata = Perc
+        End Try
+        Assert.True(Finestre.TutteEseguite)
+        ' Class I, tariff 1987, normal works: band 1 whole (2582,28 x 1,83965% = 47,50), the
+        ' rest at band 2 (7417,72 x 1,68634% = 125,08); accessory fees 20% of 172,58 = 34,51.
+        Assert.Equal({10000, 172.58, 20, 207.09}, Letti.Select(Function(v) Math.Round(v, 2)).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' VB's file numbers are kept per calling assembly: PARCELLA.RTF is opened (as PIA_0_MAIN.5
+    ''' does) and closed in the program's own table, through the runtime's routines behind
+    ''' FileOpen and FileClose.
+    ''' </summary>
+    Private Shared Sub ComeIlProgramma(ByVal Metodo As String, ByVal ParamArray Argomenti() As Object)
+        Dim Tipi = {GetType(Reflection.Assembly)}.Concat(Argomenti.Select(Function(a) a.GetType())).ToArray()
+        GetType(FileSystem).GetMethod(Metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, Tipi, Nothing).
+            Invoke(Nothing, New Object() {GetType(PIA_4_2_Contabilità).Assembly}.Concat(Argomenti).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Parcella_LottiDiContabilitaTmp_StampatiNellaParcella()
+        Dim Cartella As String = Path.Combine(Path.GetTempPath(), "PiaContab" & Guid.NewGuid().ToString("N")) & "\"
+        Directory.CreateDirectory(Cartella)
+        Dim VecchiaCartella As String = gsCartellaPia, VecchioFile As Integer = giFileOutput
+        gsCartellaPia = Cartella
+        Dim Esito As Boolean, Onorario As Double
+        Try
+            ' As ModuloINF.ScriviLottoContabile writes it: class 2, tariff 5, work type 1, amount.
+            Dim NumeroFile As Integer = FreeFile()
+            FileOpen(NumeroFile, Cartella & "Contabilita.tmp", OpenMode.Output)
+            WriteLine(NumeroFile, "2", "5", "1", 30000.0)
+            FileClose(NumeroFile)
+            giFileOutput = 200
+            ComeIlProgramma("vbIOOpenFile", giFileOutput, Cartella & "PARCELLA.RTF", OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
+            Inizializza_FileRTF(giFileOutput)
+            Onorario = CalcolaEStampaOnorarioContabilità(Esito)
+            Finalizza_FileRTF(giFileOutput)
+            ComeIlProgramma("CloseAllFiles")
+        Finally
+            gsCartellaPia = VecchiaCartella : giFileOutput = VecchioFile
+        End Try
+        ' 0,7 x (2582,28 x 1,83965% + 7746,86 x 1,68634% + 15493,70 x 1,53304% + 4177,16 x 1,22643%)
+        Assert.True(Esito)
+        Assert.Equal(33.25 + 91.44 + 166.26 + 35.86, Onorario, 2)
+        Dim Testo As String = File.ReadAllText(Cartella & "PARCELLA.RTF")
+        Assert.Contains("30.000,00", Testo)
+        Assert.Contains("TOTALI", Testo)
+        Assert.Contains("326,81", Testo)
+        Assert.False(File.Exists(Cartella & "Contabilita.tmp"))
+        Directory.Delete(Cartella, True)
+    End Sub
+
+    Private Shared Function Onorario(ByVal ParamArray Lotti() As LottoContabile) As Double
+        Dim Calcolo As New PiaClasseOnorarioContabilità
+        For I As Integer = 1 To Lotti.Length
+            Calcolo(I) = Lotti(I - 1)
+        Next
+        Calcolo.NumeroLotti = Lotti.Length
+        Return Calcolo.OnorarioContabilità
+    End Function
+
+    <Fact>
+    Public Sub ClassiSeparate_OgniClasseSaleLeSueFasce()
+        ' A small class 2 lot after a class I lot past band 1 pays only its own band 1 share.
+        Assert.Equal(172.58 + 12.87, Onorario(New LottoContabile("1", "5", "1", 10000), New LottoContabile("2", "5", "1", 1000)), 2)
+        ' A lot ending exactly on a band limit leaves nothing pending for the next lot of its class.
+        ' 2082,28 and 500 at band 1 (38,30 + 9,19), the third lot at band 2 (16,86).
+        Assert.Equal(38.3 + 9.19 + 16.86, Onorario(New LottoContabile("1", "5", "1", 2082.28), New LottoContabile("1", "5", "1", 500), New LottoContabile("1", "5", "1", 1000)), 2)
+    End Sub
+
+    <Fact>
+    Public Sub Tronca_ScartoInNotazioneEsponenziale()
+        ' 2582,28 - (1000 + 1582,28) is about 4,5E-13: cut to cents it is 0, not 4,54.
+        Dim Scarto As Double = 2582.28 - (1000 + 1582.28)
+        Assert.Equal(0.0, Tronca(Scarto, 2))
+    End Sub
+End Class
