@@ -345,4 +345,74 @@ Partial Public NotInheritable Class PIA_6_2_Art18
         cdPercentualeIncentivo.Valore = Percentuale
         cdImportoIncentivo.Valore = Incentivo
     End Sub
+
+    ''' <summary>
+    ''' Quota dell'incentivo per ciascuna fase, da A (responsabile del procedimento) a F (altri
+    ''' componenti dell'ufficio): ripartizione per fasi dell'art. 18 L. 109/94 e dei suoi regolamenti.
+    ''' </summary>
+    Private ReadOnly QuotaFase() As Double = {0.1, 0.5, 0.1, 0.2, 0.05, 0.05}
+
+    ''' <summary>
+    ''' Ripartisce l'incentivo fra le fasi espletate (numero di tecnici diverso da zero e, per C ed E,
+    ''' prestazione non segnalata come sostituita) e, dentro ogni fase B-E, fra i suoi tecnici in
+    ''' proporzione a partecipazione per importo su cui hanno operato. Restituisce la somma ripartita
+    ''' e mostra la quota di ogni tecnico sul suo riquadro, quella dei componenti delle fasi A e F sul loro.
+    ''' </summary>
+    Private Sub Ripartizione(ByRef Incentivo As Double)
+        Dim Fase, Ind As Integer
+        Dim ImportoFase, SommaPesi As Double
+        Dim Quota(9) As Double
+        Dim Contatori() As BoxNumerico.BoxNumerico = {nTecnici1, nTecnici2, nTecnici3, nTecnici4, nTecnici5, nTecnici6}
+        Dim Riquadri() As GroupBox = {fraFASE1, fraFASE2, fraFASE3, fraFASE4, fraFASE5, fraFASE6}
+        Dim RiquadriTecnici() As GroupBox = {Nothing, gbTecnico1, gbTecnico2, gbTecnico3, gbTecnico4, gbTecnico5, gbTecnico6, gbTecnico7, gbTecnico8, gbTecnico9}
+
+        Incentivo = 0
+        If cdImportoIncentivo.Valore = 0 Then
+            Attenzione(6, 1)
+            Exit Sub
+        End If
+        LeggiDatiTecnici()
+        For Fase = 0 To 5
+            If Riquadri(Fase).Tag Is Nothing Then Riquadri(Fase).Tag = Riquadri(Fase).Text
+            Riquadri(Fase).Text = CStr(Riquadri(Fase).Tag)
+            If Contatori(Fase).Valore = 0 Then Continue For
+            If Fase = 2 AndAlso SegnalaNoPianoSicurezza.Checked Then Continue For
+            If Fase = 4 AndAlso SegnalaNoCollaudo.Checked Then Continue For
+            ImportoFase = cdImportoIncentivo.Valore * QuotaFase(Fase)
+            If Fase = 0 OrElse Fase = 5 Then
+                ' fasi A e F: la quota di ciascun componente
+                Incentivo += ImportoFase
+                Riquadri(Fase).Text &= "  -  QUOTA di ciascuno: " & Format(ImportoFase / Contatori(Fase).Valore, "#,##0.00")
+                Continue For
+            End If
+            SommaPesi = 0
+            For Ind = 1 To 9
+                If Tecnici(Ind).Nome <> Nothing AndAlso InFase(Tecnici(Ind), Fase) Then SommaPesi += Tecnici(Ind).Prestazione * Tecnici(Ind).Importo
+            Next
+            If SommaPesi = 0 Then Continue For
+            Incentivo += ImportoFase
+            For Ind = 1 To 9
+                If Tecnici(Ind).Nome <> Nothing AndAlso InFase(Tecnici(Ind), Fase) Then Quota(Ind) += ImportoFase * Tecnici(Ind).Prestazione * Tecnici(Ind).Importo / SommaPesi
+            Next
+        Next
+        If Incentivo = 0 Then
+            Attenzione(6, 2)
+            Exit Sub
+        End If
+        For Ind = 1 To 9
+            RiquadriTecnici(Ind).Text = "TECNICO " & Ind
+            If Quota(Ind) <> 0 Then RiquadriTecnici(Ind).Text &= "  -  QUOTA INCENTIVO: " & Format(Quota(Ind), "#,##0.00")
+        Next
+    End Sub
+
+    ''' <summary>Vero se il tecnico ha operato nella fase (1 = B ... 4 = E).</summary>
+    Private Shared Function InFase(ByVal T As Tecnico, ByVal Fase As Integer) As Boolean
+        Select Case Fase
+            Case 1 : Return T.FaseB
+            Case 2 : Return T.FaseC
+            Case 3 : Return T.FaseD
+            Case 4 : Return T.FaseE
+        End Select
+        Return False
+    End Function
 End Class

@@ -14,18 +14,18 @@ Public Module Finestre
         SyncLock Attese
             Attese.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Azione(DirectCast(f, T))))
         End SyncLock
-        If Orologio Is Nothing Then
-            Orologio = New Timer With {.Interval = 50}
-            Orologio.Start()
-        End If
     End Sub
 
-    ''' <summary>Forgets what was queued and read, before a test starts.</summary>
+    ''' <summary>Forgets what was queued and read, before a test starts, and starts watching the windows.</summary>
     Public Sub Azzera()
         SyncLock Attese
             Attese.Clear()
         End SyncLock
         Messaggi.Clear()
+        If Orologio Is Nothing Then
+            Orologio = New Timer With {.Interval = 50}
+            Orologio.Start()
+        End If
     End Sub
 
     ''' <summary>True when every queued action has run.</summary>
