@@ -202,6 +202,61 @@ Public NotInheritable Class PIA_5_P_AGP
         Call VISUALIZZADATILOTTO()
     End Sub
 
+    Private Sub SUCCESSIVO_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SUCCESSIVO.Click
+        Call INPUTDATILOTTO(mRiuscito)
+        If Not mRiuscito Then Exit Sub
+        ' Oltre l'ultimo posto del vettore non si possono introdurre altri lotti.
+        If mLotto >= UBound(mDati) Then
+            Avvertenza(3)
+            Exit Sub
+        End If
+        mLotto = mLotto + 1
+        ' Un lotto nuovo riprende classe e tariffa del precedente, con importi nulli.
+        If mLotto > mNumeroLotti Then mDati(mLotto) = New DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa)
+        Call VISUALIZZADATILOTTO()
+    End Sub
+
+    Private Sub ELIMINALOTTO_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ELIMINA.Click
+        Dim Eliminato As DatiLotto
+
+        If Not LottoEliminabile() Then
+            Attenzione(1, 6)
+            Exit Sub
+        End If
+        Eliminato = mDati(mLotto)
+        ' I lotti successivi scalano di un posto e l'ultimo posto si svuota.
+        Call ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti = mNumeroLotti - 1
+        ' Eliminato l'ultimo lotto si mostra il nuovo ultimo; se non ne resta alcuno si riparte
+        ' dal primo, con classe e tariffa del lotto eliminato.
+        If mLotto > mNumeroLotti Then mLotto = mLotto - 1
+        If mLotto = 0 Then
+            mLotto = 1
+            mDati(1) = New DatiLotto(Eliminato.Classe, Eliminato.Tariffa)
+        End If
+        Call VISUALIZZADATILOTTO()
+    End Sub
+
+#End Region
+
+#Region "Visualizzazione del lotto corrente"
+    Private Sub VISUALIZZADATILOTTO()
+        ' Effettivo è il lotto già accettato; quello oltre l'ultimo è il lotto nuovo di valore nullo.
+        mLottoEffettivo = mLotto <= mNumeroLotti
+        Me.lblLOTTO.Text = "LOTTO n° " & mLotto
+        Me.ClasseCategoria1.ClasseCategoria = mDati(mLotto).Classe
+        ' Il periodo si sceglie dalla cifra iniziale; senza periodo si propone l'ultimo.
+        If mDati(mLotto).Tariffa = "" Then
+            Me.cboTariffa.SelectedIndex = Me.cboTariffa.Items.Count - 1
+        Else
+            Me.cboTariffa.SelectedIndex = Me.cboTariffa.FindString(mDati(mLotto).Tariffa)
+        End If
+        Me.N1.Valore = mDati(mLotto).N1
+        Me.N2.Valore = mDati(mLotto).N2
+        Me.PRECEDENTE.Visible = mLotto > 1
+        Call VisualizzaRiquadroDeiLotti(Me.rtfLOTTI, mNumeroLotti, mLotto, mDati)
+        If Me.cboTariffa.Text <> "" Then Call Attiva_DisattivaBox(Me.ClasseCategoria1.Classe, Me.cboTariffa.Text.Substring(0, 1), mDati)
+    End Sub
 #End Region
 
 #Region "Input dati lotto con opportuni controlli"

@@ -336,6 +336,73 @@ Public NotInheritable Class PIA_5_P_GEO
 
     End Sub
 
+    Private Sub SUCCESSIVO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        INPUTDATILOTTO(mRiuscito)
+        If Not mRiuscito Then Exit Sub
+        ' Oltre l'ultimo posto del vettore non si possono introdurre altri lotti.
+        If mLotto >= UBound(mDati) Then
+            Avvertenza(3)
+            Exit Sub
+        End If
+        mLotto = mLotto + 1
+        ' Un lotto nuovo riprende classe e tariffa del precedente, con importi nulli.
+        If mLotto > mNumeroLotti Then mDati(mLotto) = New PiaModuloRutine.DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa)
+        VISUALIZZADATILOTTO()
+
+    End Sub
+
+    Private Sub ELIMINALOTTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Eliminato As PiaModuloRutine.DatiLotto
+
+        If Not LottoEliminabile() Then
+            Attenzione(1, 6)
+            Exit Sub
+        End If
+        Eliminato = mDati(mLotto)
+        ' I lotti successivi scalano di un posto e l'ultimo posto si svuota.
+        ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti = mNumeroLotti - 1
+        ' Eliminato l'ultimo lotto si mostra il nuovo ultimo; se non ne resta alcuno si riparte
+        ' dal primo, con classe e tariffa del lotto eliminato.
+        If mLotto > mNumeroLotti Then mLotto = mLotto - 1
+        If mLotto = 0 Then
+            mLotto = 1
+            mDati(1) = New PiaModuloRutine.DatiLotto(Eliminato.Classe, Eliminato.Tariffa)
+        End If
+        VISUALIZZADATILOTTO()
+
+    End Sub
+
+    Private Sub VISUALIZZADATILOTTO()
+
+        ' Effettivo è il lotto già accettato; quello oltre l'ultimo è il lotto nuovo di valore nullo.
+        mLottoEffettivo = mLotto <= mNumeroLotti
+        lblLOTTO.Text = "LOTTO n° " & mLotto
+        ' La classe va data prima della tariffa, perché il cambio di classe ricompone l'elenco
+        ' delle tariffe. Senza tariffa si propone l'ultima.
+        cboClasse.SelectedIndex = cboClasse.FindStringExact(mDati(mLotto).Classe)
+        If mDati(mLotto).Tariffa = "" Then
+            cboTariffa.SelectedIndex = cboTariffa.Items.Count - 1
+        Else
+            cboTariffa.SelectedIndex = cboTariffa.FindString(mDati(mLotto).Tariffa)
+        End If
+        N1.Valore = mDati(mLotto).N1
+        N2.Valore = mDati(mLotto).N2
+        N3.Valore = mDati(mLotto).N3
+        N4.Valore = mDati(mLotto).N4
+        N5.Valore = mDati(mLotto).N5
+        ' I colori dei pulsanti delle prestazioni seguono le prestazioni di questo lotto anche
+        ' quando gli importi non cambiano.
+        For Each Box As BoxNumerico.BoxNumerico In New BoxNumerico.BoxNumerico() {N1, N2, N3, N4}
+            Importo_TextChanged(Box, EventArgs.Empty)
+        Next
+        PRECEDENTE.Visible = mLotto > 1
+        VisualizzaRiquadroDeiLotti(rtfLOTTI, mNumeroLotti, mLotto, mDati)
+        If cboClasse.Text <> "" AndAlso cboTariffa.Text <> "" Then Attiva_DisattivaBox(cboClasse.Text, cboTariffa.Text.Substring(0, 1), mDati)
+
+    End Sub
+
     Private Sub Prestazioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrestazioniLS.Click, PrestazioniLV.Click, PrestazioniLP.Click, PrestazioniLD.Click
         Dim B As Button = CType(sender, Button), PerizieLP As String, Indice As Integer
         Dim Importo As Double, Colonna As Boolean, Prestazione As String

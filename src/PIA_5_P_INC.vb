@@ -200,6 +200,60 @@ Public NotInheritable Class PIA_5_P_INC
         VISUALIZZADATILOTTO()
     End Sub
 
+    Private Sub SUCCESSIVO_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        INPUTDATILOTTO(mRiuscito)
+        If mRiuscito = False Then Exit Sub
+        ' Oltre l'ultimo posto del vettore non si possono introdurre altri lotti.
+        If mLotto >= UBound(mDati) Then
+            Avvertenza(3)
+            Exit Sub
+        End If
+        mLotto = mLotto + 1
+        ' Un lotto nuovo riprende classe e tariffa del precedente, con importi nulli.
+        If mLotto > mNumeroLotti Then mDati(mLotto) = New DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa)
+        VISUALIZZADATILOTTO()
+    End Sub
+
+    Private Sub ELIMINALOTTO_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Eliminato As DatiLotto
+
+        If LottoEliminabile() = False Then
+            Attenzione(1, 6)
+            Exit Sub
+        End If
+        Eliminato = mDati(mLotto)
+        ' I lotti successivi scalano di un posto e l'ultimo posto si svuota.
+        ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti = mNumeroLotti - 1
+        ' Eliminato l'ultimo lotto si mostra il nuovo ultimo; se non ne resta alcuno si riparte
+        ' dal primo, con classe e tariffa del lotto eliminato.
+        If mLotto > mNumeroLotti Then mLotto = mLotto - 1
+        If mLotto = 0 Then
+            mLotto = 1
+            mDati(1) = New DatiLotto(Eliminato.Classe, Eliminato.Tariffa)
+        End If
+        VISUALIZZADATILOTTO()
+    End Sub
+
+    Private Sub VISUALIZZADATILOTTO()
+        ' Effettivo è il lotto già accettato; quello oltre l'ultimo è il lotto nuovo di valore nullo.
+        mLottoEffettivo = mLotto <= mNumeroLotti
+        lblLOTTO.Text = "LOTTO n° " & mLotto
+        ' La classe va data prima della tariffa, perché il cambio di classe ricompone l'elenco
+        ' delle tariffe. Senza tariffa si propone l'ultima.
+        ClasseCategoria1.ClasseCategoria = mDati(mLotto).Classe
+        If mDati(mLotto).Tariffa = "" Then
+            cboTariffa.SelectedIndex = cboTariffa.Items.Count - 1
+        Else
+            cboTariffa.SelectedIndex = cboTariffa.FindString(mDati(mLotto).Tariffa)
+        End If
+        N1.Valore = mDati(mLotto).N1
+        N4.Valore = mDati(mLotto).N4
+        PRECEDENTE.Visible = mLotto > 1
+        VisualizzaRiquadroDeiLotti(Me.rtfLOTTI, mNumeroLotti, mLotto, mDati)
+        If cboTariffa.Text <> "" Then Attiva_DisattivaBox(ClasseCategoria1.Classe, cboTariffa.Text.Substring(0, 1), mDati)
+    End Sub
+
     Private Sub INPUTDATILOTTO(ByRef Riuscito As Boolean)
         Riuscito = True
         If DatiSchermataAccettabili() = False Then
