@@ -266,7 +266,8 @@ Public NotInheritable Class PIA_5_P_AGP
             Riuscito = False
             Exit Sub
         End If
-        mDati(mLotto).Classe = Me.ClasseCategoria1.Classe
+        ' Classe e categoria insieme (es. "1/c"): AGP_ONORARIO ne legge la categoria.
+        mDati(mLotto).Classe = Me.ClasseCategoria1.ClasseCategoria
         mDati(mLotto).Tariffa = Me.cboTariffa.Text.Substring(0, 1)
         mDati(mLotto).N1 = Me.N1.Valore
         mDati(mLotto).N2 = Me.N2.Valore

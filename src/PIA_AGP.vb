@@ -79,6 +79,88 @@ Module PIA_AGP
         LeggeDatiParcella = True
     End Function
 
+    'Acquisisce i dati della parcella tramite le form e li scrive nel file temporaneo
+    'Interrotto [PARAMETRO DI USCITA] = True se l'utente abbandona o la scrittura non riesce
+    Public Sub AGP_DATi(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+        Dim NumeroFile As Integer
+        Dim i As Integer
+
+        TipologiaPrestazione = "AGP"
+
+        ' Una parcella nuova parte dai valori predefiniti, una esistente dai dati del suo file.
+        If PiaModuloRutine.gNuovaParcella Then
+            ReDim Committente(0) : Committente(0) = ""
+            ReDim Lavoro(0) : Lavoro(0) = ""
+            ReDim Documentazione(0) : Documentazione(0) = ""
+            ReDim Note(0) : Note(0) = ""
+            IncaricoParziale = False
+            Tariffa = "5"
+            nLotti = 0
+            ' Il primo lotto propone la classe 1/a e la tariffa più recente.
+            For i = 1 To 20
+                Dati(i) = New PiaModuloRutine.DatiLotto("", "")
+            Next i
+            Dati(1) = New PiaModuloRutine.DatiLotto("1/a", Tariffa)
+
+            PiaModuloRutine.gctPercentualeRiduzione = 0
+            PiaModuloRutine.gctAccontiRicevuti = 0
+            PiaModuloRutine.gctTipoDiRiduzione = ""
+            PiaModuloRutine.gctApplicazioneRiduzione = 1
+            PiaModuloRutine.gctDifficoltà = 0
+            PiaModuloRutine.gctUrgenza = 0
+        Else
+            If Not LeggeDatiParcella() Then
+                Interrotto = True : Exit Sub
+            End If
+            ' Il file tiene una sola tariffa, comune a tutti i lotti.
+            For i = 1 To nLotti
+                Dati(i).Tariffa = Tariffa
+            Next i
+        End If
+
+        If Not PiaModuloRutine.InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        'DATI SPECIFICI: i lotti
+        Dim frmLotti As New PIA_5_P_AGP
+        frmLotti.IncaricoParziale = IncaricoParziale
+        frmLotti.NumeroLotti = nLotti
+        For i = 1 To 20
+            frmLotti(i) = Dati(i)
+        Next i
+        frmLotti.ShowDialog()
+        If frmLotti.Abbandona Then
+            frmLotti.Dispose() : Interrotto = True : Exit Sub
+        End If
+        IncaricoParziale = frmLotti.IncaricoParziale
+        Tariffa = frmLotti.PeriodoTariffario
+        nLotti = frmLotti.NumeroLotti
+        For i = 1 To nLotti
+            Dati(i) = CType(frmLotti(i), PiaModuloRutine.DatiLotto)
+        Next i
+        frmLotti.Dispose()
+
+        Try
+            If Not PiaModuloRutine.ScriveDatiIntestazione(NumeroFile, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(NumeroFile)
+                Interrotto = True : Exit Sub
+            End If
+            ' Stesso ordine in cui li legge LeggeDatiParcella.
+            WriteLine(NumeroFile, IncaricoParziale, Tariffa, nLotti)
+            For i = 1 To nLotti
+                WriteLine(NumeroFile, Dati(i).Classe, Dati(i).N1, Dati(i).N2)
+            Next i
+            FileClose(NumeroFile)
+        Catch ex As Exception
+            FileClose(NumeroFile)
+            PiaRutine_Segnalazioni.ErroreIO(6, "", ex.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = PiaModuloRutine.gsCartellaPia & "$tempPIA"
+    End Sub
+
     'OnorarioParcella [PARAMETRO DI USCITA] = le spese di viaggio devono ESSERE PASSATE all'esterno della routine
     'CompensiAccessoriParcella [PARAMETRO DI USCITA]
     Public Sub AGP_ONORARIO(Optional ByRef OnorarioParcella As Double = 0, Optional ByRef CompensiAccessoriParcella As Double = 0, Optional ByRef CalcoloEseguito As Boolean = True)

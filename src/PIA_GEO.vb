@@ -63,6 +63,96 @@ Module PIA_GEO
     End Function
 
     ''' <summary>
+    ''' Acquisisce i dati della parcella tramite le form e li scrive nel file temporaneo, nello
+    ''' stesso ordine in cui li legge LeggeDatiParcella. Interrotto è True se l'utente abbandona o
+    ''' la scrittura non riesce.
+    ''' </summary>
+    Public Sub GEO_DATI(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+        Dim IndiceFileDati As Integer
+        Dim Punt As Integer
+
+        TipologiaPrestazione = "GEO"
+
+        If gNuovaParcella Then
+            ReDim Committente(0) : Committente(0) = ""
+            ReDim Lavoro(0) : Lavoro(0) = ""
+            ReDim Documentazione(0) : Documentazione(0) = ""
+            ReDim Note(0) : Note(0) = ""
+            Tipologia = "NORMALE"
+            nLotti = 0
+            CostoProve = 0
+            ' Il primo lotto propone la classe a; la tariffa la propone la form.
+            For Punt = 1 To 20
+                Dati(Punt) = New DatiLotto("", "")
+            Next Punt
+            Dati(1) = New DatiLotto("a", "")
+
+            gctPercentualeRiduzione = 0
+            gctAccontiRicevuti = 0
+            gctTipoDiRiduzione = ""
+            gctApplicazioneRiduzione = 1
+            gctDifficoltà = 0
+            gctUrgenza = 0
+        Else
+            If Not LeggeDatiParcella() Then
+                Interrotto = True : Exit Sub
+            End If
+        End If
+
+        If Not InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        ' GEO_ONORARIO non distingue le percentuali di progettazione e direzione: la tipologia
+        ' SCISSA non si offre.
+        If ScegliTipologia(Tipologia, True, True, True, False) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        Dim frmLotti As New PIA_5_P_GEO
+        frmLotti.NumeroLotti = nLotti
+        For Punt = 1 To 20
+            frmLotti(Punt) = Dati(Punt)
+        Next Punt
+        frmLotti.CostoProve.Valore = CostoProve
+        frmLotti.ShowDialog()
+        If frmLotti.Abbandona Then
+            frmLotti.Dispose() : Interrotto = True : Exit Sub
+        End If
+        nLotti = frmLotti.NumeroLotti
+        For Punt = 1 To nLotti
+            Dati(Punt) = CType(frmLotti(Punt), DatiLotto)
+        Next Punt
+        CostoProve = frmLotti.CostoProve.Valore
+        frmLotti.Dispose()
+        ' Il tipo di perizia è quello dei criteri correnti.
+        Perizia = gcpPerizie
+
+        Try
+            If Not ScriveDatiIntestazione(IndiceFileDati, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(IndiceFileDati)
+                Interrotto = True : Exit Sub
+            End If
+            WriteLine(IndiceFileDati, Tipologia)
+            WriteLine(IndiceFileDati, nLotti)
+            For Punt = 1 To nLotti
+                With Dati(Punt)
+                    WriteLine(IndiceFileDati, .Classe, .Tariffa, .N1, .N2, .N3, .N4, .N5, .S1, .S2, .S3, .S4)
+                End With
+            Next Punt
+            WriteLine(IndiceFileDati, CostoProve)
+            WriteLine(IndiceFileDati, Perizia)
+            FileClose(IndiceFileDati)
+        Catch ex As Exception
+            FileClose(IndiceFileDati)
+            ErroreIO(6, "", ex.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = gsCartellaPia & "$tempPIA"
+    End Sub
+
+    ''' <summary>
     ''' CalcoloEseguito is only ever set to False here, so callers rely on its initial True.
     ''' OnorarioParcella is written only after every phase has run, so an exception before that
     ''' leaves it unchanged.

@@ -54,6 +54,86 @@ Module PIA_INC
         Return True
     End Function
 
+    ''' <summary>
+    ''' Acquisisce i dati della parcella tramite le form e li scrive nel file temporaneo, nello
+    ''' stesso ordine in cui li legge LeggeDatiParcella. Interrotto è True se l'utente abbandona o
+    ''' la scrittura non riesce.
+    ''' </summary>
+    Public Sub INC_DATI(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+        Dim iFile As Integer, I As Integer
+
+        TipologiaPrestazione = "INC"
+
+        If gNuovaParcella Then
+            ReDim Committente(0) : Committente(0) = ""
+            ReDim Lavoro(0) : Lavoro(0) = ""
+            ReDim Documentazione(0) : Documentazione(0) = ""
+            ReDim Note(0) : Note(0) = ""
+            Tipologia = "NORMALE"
+            nLotti = 0
+            ' Il primo lotto propone la classe 1/a; la tariffa la propone la form.
+            For I = 1 To 20
+                Dati(I) = New DatiLotto("", "")
+            Next
+            Dati(1) = New DatiLotto("1/a", "")
+
+            gctPercentualeRiduzione = 0
+            gctAccontiRicevuti = 0
+            gctTipoDiRiduzione = ""
+            gctApplicazioneRiduzione = 1
+            gctDifficoltà = 0
+            gctUrgenza = 0
+        Else
+            If Not LeggeDatiParcella() Then
+                Interrotto = True : Exit Sub
+            End If
+        End If
+
+        If Not InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        ' INC_ONORARIO non distingue le percentuali di progettazione e direzione: la tipologia
+        ' SCISSA non si offre.
+        If ScegliTipologia(Tipologia, True, True, True, False) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        Dim frmLotti As New PIA_5_P_INC
+        frmLotti.NumeroLotti = nLotti
+        For I = 1 To 20
+            frmLotti(I) = Dati(I)
+        Next
+        frmLotti.ShowDialog()
+        If frmLotti.Abbandona Then
+            frmLotti.Dispose() : Interrotto = True : Exit Sub
+        End If
+        nLotti = frmLotti.NumeroLotti
+        For I = 1 To nLotti
+            Dati(I) = CType(frmLotti(I), DatiLotto)
+        Next
+        frmLotti.Dispose()
+
+        Try
+            If Not ScriveDatiIntestazione(iFile, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(iFile)
+                Interrotto = True : Exit Sub
+            End If
+            WriteLine(iFile, Tipologia)
+            WriteLine(iFile, nLotti)
+            For I = 1 To nLotti
+                WriteLine(iFile, Dati(I).Classe, Dati(I).Tariffa, Dati(I).N1, Dati(I).N4)
+            Next
+            FileClose(iFile)
+        Catch ex As Exception
+            FileClose(iFile)
+            ErroreIO(6, "", ex.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = gsCartellaPia & "$tempPIA"
+    End Sub
+
 
     ''' <summary>
     ''' When the calculation succeeds, OnorarioParcella gets the percentage fee and
