@@ -135,4 +135,104 @@ Public Class ParcelleLottiAGP_INC_GEOTest
         Assert.InRange(Compensi, Onorario / 10 - 0.01, Onorario / 10 + 0.01)
         Assert.Contains("PARCELLA DELLE COMPETENZE PROFESSIONALI", Testo)
     End Sub
+
+    <Fact>
+    Public Sub INC_TipologiaEDueLotti_SalvatiERiaperti()
+        gsParcella = "INC"
+        PreviediIntestazione()
+        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f)
+                                                   Assert.False(f.Opzione4.Enabled)
+                                                   f.Opzione2.Checked = True
+                                                   f.cmdOK.PerformClick()
+                                               End Sub)
+        Finestre.Prevedi(Of PIA_5_P_INC)(Sub(f)
+                                             f.ClasseCategoria1.ClasseCategoria = "3/b"
+                                             f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("4")
+                                             f.N4.Valore = 50000
+                                             f.SUCCESSIVO.PerformClick()
+                                             f.ClasseCategoria1.ClasseCategoria = "1/a"
+                                             f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("5")
+                                             f.N1.Valore = 100000
+                                             f.N4.Valore = 120000
+                                             f.SUCCESSIVO.PerformClick()
+                                             f.cmdPROCEDI.PerformClick()
+                                         End Sub)
+        Dim Temporaneo As String = "", Interrotto As Boolean
+        INC_DATI(Temporaneo, Interrotto)
+        Assert.Empty(Finestre.Messaggi)
+        Assert.False(Interrotto)
+        Salva(Temporaneo)
+
+        ' Riaperti, i lotti tornano ordinati per classe e la tipologia è quella scelta.
+        Dim Letti As New List(Of String)
+        PreviediIntestazione()
+        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f)
+                                                   Letti.Add(f.Tipo)
+                                                   f.cmdOK.PerformClick()
+                                               End Sub)
+        Finestre.Prevedi(Of PIA_5_P_INC)(Sub(f)
+                                             For Lotto As Integer = 1 To 2
+                                                 Letti.Add(f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.cboTariffa.Text.Substring(0, 1) & " " & f.N1.Valore & " " & f.N4.Valore)
+                                                 f.SUCCESSIVO.PerformClick()
+                                             Next
+                                             f.cmdABBANDONA.PerformClick()
+                                         End Sub)
+        INC_DATI(Temporaneo, Interrotto)
+        Assert.True(Interrotto)
+        Assert.True(Finestre.TutteEseguite, "finestre")
+        Assert.Equal({"CONSUNTIVA", "LOTTO n° 1 1/a 5 100000 120000", "LOTTO n° 2 3/b 4 0 50000"}, Letti)
+    End Sub
+
+    ''' <summary>Una form AGP con i lotti dati: classi 1/a, 2/a ..., importi 1000, 2000 ...</summary>
+    Private Function FormAGP(ByVal Lotti As Integer) As PIA_5_P_AGP
+        Dim f As New PIA_5_P_AGP With {.NumeroLotti = Lotti}
+        For Lotto As Integer = 1 To Lotti
+            f(Lotto) = New DatiLotto(CStr((Lotto - 1) Mod 9 + 1) & "/a", "5", Lotto * 1000)
+        Next
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Lotti_OltreIlVentesimoAvvertenza3()
+        Dim f As PIA_5_P_AGP = FormAGP(20), Visto As String = ""
+        Finestre.Prevedi(Of PIA_5_P_AGP)(Sub(x)
+                                             For Volta As Integer = 1 To 20
+                                                 x.SUCCESSIVO.PerformClick()
+                                             Next
+                                             Visto = x.lblLOTTO.Text & " " & x.NumeroLotti
+                                             x.cmdPROCEDI.PerformClick()
+                                         End Sub)
+        f.ShowDialog()
+        f.Dispose()
+        Assert.Equal("LOTTO n° 20 20", Visto)
+        Assert.Single(Finestre.Messaggi)
+        Assert.Contains("NON È POSSIBILE INTRODURRE ULTERIORI LOTTI", Finestre.Messaggi(0))
+    End Sub
+
+    <Fact>
+    Public Sub Lotti_EliminaScalaISuccessiviERifiutaIlLottoNuovo()
+        Dim f As PIA_5_P_AGP = FormAGP(3), Visti As New List(Of String)
+        Dim Vedi = Sub(x As PIA_5_P_AGP) Visti.Add(x.lblLOTTO.Text & " " & x.NumeroLotti & " " & x.N1.Valore)
+        Finestre.Prevedi(Of PIA_5_P_AGP)(Sub(x)
+                                             x.SUCCESSIVO.PerformClick()
+                                             x.ELIMINA.PerformClick()
+                                             Vedi(x)   ' il lotto 3 prende il posto del 2
+                                             x.SUCCESSIVO.PerformClick()
+                                             x.ELIMINA.PerformClick()
+                                             Vedi(x)   ' il lotto nuovo non si elimina
+                                             x.PRECEDENTE.PerformClick()
+                                             x.ELIMINA.PerformClick()
+                                             Vedi(x)   ' eliminato l'ultimo si torna al nuovo ultimo
+                                             x.ELIMINA.PerformClick()
+                                             Vedi(x)   ' eliminato l'unico resta il primo, vuoto
+                                             x.cmdPROCEDI.PerformClick()
+                                             x.cmdABBANDONA.PerformClick()
+                                         End Sub)
+        f.ShowDialog()
+        f.Dispose()
+        Assert.Equal({"LOTTO n° 2 2 3000", "LOTTO n° 3 2 0", "LOTTO n° 1 1 1000", "LOTTO n° 1 0 0"}, Visti)
+        ' Il lotto nuovo rifiutato, poi PROCEDI senza lotti.
+        Assert.Equal(2, Finestre.Messaggi.Count)
+        Assert.Contains("NON È POSSIBILE PROCEDERE", Finestre.Messaggi(1))
+    End Sub
 End Class
