@@ -120,6 +120,32 @@ Public Class ParcelleCOS_VIATest
     End Sub
 
     <Fact>
+    Public Sub COS_RevisioneOltreLoScaglioneDivisaESenzaCFCOSNonCalcola()
+        Dim Temporaneo As String = "", Interrotto As Boolean
+        Nuova("COS")
+        Finestre.Prevedi(Of PIA_5_P_COS)(Sub(f)
+                                             f.cdImportoCollaudo.Valore = 3000000
+                                             f.cdImportoClasse1.Valore = 3000000
+                                             f.cboClasse1.SelectedIndex = 0
+                                             f.cmdPROCEDI.PerformClick()
+                                         End Sub)
+        COS_DATI(Temporaneo, Interrotto)
+        Salva(Temporaneo)
+        ' Class 1a over 2582284,5 on the D.M. 1987: 1,6905 x 1,9044 % up to it, 1,6905 x 1,587 % beyond,
+        ' each x 0,25: 3,219388199 % x 2582284,5 x 0,25 = 20783,44 and 2,682823499 % x 417715,5 x 0,25 = 2801,64.
+        Dim Onorario, Accessori As Double, Eseguito As Boolean
+        Dim Testo As String = Calcola(Onorario, Accessori, Eseguito)
+        Assert.True(Eseguito)
+        Assert.Matches("3,219388199% x 2.582.284,50 x 0,25 =[^€]*€ +20.783,44", Testo)
+        Assert.Matches("2,682823499% x 417.715,50 x 0,25 =[^€]*€ +2.801,64", Testo)
+
+        File.Delete(Cartella & "CFCOS.PIA")
+        Calcola(Onorario, Accessori, Eseguito)
+        Assert.False(Eseguito)
+        Assert.Contains("CFCOS.PIA", Finestre.Messaggi.Last())
+    End Sub
+
+    <Fact>
     Public Sub VIA_InseritaSalvataRiapertaECalcolata()
         Dim Temporaneo As String = "", Interrotto As Boolean
         Nuova("VIA")
