@@ -396,16 +396,8 @@ Module PIA_COS
             End If
 
             'Maggiorazione per speciale urgenza
-            Urgenza = 0#
-            If Onorario <> 0 AndAlso gctUrgenza <> 0 Then
-                TracciaLinea(-1, -1)
-                Call ScriveONORARIO(-1, "Onorario : ", Onorario, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, False, Nothing, True)
-                S = S + 1
-                Stampa_Paragrafo(giFileOutput, 0, Format(S, "# - ") & "MAGGIORAZIONE PER SPECIALE URGENZA (art.2 Legge 143/49)", True)
-                Stampa_Paragrafo(giFileOutput, 5, "sull'Onorario maggiorabile di € " & Onorario.ToString("N"), False)
-                Urgenza = ScriveONORARIO(5, "", gctUrgenza, 102, Onorario, -2, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
-                Onorario = Onorario + Urgenza
-            End If
+            Urgenza = OnorarioPerSpecialeUrgenza(S, Onorario, False, True, False, 0)
+            Onorario = Onorario + Urgenza
 
             'Compensi accessori sull'onorario comprensivo di urgenza
             Accessori = StampaCompensiAccessori(S, 0, ImportoCollaudo, Onorario, 0, 0, True)

@@ -51,7 +51,7 @@ Public Class ParcelleCOS_VIATest
     Private Sub Salva(ByVal Temporaneo As String)
         Dim f As Integer = FreeFile()
         FileOpen(f, Temporaneo, OpenMode.Append)
-        WriteLine(f, 0, 0, "", 1, 0, 0)
+        WriteLine(f, gctPercentualeRiduzione, gctAccontiRicevuti, gctTipoDiRiduzione, gctApplicazioneRiduzione, gctDifficoltà, gctUrgenza)
         FileClose(f)
         gsFileDatiParcella = gsCartellaParcelle & gsParcella & "\PROVA." & gsParcella
         File.Copy(Temporaneo, gsFileDatiParcella, True)
@@ -158,6 +158,7 @@ Public Class ParcelleCOS_VIATest
                                          End Sub)
         VIA_DATI(Temporaneo, Interrotto)
         Assert.False(Interrotto)
+        gctUrgenza = 10
         Salva(Temporaneo)
 
         Dim Letti As New List(Of Object)
@@ -171,12 +172,12 @@ Public Class ParcelleCOS_VIATest
         Salva(Temporaneo)
 
         ' Impact study 0,8071 % x 2582284,5 = 20841,61; two lighter characteristics -20 % = -4168,32;
-        ' accessory 10 % of 16673,29 = 1667,32.
+        ' urgency 10 % of 16673,29 = 1667,32; accessory 10 % of 18340,61 = 1834,06.
         Dim Onorario, Accessori As Double, Eseguito As Boolean
         Dim Testo As String = Calcola(Onorario, Accessori, Eseguito)
         Assert.True(Eseguito, String.Join(" | ", Finestre.Messaggi))
-        Assert.Equal(16673.29, Onorario, 2)
-        Assert.Equal(1667.32, Accessori, 2)
+        Assert.Equal(18340.61, Onorario, 2)
+        Assert.Equal(1834.06, Accessori, 2)
         Assert.Contains("01101001011010", Testo)
         Assert.Empty(Finestre.Messaggi)
     End Sub
