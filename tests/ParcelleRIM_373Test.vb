@@ -25,6 +25,7 @@ Public Class ParcelleRIM_373Test
         WriteLine(f, "CATANZARO", "", "", "Ingegnere")
         FileClose(f)
         File.WriteAllText(Cartella & "PMImpianti.PIA", "Impianto elettrico 10%")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CFIND.PIA"), Cartella & "CFIND.PIA")
         Finestre.Azzera()
     End Sub
 
@@ -123,7 +124,7 @@ Public Class ParcelleRIM_373Test
             Sub(f)
                 f.cdVolume.Valore = 15150
                 f.cdVolumeRipetute.Valore = 30000 : f.ciVolte.Valore = 3 : f.cdPercentuale.Valore = 40
-                f.DateTimePicker1.Value = New Date(1996, 6, 1)
+                f.DateTimePicker1.Value = New Date(2003, 6, 1)
                 f.cmdPROCEDI.PerformClick()
             End Sub)
 
@@ -134,21 +135,27 @@ Public Class ParcelleRIM_373Test
                                     f.DateTimePicker1.Value.ToString("yyyy-MM"))
                 f.cmdPROCEDI.PerformClick()
             End Sub)
-        Assert.Equal("15150;30000;3;40;1996-06", Letti)
+        Assert.Equal("15150;30000;3;40;2003-06", Letti)
 
         ' 15150 mc at 0,086248 + 0,172496 x 0,25 = 0,129372 -> 1959,98; 30000 mc at 0,086248 ->
-        ' 2587,44; two more copies at 60% -> 3104,92; June 1996 needs no revaluation: 7652,34.
+        ' 2587,44; two more copies at 60% -> 3104,92; base fee 7652,34 of June 1996, revalued to
+        ' June 2003 by the ISTAT indices of CFIND.PIA (percentage and amount cut to cents).
+        Dim Indici = File.ReadAllLines(Cartella & "CFIND.PIA").Select(Function(r) r.Split(","c)).Where(Function(c) c(0) = "1996" OrElse c(0) = "2003").ToArray()
+        Dim Percento As Double = Math.Truncate((Val(Indici(1)(7)) / Val(Indici(0)(7)) - 1) * 10000) / 100
+        Dim Atteso As Double = 7652.34 + Math.Truncate(7652.34 * Percento) / 100
         Dim Totale As Double, Eseguito As Boolean
         Dim Testo As String = Calcola(Totale, Eseguito)
         Assert.True(Eseguito)
-        Assert.Equal(7652.34, Totale, 2)
+        Assert.Equal(Atteso, Totale, 2)
         Assert.Contains("7.652,34", Testo)
+        Assert.Contains("RIVALUTAZIONE MONETARIA", Testo)
+        Assert.Empty(Finestre.Messaggi)
     End Sub
 
     <Fact>
     Public Sub L373_SottoIlMinimoESenzaRipetizioniRidotte()
         ' 200 mc pay the flat 77,47 and one more copy of 100 mc (a single work) another 77,47:
-        ' 154,94 is below the minimum, which replaces it.
+        ' 154,94 is below the minimum, which replaces it; March 1990 keeps the June 1996 figure.
         Inserisce(Of PIA_5_P_373)("373", True,
             Sub(f)
                 f.cdVolume.Valore = 200
@@ -161,5 +168,6 @@ Public Class ParcelleRIM_373Test
         Assert.True(Eseguito)
         Assert.Equal(774.69, Totale, 2)
         Assert.DoesNotContain("ripetizioni, ridotto", Testo)
+        Assert.DoesNotContain("RIVALUTAZIONE", Testo)
     End Sub
 End Class
