@@ -65,7 +65,7 @@ Public NotInheritable Class PIA_0_MAIN_Presentazione
             End If
         End If
 
-        Dispose()
+        Close()
     End Sub
 
     Private Sub Sito_Valvirex_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Sito_Valvirex.LinkClicked
@@ -73,7 +73,7 @@ Public NotInheritable Class PIA_0_MAIN_Presentazione
     End Sub
 
     Private Sub lblSaluto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSaluto.Click
-        Dispose()
+        Close()
     End Sub
 
 #End Region
