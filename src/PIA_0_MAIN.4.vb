@@ -579,6 +579,68 @@ Partial Public NotInheritable Class PIA_0_MAIN
         End If
     End Sub
 
+    Private Sub Menu6_1_id_n_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu6_1_id_n.Click
+        InputDatiLettera("")
+    End Sub
+
+    Private Sub Menu6_1_id_a_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu6_1_id_a.Click
+        Dim NomeFileLettera As String = NomeFiledaLeggere(gsCartellaParcelle, gsCartellaParcelle, "File *.LTO|*.LTO")
+        If NomeFileLettera <> "" Then InputDatiLettera(NomeFileLettera)
+    End Sub
+
+    ''' <summary>
+    ''' Dati della richiesta di liquidazione: la finestra vuota, o coi dati del file .LTO dato; all'OK
+    ''' il file .LTO (accanto al file dati della parcella, se nuovo) è scritto nell'ordine in cui lo
+    ''' legge GeneraLetteraTrasmissione.
+    ''' </summary>
+    Friend Sub InputDatiLettera(ByVal FileLettera As String)
+        Dim Lettera As New PIA_6_1_Lettera
+        Dim Indice, i As Integer
+        Dim Dato As String = ""
+        Dim NumeroAllegati As Short
+
+        Lettera.Nuova = (FileLettera = "")
+        If FileLettera <> "" Then
+            Indice = FreeFile()
+            Try
+                FileOpen(Indice, FileLettera, OpenMode.Input)
+                For i = 1 To 6
+                    Input(Indice, Dato)
+                    Lettera(i) = Dato
+                Next
+                Input(Indice, NumeroAllegati)
+                Lettera.NumeroAllegati = NumeroAllegati
+                For i = 0 To NumeroAllegati
+                    Input(Indice, Dato)
+                    Lettera.Allegati(i) = Dato
+                Next
+                FileClose(Indice)
+            Catch ex As Exception
+                FileClose(Indice)
+                ErroreIO(4, FileLettera, ex.Message)
+                Lettera.Dispose()
+                Exit Sub
+            End Try
+        End If
+        Lettera.ShowDialog()
+        If Not Lettera.Abbandona Then
+            If FileLettera = "" Then FileLettera = System.IO.Path.ChangeExtension(Lettera(6), "LTO")
+            Indice = FreeFile()
+            Try
+                FileOpen(Indice, FileLettera, OpenMode.Output)
+                WriteLine(Indice, Lettera(1), Lettera(2), Lettera(3), Lettera(4), Lettera(5), Lettera(6), CShort(Lettera.NumeroAllegati))
+                For i = 0 To Lettera.NumeroAllegati
+                    WriteLine(Indice, Lettera.Allegati(i))
+                Next
+                FileClose(Indice)
+            Catch ex As Exception
+                FileClose(Indice)
+                ErroreIO(5, FileLettera, ex.Message)
+            End Try
+        End If
+        Lettera.Dispose()
+    End Sub
+
     Private Sub Menu6_2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu6_2.Click
         Dim pX As New PIA_6_2_Art18
 
