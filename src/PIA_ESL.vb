@@ -20,7 +20,7 @@ Module PIA_ESL
     ''' Fills both tables on every calculation. Until it runs every rate is 0 and every phase prices
     ''' to nothing.
     ''' </summary>
-    Private Sub AssegnaValoriAliquote()
+    Public Sub AssegnaValoriAliquote()
         'prestazioni BASE
         'Progetto Preliminare (a, b)
         VAB(1, 1) = 0.09
@@ -1086,17 +1086,7 @@ PassaAvantiDL:
         End If
 
         '  Parte delle prestazioni BASE
-        If Ideazione = False Then
-            ' VB converts True to -1, so -CInt(found) is 1 and "- CInt(found) * x" adds x. The
-            ' rate is therefore the sum of the VAB rows whose letters appear anywhere in
-            ' AliquoteBase. For example, "ab" in column 1 gives 0.09 + 0.01 = 0.10. With neither
-            ' letter the rate is 0 and the base part is not printed.
-            Aliquota = (-CInt(AliquoteBase.IndexOf("a", 0) <> -1)) * VAB(1, ColonnaAliquote(Dati(Classe).Classe)) -
-                    (CInt(AliquoteBase.IndexOf("b", 0) <> -1)) * VAB(2, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota = (-CInt(AliquoteBase.IndexOf("a", 0) <> -1)) * VAB(1, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteBase.IndexOf("b", 0) <> -1)) * VAB(2, ColonnaAliquote(Ideazione_Classe))
-        End If
+        Aliquota = AliquotaBaseDellaFase("PP", AliquoteBase, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             Numero += 1
@@ -1122,26 +1112,7 @@ PassaAvantiDL:
             End If
         End If
 
-        If Ideazione = False Then
-            ' This uses the same sign trick for integrative rows m, n and o1 to o5. For example,
-            ' "m+o2" in column 1 gives 0.03 + 0.015 = 0.045. Letters match as substrings anywhere
-            ' in the string, not as separate tokens.
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("m", 0) <> -1)) * VAA(1, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("n", 0) <> -1)) * VAA(2, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o1", 0) <> -1)) * VAA(3, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o2", 0) <> -1)) * VAA(4, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o3", 0) <> -1)) * VAA(5, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o4", 0) <> -1)) * VAA(6, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o5", 0) <> -1)) * VAA(7, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("m", 0) <> -1)) * VAA(1, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("n", 0) <> -1)) * VAA(2, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o1", 0) <> -1)) * VAA(3, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o2", 0) <> -1)) * VAA(4, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o3", 0) <> -1)) * VAA(5, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o4", 0) <> -1)) * VAA(6, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o5", 0) <> -1)) * VAA(7, ColonnaAliquote(Ideazione_Classe))
-        End If
+        Aliquota = AliquotaIntegrativaDellaFase("PP", AliquoteIntegrative, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             ' If the base part already printed the phase heading, the integratives are listed
@@ -1198,19 +1169,7 @@ PassaAvantiDL:
 
 
         '  Parte delle prestazioni BASE
-        If Ideazione = False Then
-            ' Rows c, d and e are VAB 3 to 5. For example, "ce" in column 1 gives 0.23 + 0.07 =
-            ' 0.30.
-            Aliquota =
-            (-CInt(AliquoteBase.IndexOf("c", 0) <> -1)) * VAB(3, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("d", 0) <> -1)) * VAB(4, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("e", 0) <> -1)) * VAB(5, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota =
-                    (-CInt(AliquoteBase.IndexOf("c", 0) <> -1)) * VAB(3, ColonnaAliquote(Ideazione_Classe)) -
-                    (CInt(AliquoteBase.IndexOf("d", 0) <> -1)) * VAB(4, ColonnaAliquote(Ideazione_Classe)) -
-                    (CInt(AliquoteBase.IndexOf("e", 0) <> -1)) * VAB(5, ColonnaAliquote(Ideazione_Classe))
-        End If
+        Aliquota = AliquotaBaseDellaFase("PD", AliquoteBase, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
 
@@ -1235,25 +1194,7 @@ PassaAvantiDL:
 
         End If
 
-        If Ideazione = False Then
-            ' Rows p, q and r1 to r4 are VAA 8 to 13. For example, "q" in column 5 gives 0.08.
-            Aliquota =
-            (-CInt(AliquoteIntegrative.IndexOf("p", 0) <> -1)) * VAA(8, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("q", 0) <> -1)) * VAA(9, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r1", 0) <> -1)) * VAA(10, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r2", 0) <> -1)) * VAA(11, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r3", 0) <> -1)) * VAA(12, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r4", 0) <> -1)) * VAA(13, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota =
-                (-CInt(AliquoteIntegrative.IndexOf("p", 0) <> -1)) * VAA(8, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("q", 0) <> -1)) * VAA(9, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r1", 0) <> -1)) * VAA(10, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r2", 0) <> -1)) * VAA(11, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r3", 0) <> -1)) * VAA(12, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r4", 0) <> -1)) * VAA(13, ColonnaAliquote(Ideazione_Classe))
-
-        End If
+        Aliquota = AliquotaIntegrativaDellaFase("PD", AliquoteIntegrative, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             If Not CalcoloBase Then
@@ -1307,22 +1248,7 @@ PassaAvantiDL:
 
         '  Parte delle prestazioni BASE
 
-        If Ideazione = False Then
-            ' Rows f, g, h and i are VAB 6 to 9. For example, "fg" in column 5 gives 0.04 + 0.10 =
-            ' 0.14.
-            Aliquota =
-            (-CInt(AliquoteBase.IndexOf("f", 0) <> -1)) * VAB(6, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("g", 0) <> -1)) * VAB(7, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("h", 0) <> -1)) * VAB(8, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("i", 0) <> -1)) * VAB(9, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota =
-                (-CInt(AliquoteBase.IndexOf("f", 0) <> -1)) * VAB(6, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteBase.IndexOf("g", 0) <> -1)) * VAB(7, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteBase.IndexOf("h", 0) <> -1)) * VAB(8, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteBase.IndexOf("i", 0) <> -1)) * VAB(9, ColonnaAliquote(Ideazione_Classe))
-
-        End If
+        Aliquota = AliquotaBaseDellaFase("PE", AliquoteBase, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
 
@@ -1347,13 +1273,7 @@ PassaAvantiDL:
 
         End If
 
-        If Ideazione = False Then
-            ' Only row s (VAA 14) is integrative for this phase.
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("s", 0) <> -1)) * VAA(14, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("s", 0) <> -1)) * VAA(14, ColonnaAliquote(Ideazione_Classe))
-
-        End If
+        Aliquota = AliquotaIntegrativaDellaFase("PE", AliquoteIntegrative, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             If Not CalcoloBase Then
@@ -1412,8 +1332,7 @@ PassaAvantiDL:
         AliquoteBase = Dati(Classe).S7.Replace("l1", "w")
 
         'prestazioni DL base
-        Aliquota = (-CInt(AliquoteBase.IndexOf("l", 0) <> -1)) * VAB(10, ColonnaAliquote(Dati(Classe).Classe)) -
-          (CInt(AliquoteBase.IndexOf("w", 0) <> -1)) * VAB(11, ColonnaAliquote(Dati(Classe).Classe))
+        Aliquota = AliquotaBaseDellaFase("DL", Dati(Classe).S7, Dati(Classe).Classe)
 
         If Aliquota <> 0 Then
             ' This is the fee with the l row alone, returned through OnorarioSoloDL. The caller
@@ -1442,9 +1361,7 @@ PassaAvantiDL:
         ' N7 = 1 takes the plain sum of rows l2, l3 and l4. Every other count goes to the branch
         ' below, which scales the l4 row.
         If varaliq = 1 Then
-            Aliquota = (-CInt(Dati(Classe).S8.IndexOf("l2", 0) <> -1)) * VAA(15, ColonnaAliquote(Dati(Classe).Classe)) -
-                   (CInt(Dati(Classe).S8.IndexOf("l3", 0) <> -1)) * VAA(16, ColonnaAliquote(Dati(Classe).Classe)) -
-                   (CInt(Dati(Classe).S8.IndexOf("l4", 0) <> -1)) * VAA(17, ColonnaAliquote(Dati(Classe).Classe))
+            Aliquota = AliquotaIntegrativaDellaFase("DL", Dati(Classe).S8, Dati(Classe).Classe)
 
             If Aliquota <> 0 Then
                 Numero += 1
@@ -1465,9 +1382,7 @@ PassaAvantiDL:
             ' With N7 other than 1, * binds before -, so only the l4 term is multiplied by N7 and
             ' l2 and l3 are added once. For example, column 1 with S8 = "l2 l4" and N7 = 3 gives
             ' 0.02 + 0.1 * 3 = 0.32. With N7 = 0 the l4 term drops out.
-            Aliquota = (-CInt(Dati(Classe).S8.IndexOf("l2", 0) <> -1)) * VAA(15, ColonnaAliquote(Dati(Classe).Classe)) -
-                       (CInt(Dati(Classe).S8.IndexOf("l3", 0) <> -1)) * VAA(16, ColonnaAliquote(Dati(Classe).Classe)) -
-                       (CInt(Dati(Classe).S8.IndexOf("l4", 0) <> -1)) * VAA(17, ColonnaAliquote(Dati(Classe).Classe)) * Dati(Classe).N7
+            Aliquota = AliquotaIntegrativaDellaFase("DL", Dati(Classe).S8, Dati(Classe).Classe, Dati(Classe).N7)
 
             If Aliquota <> 0 Then
                 Numero += 1
@@ -1526,6 +1441,79 @@ PassaAvantiDL:
 
         ColonnaAliquote = Colonna
 
+    End Function
+
+    'Aliquota delle prestazioni BASE della fase (PP, PD, PE, DL) per la classe: calcolo senza stampa,
+    'condiviso con il Quadro Economico. AssegnaValoriAliquote deve essere gia' stata eseguita.
+    Public Function AliquotaBaseDellaFase(ByVal sFase As String, ByVal AliquoteBase As String, ByVal Classe As String) As Double
+        Dim c As Int16 = ColonnaAliquote(Classe)
+
+        ' VB converts True to -1, so -CInt(found) is 1 and "- CInt(found) * x" adds x. The rate is
+        ' therefore the sum of the VAB rows whose letters appear anywhere in AliquoteBase. For
+        ' example, "ab" in column 1 gives 0.09 + 0.01 = 0.10. With no letter the rate is 0.
+        Select Case sFase
+            Case "PP"
+                Return (-CInt(AliquoteBase.IndexOf("a", 0) <> -1)) * VAB(1, c) -
+                    (CInt(AliquoteBase.IndexOf("b", 0) <> -1)) * VAB(2, c)
+            Case "PD"
+                ' Rows c, d and e are VAB 3 to 5. For example, "ce" in column 1 gives 0.23 + 0.07 =
+                ' 0.30.
+                Return (-CInt(AliquoteBase.IndexOf("c", 0) <> -1)) * VAB(3, c) -
+                    (CInt(AliquoteBase.IndexOf("d", 0) <> -1)) * VAB(4, c) -
+                    (CInt(AliquoteBase.IndexOf("e", 0) <> -1)) * VAB(5, c)
+            Case "PE"
+                ' Rows f, g, h and i are VAB 6 to 9. For example, "fg" in column 5 gives 0.04 +
+                ' 0.10 = 0.14.
+                Return (-CInt(AliquoteBase.IndexOf("f", 0) <> -1)) * VAB(6, c) -
+                    (CInt(AliquoteBase.IndexOf("g", 0) <> -1)) * VAB(7, c) -
+                    (CInt(AliquoteBase.IndexOf("h", 0) <> -1)) * VAB(8, c) -
+                    (CInt(AliquoteBase.IndexOf("i", 0) <> -1)) * VAB(9, c)
+            Case "DL"
+                ' Hiding "l1" as "w" makes the "l" test match only a standalone l: rows 10 and 11.
+                AliquoteBase = AliquoteBase.Replace("l1", "w")
+                Return (-CInt(AliquoteBase.IndexOf("l", 0) <> -1)) * VAB(10, c) -
+                    (CInt(AliquoteBase.IndexOf("w", 0) <> -1)) * VAB(11, c)
+        End Select
+        Return 0
+    End Function
+
+    'Aliquota delle prestazioni INTEGRATIVE della fase per la classe (per la D.L. la l4 vale per
+    'ogni direttore operativo): calcolo senza stampa, condiviso con il Quadro Economico.
+    Public Function AliquotaIntegrativaDellaFase(ByVal sFase As String, ByVal AliquoteIntegrative As String, ByVal Classe As String, Optional ByVal nDirettori As Double = 1) As Double
+        Dim c As Int16 = ColonnaAliquote(Classe)
+
+        ' The same sign trick as the base rates. Letters match as substrings anywhere in the
+        ' string, not as separate tokens.
+        Select Case sFase
+            Case "PP"
+                ' Rows m, n and o1 to o5 are VAA 1 to 7. For example, "m+o2" in column 1 gives 0.03
+                ' + 0.015 = 0.045.
+                Return (-CInt(AliquoteIntegrative.IndexOf("m", 0) <> -1)) * VAA(1, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("n", 0) <> -1)) * VAA(2, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o1", 0) <> -1)) * VAA(3, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o2", 0) <> -1)) * VAA(4, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o3", 0) <> -1)) * VAA(5, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o4", 0) <> -1)) * VAA(6, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o5", 0) <> -1)) * VAA(7, c)
+            Case "PD"
+                ' Rows p, q and r1 to r4 are VAA 8 to 13. For example, "q" in column 5 gives 0.08.
+                Return (-CInt(AliquoteIntegrative.IndexOf("p", 0) <> -1)) * VAA(8, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("q", 0) <> -1)) * VAA(9, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r1", 0) <> -1)) * VAA(10, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r2", 0) <> -1)) * VAA(11, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r3", 0) <> -1)) * VAA(12, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r4", 0) <> -1)) * VAA(13, c)
+            Case "PE"
+                ' Only row s (VAA 14) is integrative for this phase.
+                Return (-CInt(AliquoteIntegrative.IndexOf("s", 0) <> -1)) * VAA(14, c)
+            Case "DL"
+                ' Rows l2, l3 and l4 are VAA 15 to 17; * binds before -, so only the l4 term is
+                ' multiplied by nDirettori.
+                Return (-CInt(AliquoteIntegrative.IndexOf("l2", 0) <> -1)) * VAA(15, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("l3", 0) <> -1)) * VAA(16, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("l4", 0) <> -1)) * VAA(17, c) * nDirettori
+        End Select
+        Return 0
     End Function
 
     'Funzione che mi restituisce la parte di una stringa delle aliquote che si riferisce alla fase richiesta
