@@ -84,7 +84,7 @@ Public NotInheritable Class PIA_6_3_Mora
             DiniO = Date.Now
             DfinO = Date.Now
             D1 = Date.Now.AddDays(-700)
-            D2 = Date.Now
+            D2 = DfinO
         Else
             TitoloM = "RIVALUTAZIONE MONETARIA DI UNA SOMMA"
             fraONORARIO.Text = "SOMMA"
