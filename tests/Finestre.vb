@@ -16,6 +16,22 @@ Public Module Finestre
         End SyncLock
     End Sub
 
+    ''' <summary>
+    ''' Queues the answer to the next file dialog (Mono draws it as a form of its own, DialogForm):
+    ''' the file name is typed and the dialog confirmed.
+    ''' </summary>
+    Public Sub PrevediFile(ByVal NomeFile As String)
+        SyncLock Attese
+            Attese.Add(New KeyValuePair(Of Type, Action(Of Form))(Nothing,
+                Sub(f)
+                    Dim Dialogo = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
+                    Dim Campo = Function(Nome As String) GetType(FileDialog).GetField(Nome, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Dialogo)
+                    CType(Campo("fileNameComboBox"), ComboBox).Text = NomeFile
+                    CType(Campo("openSaveButton"), Button).PerformClick()
+                End Sub))
+        End SyncLock
+    End Sub
+
     ''' <summary>Forgets what was queued and read, before a test starts, and starts watching the windows.</summary>
     Public Sub Azzera()
         SyncLock Attese
@@ -54,7 +70,8 @@ Public Module Finestre
             End If
             Dim Azione As Action(Of Form) = Nothing
             SyncLock Attese
-                If Not InAzione AndAlso Attese.Count > 0 AndAlso Attese(0).Key Is f.GetType() AndAlso f.Modal Then
+                If Not InAzione AndAlso Attese.Count > 0 AndAlso f.Modal AndAlso
+                   (Attese(0).Key Is f.GetType() OrElse (Attese(0).Key Is Nothing AndAlso f.GetType().Name = "DialogForm")) Then
                     Azione = Attese(0).Value
                     Attese.RemoveAt(0)
                 End If
@@ -62,12 +79,11 @@ Public Module Finestre
             If Azione IsNot Nothing Then
                 ' Run outside the Tick handler: a timer does not tick again while its handler runs.
                 InAzione = True
+                ' InAzione only holds back the next one until this one starts, so a window that
+                ' this one opens can be answered too.
                 f.BeginInvoke(New MethodInvoker(Sub()
-                                                    Try
-                                                        Azione(f)
-                                                    Finally
-                                                        InAzione = False
-                                                    End Try
+                                                    InAzione = False
+                                                    Azione(f)
                                                 End Sub))
                 Exit Sub
             End If

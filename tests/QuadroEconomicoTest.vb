@@ -37,25 +37,6 @@ Public Class QuadroEconomicoTest
         Registry.SetValue(Chiave, "QE_CollaudoStatico", CollaudoStatico)
     End Sub
 
-    ' Confirms the save dialog of ESCI (Mono draws it as a form of its own) with the given file.
-    Private Shared Sub SalvaCome(ByVal NomeFile As String)
-        Dim Orologio As New Timer With {.Interval = 100}
-        AddHandler Orologio.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
-                        Orologio.Stop()
-                        Dim Dialogo = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
-                        Dim Campo = Function(Nome As String) GetType(FileDialog).GetField(Nome, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Dialogo)
-                        CType(Campo("fileNameComboBox"), ComboBox).Text = NomeFile
-                        CType(Campo("openSaveButton"), Button).PerformClick()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        Orologio.Start()
-    End Sub
-
     Private Shared Sub Mostra(ByVal Quadro As String)
         Dim pX As New PIA_6_5_QE
         pX.QuadroEsistente = Quadro
@@ -83,7 +64,7 @@ Public Class QuadroEconomicoTest
                 f.CALCOLA.PerformClick()
                 Calcolati = Leggi(f)
                 f.STAMPA.PerformClick()
-                SalvaCome(NomeFile)
+                Finestre.PrevediFile(NomeFile)
                 f.ESCI.PerformClick()
             End Sub)
         Mostra("")
