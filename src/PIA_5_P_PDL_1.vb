@@ -746,4 +746,78 @@ Controllo1:
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' Shows lot mLotto. A lot past mNumeroLotti is new and shows what SUCCESSIVO prepared in its
+    ''' slot. The amounts go first, so the class and tariff handlers see this lot's amounts.
+    ''' </summary>
+    Private Sub VISUALIZZADATILOTTO()
+
+        mLottoEsistente = mLotto <= mNumeroLotti
+        lblLOTTO.Text = "LOTTO n° " & mLotto
+
+        N1.Valore = mDati(mLotto).N1
+        N2.Valore = mDati(mLotto).N2
+        N3.Valore = mDati(mLotto).N3
+        N4.Valore = mDati(mLotto).N4
+        N5.Valore = mDati(mLotto).N5
+        N6.Valore = mDati(mLotto).N6
+        N7.Valore = mDati(mLotto).N7
+        ' The buttons take the colours of this lot's services even where an amount did not change.
+        Call Importo_Cambiato(N1, EventArgs.Empty)
+        Call Importo_Cambiato(N2, EventArgs.Empty)
+        Call Importo_Cambiato(N3, EventArgs.Empty)
+        Call Importo_Cambiato(N4, EventArgs.Empty)
+
+        ClasseCategoria1.ClasseCategoria = mDati(mLotto).Classe
+        cboTariffa.SelectedIndex = cboTariffa.FindString(mDati(mLotto).Tariffa)
+
+        PRECEDENTE.Visible = mLotto > 1
+
+        Call VisualizzaRiquadroDeiLotti(rtfLOTTI, mNumeroLotti, mLotto, mDati)
+        Call Attiva_DisattivaBox(mDati(mLotto).Classe, mDati(mLotto).Tariffa, mDati)
+
+    End Sub
+
+    ''' <summary>
+    ''' Accepts the lot on screen and moves to the next one. A new lot takes the class and tariff of
+    ''' the previous one with zero amounts; there is no slot past lot 20.
+    ''' </summary>
+    Private Sub SUCCESSIVO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Call INPUTDATILOTTO(mRiuscito)
+        If Not mRiuscito Then Exit Sub
+
+        If mLotto >= UBound(mDati) Then
+            Call Avvertenza(3)
+        Else
+            mLotto += 1
+            If mLotto > mNumeroLotti Then
+                mDati(mLotto) = New DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa)
+            End If
+        End If
+
+        Call VISUALIZZADATILOTTO()
+
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the lot on screen, when LottoEliminabile allows it, and shows the lot that takes its
+    ''' place: the next one, or the new last one. With no lot left, lot 1 starts again from the
+    ''' deleted lot's class and tariff.
+    ''' </summary>
+    Private Sub ELIMINALOTTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If Not LottoEliminabile() Then Exit Sub
+
+        Dim Eliminato As DatiLotto = mDati(mLotto)
+        Call ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti -= 1
+
+        If mLotto > mNumeroLotti AndAlso mLotto > 1 Then mLotto -= 1
+        If mNumeroLotti = 0 Then mDati(1) = New DatiLotto(Eliminato.Classe, Eliminato.Tariffa)
+
+        Call VISUALIZZADATILOTTO()
+
+    End Sub
 End Class

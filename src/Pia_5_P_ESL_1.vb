@@ -648,4 +648,67 @@ Fine:
 
     End Sub
 
+    ''' <summary>
+    ''' Shows lot mLotto. A lot past mNumeroLotti is new and shows what SUCCESSIVO prepared in its
+    ''' slot. The amounts go first, so the class handler sees this lot's amounts.
+    ''' </summary>
+    Private Sub VISUALIZZADATILOTTO()
+        mLottoEsistente = mLotto <= mNumeroLotti
+        lblLOTTO.Text = "LOTTO n° " & mLotto
+
+        N1.Valore = mDati(mLotto).N1
+        N2.Valore = mDati(mLotto).N2
+        N3.Valore = mDati(mLotto).N3
+        N4.Valore = mDati(mLotto).N4
+        N5.Valore = mDati(mLotto).N5
+        ' The buttons take the colours of this lot's services even where an amount did not change.
+        Call Importo_TextChanged(N1, EventArgs.Empty)
+        Call Importo_TextChanged(N2, EventArgs.Empty)
+        Call Importo_TextChanged(N3, EventArgs.Empty)
+        Call Importo_TextChanged(N4, EventArgs.Empty)
+
+        ClasseCategoria1.ClasseCategoria = mDati(mLotto).Classe
+
+        PRECEDENTE.Visible = mLotto > 1
+
+        Call VisualizzaRiquadroDeiLotti(rtfLOTTI, mNumeroLotti, mLotto, mDati)
+        Call Attiva_DisattivaBox(mDati(mLotto).Classe, "", mDati)
+    End Sub
+
+    ''' <summary>
+    ''' Accepts the lot on screen and moves to the next one. A new lot takes the class of the
+    ''' previous one with zero amounts; there is no slot past lot 20.
+    ''' </summary>
+    Private Sub SUCCESSIVO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Call INPUTDATILOTTO(mRiuscito)
+        If mRiuscito = False Then Exit Sub
+
+        If mLotto >= UBound(mDati) Then
+            Call Avvertenza(3)
+        Else
+            mLotto = mLotto + 1
+            If mLotto > mNumeroLotti Then mDati(mLotto) = New DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa)
+        End If
+
+        Call VISUALIZZADATILOTTO()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the lot on screen, when LottoEliminabile allows it, and shows the lot that takes its
+    ''' place: the next one, or the new last one. With no lot left, lot 1 starts again from the
+    ''' deleted lot's class.
+    ''' </summary>
+    Private Sub ELIMINALOTTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not LottoEliminabile() Then Exit Sub
+
+        Dim Eliminato As DatiLotto = mDati(mLotto)
+        Call ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti = mNumeroLotti - 1
+
+        If mLotto > mNumeroLotti And mLotto > 1 Then mLotto = mLotto - 1
+        If mNumeroLotti = 0 Then mDati(1) = New DatiLotto(Eliminato.Classe, Eliminato.Tariffa)
+
+        Call VISUALIZZADATILOTTO()
+    End Sub
+
 End Class
