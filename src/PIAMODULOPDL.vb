@@ -119,6 +119,142 @@ Errore:
 
 
     ''' <summary>
+    ''' Collects the header, the type, the lots and the certificate answer through dialogs and writes
+    ''' them to $tempPIA in the order LeggeDatiParcella reads them. Interrotto is set True on every
+    ''' cancel or write failure and is never set back to False here.
+    ''' </summary>
+    Public Sub PDL_DATI(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+
+        Dim NomeFileUsato As Integer
+        Dim i As Integer
+
+        TipologiaPrestazione = "PDL"
+
+        ' A new fee starts from defaults. Otherwise the saved data is loaded first so the dialogs
+        ' show it.
+        If gNuovaParcella Then
+
+            ReDim Committente(0)
+            Committente(0) = ""
+            ReDim Lavoro(0)
+            Lavoro(0) = ""
+            ReDim Documentazione(0)
+            Documentazione(0) = ""
+            ReDim Note(0)
+            Note(0) = ""
+
+            Tipologia = "NORMALE"
+            sCertificatoRegolareEsecuzione = "NO"
+            RevisionePrezzi = False
+            nLotti = 0
+
+            gctPercentualeRiduzione = 0
+            gctAccontiRicevuti = 0
+            gctTipoDiRiduzione = ""
+            gctApplicazioneRiduzione = 1
+            gctDifficoltà = 0
+            gctUrgenza = 0
+
+        Else
+
+            If Not LeggeDatiParcella() Then
+                Interrotto = True : Exit Sub
+            End If
+
+        End If
+
+        ' Slots past the lots read are emptied, so lots of an earlier fee do not reach the form. The
+        ' first lot of a new fee starts from class 1/a and the latest tariff.
+        For i = nLotti + 1 To 20
+            Dati(i) = New PiaModuloRutine.DatiLotto("", "")
+        Next
+        If nLotti = 0 Then Dati(1) = New PiaModuloRutine.DatiLotto("1/a", "5")
+
+        'Rende visibili i dati correnti e ne permette la modifica
+        If Not PiaModuloRutine.InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        ' True means the choice was abandoned.
+        If PiaModuloRutine.ScegliTipologia(Tipologia) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        'DATI SPECIFICI (lotti)
+        Dim frmPIA_P_PDL_1 As New PIA_5_P_PDL_1
+        With frmPIA_P_PDL_1
+
+            .NumeroLotti = nLotti
+            For i = 1 To 20
+                frmPIA_P_PDL_1(i) = Dati(i)
+            Next
+            .RevisionePrezzi.Checked = RevisionePrezzi
+
+            .ShowDialog()
+
+            If .Abbandona Then
+                .Dispose() : Interrotto = True : Exit Sub
+            End If
+
+            nLotti = .NumeroLotti
+            For i = 1 To nLotti
+                Dati(i) = frmPIA_P_PDL_1(i)
+            Next
+            RevisionePrezzi = .RevisionePrezzi.Checked
+
+        End With
+        frmPIA_P_PDL_1.Dispose()
+
+        ' Answer 1 is NO and answer 2 is SI.
+        Dim frmCertificato As New PIA_5_C_ScelteVarie
+        With frmCertificato
+            .Tipo = 1
+            If sCertificatoRegolareEsecuzione = "SI" Then .Risposta = 2 Else .Risposta = 1
+            .ShowDialog()
+            If .Abbandona Then
+                .Dispose() : Interrotto = True : Exit Sub
+            End If
+            If .Risposta = 2 Then sCertificatoRegolareEsecuzione = "SI" Else sCertificatoRegolareEsecuzione = "NO"
+        End With
+        frmCertificato.Dispose()
+
+        ' The lot form follows the current setting of the variant kind, so that is what is saved.
+        Perizia = gcpPerizie
+
+        Try
+
+            'Scrive il file dei DATI di INTESTAZIONE della PARCELLA
+            If Not PiaModuloRutine.ScriveDatiIntestazione(NomeFileUsato, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(NomeFileUsato)
+                Interrotto = True : Exit Sub
+            End If
+
+            'Scrive il file dei DATI DI DETTAGLIO della PARCELLA
+            WriteLine(NomeFileUsato, Tipologia)
+            WriteLine(NomeFileUsato, sCertificatoRegolareEsecuzione)
+            WriteLine(NomeFileUsato, nLotti)
+            For i = 1 To nLotti
+                With Dati(i)
+                    WriteLine(NomeFileUsato, .Classe, .Tariffa, .N1, .N2, .N3, .N4, .N5, .N6, .N7, .N8, _
+                                             .S1, .S2, .S3, .S4, .B1, .S9)
+                End With
+            Next
+            WriteLine(NomeFileUsato, Perizia, RevisionePrezzi)
+
+            FileClose(NomeFileUsato)
+
+        Catch ey As Exception
+            FileClose(NomeFileUsato)
+            PiaRutine_Segnalazioni.ErroreIO(6, "", ey.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = gsCartellaPia & "$tempPIA"
+
+    End Sub
+
+
+    ''' <summary>
     ''' Returns the fee without accessory costs, the accessory costs and a success flag through the
     ''' optional ByRef arguments. CalcoloEseguito is only ever set to False here, so a caller must
     ''' pass True.

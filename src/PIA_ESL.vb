@@ -478,6 +478,134 @@ Module PIA_ESL
     End Function
 #End Region
 
+#Region "Input dei Dati"
+
+    ''' <summary>
+    ''' Collects the header, the type, the kind of design, the ideation data, the lots and the
+    ''' certificate answer through dialogs and writes them to $tempPIA in the order LeggeDatiParcella
+    ''' reads them. Interrotto is set True on every cancel or write failure.
+    ''' </summary>
+    Public Sub ESL_DATI(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+        Dim iFile As Integer
+        Dim iLotto As Integer
+
+        TipologiaPrestazione = "ESL"
+
+        ' A new fee starts from defaults. Otherwise the saved data is loaded first so the dialogs
+        ' show it.
+        If gNuovaParcella Then
+            ReDim Committente(0) : Committente(0) = ""
+            ReDim Lavoro(0) : Lavoro(0) = ""
+            ReDim Documentazione(0) : Documentazione(0) = ""
+            ReDim Note(0) : Note(0) = ""
+
+            Tipologia = "NORMALE"
+            nLotti = 0
+            sCertificatoRegolareEsecuzione = "NO"
+            ProgettazioneUnica = True
+            Ideazione_Importo = 0
+            Ideazione_Classe = "1/a"
+            Ideazione_AliquoteBase = ""
+            Ideazione_AliquoteIntegrative = ""
+
+            gctPercentualeRiduzione = 0 : gctAccontiRicevuti = 0 : gctTipoDiRiduzione = "" : gctApplicazioneRiduzione = 1 : gctDifficoltà = 0 : gctUrgenza = 0
+        Else
+            If Not LeggeDatiParcella() Then Interrotto = True : Exit Sub
+        End If
+
+        ' Slots past the lots read are emptied, so lots of an earlier fee do not reach the form. The
+        ' first lot of a new fee starts from class 1/a.
+        For iLotto = nLotti + 1 To 20
+            Dati(iLotto) = New PiaModuloRutine.DatiLotto("", "")
+        Next
+        If nLotti = 0 Then Dati(1) = New PiaModuloRutine.DatiLotto("1/a", "")
+
+        If Not InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then Interrotto = True : Exit Sub
+
+        ' True means the choice was abandoned.
+        If ScegliTipologia(Tipologia) Then Interrotto = True : Exit Sub
+
+        Dim Progettazione As New PIA_5_P_ESL_2
+        Progettazione.ProgettazioneUnica = ProgettazioneUnica
+        Progettazione.ShowDialog()
+        If Progettazione.Abbandona Then Progettazione.Dispose() : Interrotto = True : Exit Sub
+        ProgettazioneUnica = Progettazione.ProgettazioneUnica
+        Progettazione.Dispose()
+
+        ' Ideation and general coordination belong to the integral and coordinated design only; a
+        ' single design carries no ideation amount, so that phase is not priced.
+        If ProgettazioneUnica Then
+            Ideazione_Importo = 0
+            Ideazione_AliquoteBase = ""
+            Ideazione_AliquoteIntegrative = ""
+        Else
+            Dim Ideazione As New PIA_5_P_ESL_3
+            Ideazione.ImportoOpere = Ideazione_Importo
+            Ideazione.Classe = Ideazione_Classe
+            Ideazione.AliquoteBase = Ideazione_AliquoteBase
+            Ideazione.AliquoteIntegrative = Ideazione_AliquoteIntegrative
+            Ideazione.ShowDialog()
+            If Ideazione.Abbandona Then Ideazione.Dispose() : Interrotto = True : Exit Sub
+            Ideazione_Importo = Ideazione.ImportoOpere
+            Ideazione_Classe = Ideazione.Classe
+            Ideazione_AliquoteBase = Ideazione.AliquoteBase
+            Ideazione_AliquoteIntegrative = Ideazione.AliquoteIntegrative
+            Ideazione.Dispose()
+        End If
+
+        Dim Lotti As New PIA_5_P_ESL_1
+        Lotti.NumeroLotti = nLotti
+        For iLotto = 1 To 20
+            Lotti(iLotto) = Dati(iLotto)
+        Next
+        Lotti.ShowDialog()
+        If Lotti.Abbandona Then Lotti.Dispose() : Interrotto = True : Exit Sub
+        nLotti = Lotti.NumeroLotti
+        For iLotto = 1 To nLotti
+            Dati(iLotto) = Lotti(iLotto)
+        Next
+        Lotti.Dispose()
+
+        ' Answer 1 is NO and answer 2 is SI.
+        Dim Certificato As New PIA_5_C_ScelteVarie
+        Certificato.Tipo = 1
+        If sCertificatoRegolareEsecuzione = "SI" Then Certificato.Risposta = 2 Else Certificato.Risposta = 1
+        Certificato.ShowDialog()
+        If Certificato.Abbandona Then Certificato.Dispose() : Interrotto = True : Exit Sub
+        If Certificato.Risposta = 2 Then sCertificatoRegolareEsecuzione = "SI" Else sCertificatoRegolareEsecuzione = "NO"
+        Certificato.Dispose()
+
+        ' The lot form follows the current setting of the variant kind, so that is what is saved.
+        Perizia = gcpPerizie
+
+        Try
+            If Not ScriveDatiIntestazione(iFile, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(iFile)
+                Interrotto = True : Exit Sub
+            End If
+
+            WriteLine(iFile, Tipologia)
+            WriteLine(iFile, nLotti)
+            WriteLine(iFile, sCertificatoRegolareEsecuzione)
+            WriteLine(iFile, ProgettazioneUnica, Ideazione_Importo, Ideazione_Classe, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative)
+            For iLotto = 1 To nLotti
+                With Dati(iLotto)
+                    WriteLine(iFile, .Classe, .N1, .N2, .N3, .N4, .N5, .S1, .S2, .S3, .S4, .S5, .S6, .S7, .S8, .N7, .B1, .S9)
+                End With
+            Next
+            WriteLine(iFile, Perizia)
+
+            FileClose(iFile)
+        Catch exc As Exception
+            FileClose(iFile)
+            ErroreIO(6, "", exc.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = gsCartellaPia & "$tempPIA"
+    End Sub
+#End Region
+
 #Region "CALCOLO DELL'ONORARIO (modulo principale)"
 
     ''' <summary>
