@@ -545,10 +545,10 @@ Partial Module PiaModuloRutine
         End Select
 
         ' Each character of PrestazioniSvolte is a multiplier for the phase at the same 1-based
-        ' position. A space counts as 0, and any non-digit makes CInt throw. The string must be at
-        ' least DF and PQ characters long. Example for PDL 1a design: "11" followed by zeros gives
-        ' 0.1*1 + 0.02*1 = 0.12.
-        PrestazioniSvolte = PrestazioniSvolte.Replace(" "c, "0"c)
+        ' position. A space counts as 0, and any non-digit makes CInt throw. A short string, such as
+        ' the "" the lot forms leave where no services were given, counts as unticked phases.
+        ' Example for PDL 1a design: "11" followed by zeros gives 0.1*1 + 0.02*1 = 0.12.
+        PrestazioniSvolte = PrestazioniSvolte.PadRight(12).Replace(" "c, "0"c)
         ' If gsParcella, Classe or Tipo match no case, Di, DF and PQ stay 0 and Substring(-1, 1)
         ' throws. A PDL class letter with no case leaves all rates at 0, so the result is 0.
         For i = Di To DF
