@@ -155,6 +155,18 @@ Public Class ParcellePDL_ESLTest
         Assert.False(Interrotto)
         Assert.Equal({"Comune di Prova", "2 1/c 5 200000 180000 1111110000 3/a 50000 True", "True"}, Letto.ToArray())
 
+        ' Deleting lot 1 shows lot 2 in its place; abandoning the form interrupts the data entry.
+        Letto.Clear()
+        Intestazione("Comune di Prova", Letto)
+        Finestre.Prevedi(Of PIA_5_P_PDL_1)(Sub(f)
+                                               f.ELIMINA.PerformClick()
+                                               Letto.Add(f.NumeroLotti & " " & f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.N1.Valore)
+                                               f.cmdABBANDONA.PerformClick()
+                                           End Sub)
+        PDL_DATI(FileTemporaneo, Interrotto)
+        Assert.True(Interrotto)
+        Assert.Equal("1 LOTTO n° 1 3/a 50000", Letto(1))
+
         Dim Rtf As String = Calcola(Sub(t, e) PDL_ONORARIO(t(0), t(1), e(0)))
         ' Class I/c, 1987: 0,65 (phases a-f) x 7,34207848% x 200.000,00 = 9.544,70; the certificate is
         ' 0,18042567% of the direct works, 180.000,00 = 324,76.
