@@ -79,6 +79,115 @@ Module ModuloINF
     End Function
 
     ''' <summary>
+    ''' Collects header, type, lots and the certificate answer through the dialogs and writes them
+    ''' to $tempPIA, in the order LeggeDatiParcella reads them. Perizia is the global gcpPerizie.
+    ''' Interrotto is set True on cancel or write failure.
+    ''' </summary>
+    Public Sub INF_DATI(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+
+        Dim iNumeroFile As Integer
+        Dim I As Integer
+
+        TipologiaPrestazione = "INF"
+
+        ' A new fee starts from defaults for all 20 slots; otherwise the saved data is loaded
+        ' first so the dialogs show it.
+        If PiaModuloRutine.gNuovaParcella Then
+            ReDim Committente(0)
+            Committente(0) = ""
+            ReDim Lavoro(0)
+            Lavoro(0) = ""
+            ReDim Documentazione(0)
+            Documentazione(0) = ""
+            ReDim Note(0)
+            Note(0) = ""
+
+            Tipologia = "NORMALE"
+            sCertificatoRegolareEsecuzione = "NO"
+            nLotti = 0
+            For I = 1 To 20
+                ' Class 1 and the first period of CFINF.PIA, no services yet.
+                Dati(I) = New PiaModuloRutine.DatiLotto("1", "1")
+            Next I
+
+            PiaModuloRutine.gctPercentualeRiduzione = 0
+            PiaModuloRutine.gctAccontiRicevuti = 0
+            PiaModuloRutine.gctTipoDiRiduzione = ""
+            PiaModuloRutine.gctApplicazioneRiduzione = 1
+            PiaModuloRutine.gctDifficoltà = 0
+            PiaModuloRutine.gctUrgenza = 0
+        Else
+            If Not LeggeDatiParcella() Then
+                Interrotto = True : Exit Sub
+            End If
+        End If
+
+        If Not PiaModuloRutine.InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        ' INF_ONORARIO knows NORMALE and the others as executed works, not SCISSA.
+        If PiaModuloRutine.ScegliTipologia(Tipologia, True, True, True, False) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        Dim frmLotti As New PIA_5_P_INF
+        frmLotti.NumeroLotti = nLotti
+        For I = 1 To 20
+            frmLotti(I) = Dati(I)
+        Next I
+        frmLotti.ShowDialog()
+        If frmLotti.Abbandona Then
+            frmLotti.Dispose() : Interrotto = True : Exit Sub
+        End If
+        nLotti = frmLotti.NumeroLotti
+        For I = 1 To nLotti
+            Dati(I) = frmLotti(I)
+        Next I
+        frmLotti.Dispose()
+
+        ' Certificato di regolare esecuzione: answer 1 is NO, 2 is SI.
+        Dim frmCertificato As New PIA_5_C_ScelteVarie
+        frmCertificato.Tipo = 1
+        If sCertificatoRegolareEsecuzione = "SI" Then frmCertificato.Risposta = 2 Else frmCertificato.Risposta = 1
+        frmCertificato.ShowDialog()
+        If frmCertificato.Abbandona Then
+            frmCertificato.Dispose() : Interrotto = True : Exit Sub
+        End If
+        If frmCertificato.Risposta = 2 Then sCertificatoRegolareEsecuzione = "SI" Else sCertificatoRegolareEsecuzione = "NO"
+        frmCertificato.Dispose()
+
+        Perizia = PiaModuloRutine.gcpPerizie
+
+        Try
+            If Not PiaModuloRutine.ScriveDatiIntestazione(iNumeroFile, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(iNumeroFile)
+                Interrotto = True : Exit Sub
+            End If
+
+            WriteLine(iNumeroFile, Tipologia)
+            WriteLine(iNumeroFile, sCertificatoRegolareEsecuzione)
+            WriteLine(iNumeroFile, nLotti)
+            For I = 1 To nLotti
+                WriteLine(iNumeroFile, Dati(I).Classe, Dati(I).Tariffa, _
+                                       Dati(I).N1, Dati(I).N2, Dati(I).N3, Dati(I).N4, Dati(I).N5, _
+                                       Dati(I).S1, Dati(I).S2, Dati(I).S3, Dati(I).S4, Dati(I).S9, Dati(I).B1)
+            Next I
+            WriteLine(iNumeroFile, Perizia)
+
+            FileClose(iNumeroFile)
+
+        Catch ex As Exception
+            FileClose(iNumeroFile)
+            ErroreIO(6, "", ex.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = PiaModuloRutine.gsCartellaPia & "$tempPIA"
+
+    End Sub
+
+    ''' <summary>
     ''' Computes the fee of every phase for the lots in the fee file and prints it to
     ''' giFileOutput. CalcoloEseguito is only ever set to False here, so the caller must pass it
     ''' as True. OnorarioParcella and CompensiAccessoriParcella are written only after all

@@ -450,6 +450,60 @@ Public NotInheritable Class PIA_5_P_INF
 #End Region
 
 #Region " RISPETTO AL LOTTO "
+    Private Sub SUCCESSIVO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        INPUTDATILOTTO(mRiuscito)
+        ' A rejected save keeps the user on the same lot.
+        If mRiuscito = False Then Exit Sub
+
+        ' mDati ends at slot 20: no lot past it.
+        If mLotto >= mDati.GetUpperBound(0) Then Avvertenza(3) : Exit Sub
+
+        mLotto += 1
+        ' A new lot starts from the class and period of the previous one, with zero amounts and
+        ' no services.
+        If mLotto > mNumeroLotti Then mDati(mLotto) = New DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa)
+        VISUALIZZADATILOTTO()
+    End Sub
+    Private Sub ELIMINALOTTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If LottoEliminabile() = False Then Exit Sub
+
+        ' The following lots move down one place, so the next lot takes the place of the deleted
+        ' one.
+        ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti -= 1
+        ' When the last lot is deleted, the new last one is shown (lot 1 when none is left).
+        If mLotto > mNumeroLotti AndAlso mLotto > 1 Then mLotto -= 1
+        VISUALIZZADATILOTTO()
+    End Sub
+    ''' <summary>
+    ''' Shows lot mLotto. A lot past mNumeroLotti is not yet stored (mLottoEsistente False).
+    ''' </summary>
+    Private Sub VISUALIZZADATILOTTO()
+        mLottoEsistente = mLotto <= mNumeroLotti
+
+        lblLOTTO.Text = "LOTTO n° " & mLotto
+
+        ' Amounts first: the class and period handlers read them.
+        N1.Valore = mDati(mLotto).N1
+        N2.Valore = mDati(mLotto).N2
+        N3.Valore = mDati(mLotto).N3
+        N4.Valore = mDati(mLotto).N4
+        N5.Valore = mDati(mLotto).N5
+
+        ' The period goes before the class, whose handler rebuilds the period list from the
+        ' period shown, and again after it. The period items start with their digit.
+        cboTariffa.SelectedIndex = cboTariffa.FindString(mDati(mLotto).Tariffa & "")
+        cboClasse.SelectedIndex = cboClasse.FindStringExact(mDati(mLotto).Classe & "")
+        cboTariffa.SelectedIndex = cboTariffa.FindString(mDati(mLotto).Tariffa & "")
+
+        PRECEDENTE.Visible = mLotto > 1
+
+        VisualizzaRiquadroDeiLotti(rtfLOTTI, mNumeroLotti, mLotto, mDati)
+        If cboClasse.Text <> "" And cboTariffa.Text <> "" Then Attiva_DisattivaBox(cboClasse.Text, cboTariffa.Text.Substring(0, 1), mDati)
+        ' The colours of the services buttons follow the lot now shown.
+        Importo_Cambiato(N1, EventArgs.Empty) : Importo_Cambiato(N2, EventArgs.Empty)
+        Importo_Cambiato(N3, EventArgs.Empty) : Importo_Cambiato(N4, EventArgs.Empty)
+    End Sub
     Private Sub INPUTDATILOTTO(ByRef Riuscito As Boolean)
 
         Riuscito = True

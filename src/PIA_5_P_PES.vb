@@ -225,6 +225,77 @@ Public NotInheritable Class PIA_5_P_PES
 
     End Sub
 
+    Private Sub SUCCESSIVO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Call INPUTDATILOTTO(mRiuscito)
+
+        ' A rejected save keeps the user on the same lot.
+        If mRiuscito = False Then Exit Sub
+
+        ' mDati ends at slot 20: no lot past it.
+        If mLotto >= mDati.GetUpperBound(0) Then
+            Call PiaRutine_Segnalazioni.Avvertenza(3)
+            Exit Sub
+        End If
+
+        mLotto += 1
+
+        ' A new lot starts from the class and tariff of the previous one, with zero amounts.
+        If mLotto > mNumeroLotti Then
+            mDati(mLotto) = New PiaModuloRutine.DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa)
+        End If
+
+        Call VISUALIZZADATILOTTO()
+
+    End Sub
+
+    Private Sub ELIMINALOTTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If Not LottoEliminabile() Then Exit Sub
+
+        ' The following lots move down one place, so the next lot takes the place of the deleted one.
+        Call PiaModuloRutine.ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti -= 1
+
+        ' When the last lot is deleted, the new last one is shown (lot 1 when none is left).
+        If mLotto > mNumeroLotti AndAlso mLotto > 1 Then mLotto -= 1
+
+        Call VISUALIZZADATILOTTO()
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows lot mLotto. A lot past mNumeroLotti is not yet stored (mLottoEffettivo False).
+    ''' </summary>
+    Private Sub VISUALIZZADATILOTTO()
+
+        mLottoEffettivo = mLotto <= mNumeroLotti
+
+        lblLOTTO.Text = "LOTTO n° " & CStr(mLotto)
+
+        ' Amounts first: the class and tariff handlers read them.
+        N1.Valore = mDati(mLotto).N1
+        N2.Valore = mDati(mLotto).N2
+        N3.Valore = mDati(mLotto).N3
+        N4.Valore = mDati(mLotto).N4
+        N5.Valore = mDati(mLotto).N5
+        N6.Valore = mDati(mLotto).N6
+        N7.Valore = mDati(mLotto).N7
+        N8.Valore = mDati(mLotto).N8
+        N9.Valore = mDati(mLotto).N9
+
+        ClasseCategoria1.Classe = mDati(mLotto).Classe
+        ' The combo items start with the tariff digit.
+        cboTariffa.SelectedIndex = cboTariffa.FindString(mDati(mLotto).Tariffa & "")
+
+        PRECEDENTE.Visible = mLotto > 1
+
+        Call PiaModuloRutine.VisualizzaRiquadroDeiLotti(rtfLOTTI, mNumeroLotti, mLotto, mDati)
+
+        If cboTariffa.Text <> "" Then Call Attiva_DisattivaBox(ClasseCategoria1.Classe, cboTariffa.Text.Substring(0, 1), mDati)
+
+    End Sub
+
     Private Sub INPUTDATILOTTO(ByRef Riuscito As Boolean)
 
         Riuscito = True

@@ -295,6 +295,62 @@ Public NotInheritable Class PIA_5_P_SIC_1
         VISUALIZZADATILOTTO()
 
     End Sub
+    Private Sub SUCCESSIVO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        INPUTDATILOTTO(mRiuscito)
+        ' A rejected save keeps the user on the same lot.
+        If Not mRiuscito Then Exit Sub
+
+        ' mDati ends at slot 20: no lot past it.
+        If mLotto >= mDati.GetUpperBound(0) Then
+            Avvertenza(3)
+            Exit Sub
+        End If
+
+        mLotto = mLotto + 1
+        ' A new lot starts from the class and tariff of the previous one, with zero amounts and
+        ' the services still to be given (the defaults of btnFASI_Click).
+        If mLotto > mNumeroLotti Then
+            mDati(mLotto) = New DatiLotto(mDati(mLotto - 1).Classe, mDati(mLotto - 1).Tariffa,
+                                          _S1:="00000", _S3:=New String("0"c, 50), _S5:="022000")
+        End If
+        VISUALIZZADATILOTTO()
+    End Sub
+
+    Private Sub ELIMINALOTTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not LottoEliminabile() Then Exit Sub
+
+        ' The following lots move down one place, so the next lot takes the place of the deleted
+        ' one.
+        ArrayDeleteElement(mDati, mLotto)
+        mNumeroLotti = mNumeroLotti - 1
+        ' When the last lot is deleted, the new last one is shown (lot 1 when none is left).
+        If mLotto > mNumeroLotti AndAlso mLotto > 1 Then mLotto = mLotto - 1
+        VISUALIZZADATILOTTO()
+    End Sub
+
+    ''' <summary>
+    ''' Shows lot mLotto. A lot past mNumeroLotti is not yet stored (mLottoEffettivo False).
+    ''' </summary>
+    Private Sub VISUALIZZADATILOTTO()
+        mLottoEffettivo = mLotto <= mNumeroLotti
+
+        lbLLOTTO.Text = "LOTTO n° " & mLotto
+
+        ' Amounts first: the class handler reads them.
+        N1.Valore = mDati(mLotto).N1
+        N4.Valore = mDati(mLotto).N4
+        ClasseCategoria1.ClasseCategoria = mDati(mLotto).Classe
+        ' The combo items start with the tariff digit.
+        cboTARIFFA.SelectedIndex = cboTARIFFA.FindString(mDati(mLotto).Tariffa & "")
+
+        PRECEDENTE.Visible = mLotto > 1
+
+        VisualizzaRiquadroDeiLotti(rtfLOTTI, mNumeroLotti, mLotto, mDati)
+        If cboTARIFFA.Text <> "" Then Attiva_DisattivaBox(ClasseCategoria1.ClasseCategoria, cboTARIFFA.Text.Substring(0, 1), mDati)
+        ' The colour of btnFASI follows the services of the lot now shown.
+        Importo_TextChanged(N1, EventArgs.Empty)
+    End Sub
+
     Private Sub btnFASI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFASI.Click
         Dim FormFasi As New PIA_5_P_SIC_2
 

@@ -64,6 +64,108 @@ Module PIA_PES
 
 
     ''' <summary>
+    ''' Collects header and lots through the dialogs and writes them to $tempPIA, in the order
+    ''' LeggeDatiParcella reads them. Interrotto is set True on cancel or write failure.
+    ''' </summary>
+    Public Sub PES_DATi(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+
+        Dim NomeFileUsato As Integer
+        Dim Cont As Integer
+
+        TipologiaPrestazione = "PES"
+
+        ' A new fee starts from defaults for all 20 slots; otherwise the saved data is loaded
+        ' first so the dialogs show it.
+        If gNuovaParcella Then
+
+            ReDim Committente(0)
+            Committente(0) = ""
+            ReDim Lavoro(0)
+            Lavoro(0) = ""
+            ReDim Documentazione(0)
+            Documentazione(0) = ""
+            ReDim Note(0)
+            Note(0) = ""
+
+            nLotti = 0
+            For Cont = 1 To 20
+                ' Class 1 and the newest period of the form (5).
+                Dati(Cont) = New DatiLotto("1", "5")
+            Next
+
+            gctPercentualeRiduzione = 0
+            gctAccontiRicevuti = 0
+            gctTipoDiRiduzione = ""
+            gctApplicazioneRiduzione = 1
+            gctDifficoltà = 0
+            gctUrgenza = 0
+
+        Else
+
+            If Not LeggeDatiParcella() Then
+                Interrotto = True : Exit Sub
+            End If
+
+        End If
+
+        'Rende visibili i dati correnti e ne permette la modifica
+        If Not InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        'DATI DEI LOTTI
+        Dim frmPIA_P_PES As New PIA_5_P_PES
+        With frmPIA_P_PES
+
+            .NumeroLotti = nLotti
+            For Cont = 1 To 20
+                frmPIA_P_PES(Cont) = Dati(Cont)
+            Next
+
+            .ShowDialog()
+
+            If .Abbandona Then
+                .Dispose() : Interrotto = True : Exit Sub
+            End If
+
+            nLotti = .NumeroLotti
+            For Cont = 1 To nLotti
+                Dati(Cont) = frmPIA_P_PES(Cont)
+            Next
+
+        End With
+        frmPIA_P_PES.Dispose()
+
+        Try
+
+            'Scrive il file dei DATI di INTESTAZIONE della PARCELLA
+            If Not ScriveDatiIntestazione(NomeFileUsato, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(NomeFileUsato)
+                Interrotto = True : Exit Sub
+            End If
+
+            'Scrive il file dei DATI DI DETTAGLIO della PARCELLA
+            WriteLine(NomeFileUsato, nLotti)
+            For Cont = 1 To nLotti
+                WriteLine(NomeFileUsato, Dati(Cont).Tariffa, Dati(Cont).Classe, _
+                                         Dati(Cont).N1, Dati(Cont).N2, Dati(Cont).N3, _
+                                         Dati(Cont).N4, Dati(Cont).N5, Dati(Cont).N6, _
+                                         Dati(Cont).N7, Dati(Cont).N8, Dati(Cont).N9)
+            Next
+
+            FileClose(NomeFileUsato)
+
+        Catch ey As Exception
+            FileClose(NomeFileUsato)
+            ErroreIO(6, "", ey.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = gsCartellaPia & "$tempPIA"
+
+    End Sub
+
+    ''' <summary>
     ''' CalcoloEseguito starts True and is set False on every failure exit. OnorarioParcella and
     ''' CompensiAccessoriParcella are returned through ByRef.
     ''' </summary>

@@ -73,6 +73,97 @@ Module PIA_SIC
 
     End Function
 
+    ''' <summary>
+    ''' Collects header, type and lots through the dialogs and writes them to $tempPIA, in the
+    ''' order LeggeDatiParcella reads them. Interrotto is set True on cancel or write failure.
+    ''' </summary>
+    Public Sub SIC_DATI(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+    Dim FileHandle As Integer
+    Dim i As Integer
+
+        TipologiaPrestazione = "SIC"
+
+        ' A new fee starts from defaults for all 20 slots; otherwise the saved data is loaded
+        ' first so the dialogs show it.
+        If PiaModuloRutine.gNuovaParcella Then
+            ReDim Committente(0)
+            Committente(0) = ""
+            ReDim Lavoro(0)
+            Lavoro(0) = ""
+            ReDim Documentazione(0)
+            Documentazione(0) = ""
+            ReDim Note(0)
+            Note(0) = ""
+
+            Tipologia = "NORMALE"
+            nLotti = 0
+            For i = 1 To 20
+                ' Class 1/a, the newest period of the form (6) and no services yet (the defaults
+                ' of PIA_5_P_SIC_1.btnFASI_Click).
+                Dati(i) = New PiaModuloRutine.DatiLotto("1/a", "6", _S1:="00000", _S3:=New String("0"c, 50), _S5:="022000")
+            Next i
+
+            PiaModuloRutine.gctPercentualeRiduzione = 0
+            PiaModuloRutine.gctAccontiRicevuti = 0
+            PiaModuloRutine.gctTipoDiRiduzione = ""
+            PiaModuloRutine.gctApplicazioneRiduzione = 1
+            PiaModuloRutine.gctDifficoltà = 0
+            PiaModuloRutine.gctUrgenza = 0
+        Else
+            If Not LeggeDatiParcella() Then
+                Interrotto = True : Exit Sub
+            End If
+        End If
+
+        If Not PiaModuloRutine.InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        ' SIC_ONORARIO knows NORMALE, CONSUNTIVA and INTERROTTA, not SCISSA.
+        If PiaModuloRutine.ScegliTipologia(Tipologia, True, True, True, False) Then
+            Interrotto = True : Exit Sub
+        End If
+
+        Dim frmLotti As New PIA_5_P_SIC_1
+        frmLotti.NumeroLotti = nLotti
+        For i = 1 To 20
+            frmLotti(i) = Dati(i)
+        Next i
+        frmLotti.ShowDialog()
+        If frmLotti.Abbandona Then
+            frmLotti.Dispose() : Interrotto = True : Exit Sub
+        End If
+        nLotti = frmLotti.NumeroLotti
+        For i = 1 To nLotti
+            Dati(i) = frmLotti(i)
+        Next i
+        frmLotti.Dispose()
+
+        Try
+            If Not PiaModuloRutine.ScriveDatiIntestazione(FileHandle, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(FileHandle)
+                Interrotto = True : Exit Sub
+            End If
+
+            WriteLine(FileHandle, Tipologia)
+            WriteLine(FileHandle, nLotti)
+            For i = 1 To nLotti
+                WriteLine(FileHandle, Dati(i).Classe, Dati(i).Tariffa, Dati(i).N1, Dati(i).N4, _
+                                      Dati(i).S1, Dati(i).S3, Dati(i).S5)
+            Next i
+
+            FileClose(FileHandle)
+
+        Catch exc As Exception
+            FileClose(FileHandle)
+            Call PiaRutine_Segnalazioni.ErroreIO(6, "", exc.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = PiaModuloRutine.gsCartellaPia & "$tempPIA"
+
+    End Sub
+
     ' ===================================================================================================
     ' Calcolo degli Onorari della PIA
     ' Stampa del Calcolo + Premessa

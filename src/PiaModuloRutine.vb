@@ -279,7 +279,7 @@ Partial Module PiaModuloRutine
 
         pTipo.Opzione1.Enabled = Tipo1
         pTipo.Opzione2.Enabled = Tipo2
-        pTipo.Opzione2.Enabled = Tipo3
+        pTipo.Opzione3.Enabled = Tipo3
         pTipo.Opzione4.Enabled = Tipo4
         pTipo.Tipo = Tipologia
         pTipo.ShowDialog()
