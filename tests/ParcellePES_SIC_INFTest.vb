@@ -155,4 +155,45 @@ Public Class ParcellePES_SIC_INFTest
         Assert.Equal(Atteso * 0.3, Compensi, 1)
     End Sub
 
+    <Fact>
+    Public Sub SIC_LottoConFaseSalvatoRiapertoECalcolato()
+        Dim Lotti As String = Nothing
+        Immetti("SIC", True, AddressOf SIC_DATI,
+                Sub()
+                    Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                    ' lot 1: class 1/a, D.M. 2001, works of project; its phases in PIA_5_P_SIC_2,
+                    ' which opens from the lot form once this action has ended
+                    Finestre.Prevedi(Of PIA_5_P_SIC_1)(Sub(f)
+                                                           f.N1.Valore = 10000
+                                                           f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                               f.btnFASI.PerformClick()
+                                                                                               ' Mono leaves the lot form disabled after the nested dialog
+                                                                                               f.Enabled = True
+                                                                                               f.SUCCESSIVO.PerformClick()
+                                                                                               f.cmdPROCEDI.PerformClick()
+                                                                                           End Sub))
+                                                       End Sub)
+                    Finestre.Prevedi(Of PIA_5_P_SIC_2)(Sub(f)
+                                                           f.chkPRESTAZIONI1.CheckState = CheckState.Checked
+                                                           f.cmdOK.PerformClick()
+                                                       End Sub)
+                End Sub)
+        Dim Salvato As String = Salva("SIC")
+        Riapri("SIC", Salvato, AddressOf SIC_DATI,
+               Sub()
+                   Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                   Finestre.Prevedi(Of PIA_5_P_SIC_1)(Sub(f)
+                                                          Lotti = f.NumeroLotti & f.rtfLOTTI.Text
+                                                          f.cmdPROCEDI.PerformClick()
+                                                      End Sub)
+               End Sub)
+        Assert.StartsWith("1", Lotti)
+        Assert.Contains("Classe/Categoria      : 1/a", Lotti)
+        Assert.Contains("10000", File.ReadAllText(Salvato))
+
+        Dim Compensi As Double
+        Dim Onorario As Double = Calcola("SIC", Salvato, AddressOf SIC_ONORARIO, Compensi)
+        Assert.Equal(206.58, Onorario, 2)
+    End Sub
+
 End Class
