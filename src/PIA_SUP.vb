@@ -359,7 +359,6 @@ Module PIA_SUP
 
             End If
 
-            PIAModuloRutineRTF.Finalizza_FileRTF(giFileOutput)
 
             'FINE GESTIONE INCENTIVAZIONE
 
