@@ -43,7 +43,7 @@ Public Class ParcellaPLUTest
         Next
         gsCartellaPia = Cartella
         gsCartellaParcelle = Cartella & "parcelle\"
-        For Each Tipo In {"PPE", "COS", "PLU"}
+        For Each Tipo In {"PPE", "COS", "SUP", "PLU"}
             Directory.CreateDirectory(Cartella & "parcelle/" & Tipo)
         Next
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CFCOS.PIA"), Cartella & "CFCOS.PIA")
@@ -231,5 +231,33 @@ Public Class ParcellaPLUTest
         PLU_DATI(Temporaneo, Interrotto)
         Assert.True(Interrotto)
         Assert.Equal("", Temporaneo)
+    End Sub
+    <Fact>
+    Public Sub PLU_ConSUPIlDocumentoSiChiudeUnaVolta()
+        ' SUP closes the RTF after its incentives page; inside a PLU parcel that close would leave
+        ' the conclusion outside the document.
+        Dim FileSUP As String = Inserisce("SUP", True, Sub() Finestre.Prevedi(Of PIA_5_P_SUP)(Sub(f)
+                                                                                             f.cdImportoLavori.Valore = 1000000
+                                                                                             f.cdImportoLavoriEseguiti.Valore = 1000000
+                                                                                             f.cdOnorario.Valore = 50000
+                                                                                             f.AliquoteE1.Checked = True
+                                                                                             f.cmdPROCEDI.PerformClick()
+                                                                                         End Sub),
+                                          AddressOf SUP_DATI)
+        Dim FilePLU As String = Inserisce("PLU", True, Sub()
+                                                           PrevedeScelta(FileSUP)
+                                                           PrevedeScelta(Nothing)
+                                                       End Sub, AddressOf PLU_DATI)
+        Dim Onorario, Accessori As Double
+        Dim Testo As String = Calcola("PLU", FilePLU, Onorario, Accessori)
+        ' The group opened by the header closes at the very end, not before.
+        Dim Livello, Chiuso As Integer
+        For i As Integer = 0 To Testo.Length - 1
+            If Testo(i) = "\"c Then i += 1 : Continue For
+            If Testo(i) = "{"c Then Livello += 1
+            If Testo(i) = "}"c Then Livello -= 1 : If Livello = 0 Then Chiuso = i : Exit For
+        Next
+        Assert.Equal(Testo.TrimEnd().Length - 1, Chiuso)
+        Assert.Contains("TOTALE COMPETENZE DI TUTTE LE PRESTAZIONI", Testo)
     End Sub
 End Class
