@@ -20,7 +20,7 @@ Module PIA_ESL
     ''' Fills both tables on every calculation. Until it runs every rate is 0 and every phase prices
     ''' to nothing.
     ''' </summary>
-    Private Sub AssegnaValoriAliquote()
+    Public Sub AssegnaValoriAliquote()
         'prestazioni BASE
         'Progetto Preliminare (a, b)
         VAB(1, 1) = 0.09
@@ -476,6 +476,134 @@ Module PIA_ESL
             ErroreIO(3, gsFileDatiParcella, exc.Message)
         End Try
     End Function
+#End Region
+
+#Region "Input dei Dati"
+
+    ''' <summary>
+    ''' Collects the header, the type, the kind of design, the ideation data, the lots and the
+    ''' certificate answer through dialogs and writes them to $tempPIA in the order LeggeDatiParcella
+    ''' reads them. Interrotto is set True on every cancel or write failure.
+    ''' </summary>
+    Public Sub ESL_DATI(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
+        Dim iFile As Integer
+        Dim iLotto As Integer
+
+        TipologiaPrestazione = "ESL"
+
+        ' A new fee starts from defaults. Otherwise the saved data is loaded first so the dialogs
+        ' show it.
+        If gNuovaParcella Then
+            ReDim Committente(0) : Committente(0) = ""
+            ReDim Lavoro(0) : Lavoro(0) = ""
+            ReDim Documentazione(0) : Documentazione(0) = ""
+            ReDim Note(0) : Note(0) = ""
+
+            Tipologia = "NORMALE"
+            nLotti = 0
+            sCertificatoRegolareEsecuzione = "NO"
+            ProgettazioneUnica = True
+            Ideazione_Importo = 0
+            Ideazione_Classe = "1/a"
+            Ideazione_AliquoteBase = ""
+            Ideazione_AliquoteIntegrative = ""
+
+            gctPercentualeRiduzione = 0 : gctAccontiRicevuti = 0 : gctTipoDiRiduzione = "" : gctApplicazioneRiduzione = 1 : gctDifficoltà = 0 : gctUrgenza = 0
+        Else
+            If Not LeggeDatiParcella() Then Interrotto = True : Exit Sub
+        End If
+
+        ' Slots past the lots read are emptied, so lots of an earlier fee do not reach the form. The
+        ' first lot of a new fee starts from class 1/a.
+        For iLotto = nLotti + 1 To 20
+            Dati(iLotto) = New PiaModuloRutine.DatiLotto("", "")
+        Next
+        If nLotti = 0 Then Dati(1) = New PiaModuloRutine.DatiLotto("1/a", "")
+
+        If Not InputDatiIntestazione(Committente, Lavoro, Documentazione, Note) Then Interrotto = True : Exit Sub
+
+        ' True means the choice was abandoned.
+        If ScegliTipologia(Tipologia) Then Interrotto = True : Exit Sub
+
+        Dim Progettazione As New PIA_5_P_ESL_2
+        Progettazione.ProgettazioneUnica = ProgettazioneUnica
+        Progettazione.ShowDialog()
+        If Progettazione.Abbandona Then Progettazione.Dispose() : Interrotto = True : Exit Sub
+        ProgettazioneUnica = Progettazione.ProgettazioneUnica
+        Progettazione.Dispose()
+
+        ' Ideation and general coordination belong to the integral and coordinated design only; a
+        ' single design carries no ideation amount, so that phase is not priced.
+        If ProgettazioneUnica Then
+            Ideazione_Importo = 0
+            Ideazione_AliquoteBase = ""
+            Ideazione_AliquoteIntegrative = ""
+        Else
+            Dim Ideazione As New PIA_5_P_ESL_3
+            Ideazione.ImportoOpere = Ideazione_Importo
+            Ideazione.Classe = Ideazione_Classe
+            Ideazione.AliquoteBase = Ideazione_AliquoteBase
+            Ideazione.AliquoteIntegrative = Ideazione_AliquoteIntegrative
+            Ideazione.ShowDialog()
+            If Ideazione.Abbandona Then Ideazione.Dispose() : Interrotto = True : Exit Sub
+            Ideazione_Importo = Ideazione.ImportoOpere
+            Ideazione_Classe = Ideazione.Classe
+            Ideazione_AliquoteBase = Ideazione.AliquoteBase
+            Ideazione_AliquoteIntegrative = Ideazione.AliquoteIntegrative
+            Ideazione.Dispose()
+        End If
+
+        Dim Lotti As New PIA_5_P_ESL_1
+        Lotti.NumeroLotti = nLotti
+        For iLotto = 1 To 20
+            Lotti(iLotto) = Dati(iLotto)
+        Next
+        Lotti.ShowDialog()
+        If Lotti.Abbandona Then Lotti.Dispose() : Interrotto = True : Exit Sub
+        nLotti = Lotti.NumeroLotti
+        For iLotto = 1 To nLotti
+            Dati(iLotto) = Lotti(iLotto)
+        Next
+        Lotti.Dispose()
+
+        ' Answer 1 is NO and answer 2 is SI.
+        Dim Certificato As New PIA_5_C_ScelteVarie
+        Certificato.Tipo = 1
+        If sCertificatoRegolareEsecuzione = "SI" Then Certificato.Risposta = 2 Else Certificato.Risposta = 1
+        Certificato.ShowDialog()
+        If Certificato.Abbandona Then Certificato.Dispose() : Interrotto = True : Exit Sub
+        If Certificato.Risposta = 2 Then sCertificatoRegolareEsecuzione = "SI" Else sCertificatoRegolareEsecuzione = "NO"
+        Certificato.Dispose()
+
+        ' The lot form follows the current setting of the variant kind, so that is what is saved.
+        Perizia = gcpPerizie
+
+        Try
+            If Not ScriveDatiIntestazione(iFile, TipologiaPrestazione, Committente, Lavoro, Documentazione, Note) Then
+                FileClose(iFile)
+                Interrotto = True : Exit Sub
+            End If
+
+            WriteLine(iFile, Tipologia)
+            WriteLine(iFile, nLotti)
+            WriteLine(iFile, sCertificatoRegolareEsecuzione)
+            WriteLine(iFile, ProgettazioneUnica, Ideazione_Importo, Ideazione_Classe, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative)
+            For iLotto = 1 To nLotti
+                With Dati(iLotto)
+                    WriteLine(iFile, .Classe, .N1, .N2, .N3, .N4, .N5, .S1, .S2, .S3, .S4, .S5, .S6, .S7, .S8, .N7, .B1, .S9)
+                End With
+            Next
+            WriteLine(iFile, Perizia)
+
+            FileClose(iFile)
+        Catch exc As Exception
+            FileClose(iFile)
+            ErroreIO(6, "", exc.Message)
+            Interrotto = True : Exit Sub
+        End Try
+
+        FileTemporaneo = gsCartellaPia & "$tempPIA"
+    End Sub
 #End Region
 
 #Region "CALCOLO DELL'ONORARIO (modulo principale)"
@@ -1086,17 +1214,7 @@ PassaAvantiDL:
         End If
 
         '  Parte delle prestazioni BASE
-        If Ideazione = False Then
-            ' VB converts True to -1, so -CInt(found) is 1 and "- CInt(found) * x" adds x. The
-            ' rate is therefore the sum of the VAB rows whose letters appear anywhere in
-            ' AliquoteBase. For example, "ab" in column 1 gives 0.09 + 0.01 = 0.10. With neither
-            ' letter the rate is 0 and the base part is not printed.
-            Aliquota = (-CInt(AliquoteBase.IndexOf("a", 0) <> -1)) * VAB(1, ColonnaAliquote(Dati(Classe).Classe)) -
-                    (CInt(AliquoteBase.IndexOf("b", 0) <> -1)) * VAB(2, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota = (-CInt(AliquoteBase.IndexOf("a", 0) <> -1)) * VAB(1, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteBase.IndexOf("b", 0) <> -1)) * VAB(2, ColonnaAliquote(Ideazione_Classe))
-        End If
+        Aliquota = AliquotaBaseDellaFase("PP", AliquoteBase, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             Numero += 1
@@ -1122,26 +1240,7 @@ PassaAvantiDL:
             End If
         End If
 
-        If Ideazione = False Then
-            ' This uses the same sign trick for integrative rows m, n and o1 to o5. For example,
-            ' "m+o2" in column 1 gives 0.03 + 0.015 = 0.045. Letters match as substrings anywhere
-            ' in the string, not as separate tokens.
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("m", 0) <> -1)) * VAA(1, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("n", 0) <> -1)) * VAA(2, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o1", 0) <> -1)) * VAA(3, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o2", 0) <> -1)) * VAA(4, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o3", 0) <> -1)) * VAA(5, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o4", 0) <> -1)) * VAA(6, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o5", 0) <> -1)) * VAA(7, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("m", 0) <> -1)) * VAA(1, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("n", 0) <> -1)) * VAA(2, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o1", 0) <> -1)) * VAA(3, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o2", 0) <> -1)) * VAA(4, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o3", 0) <> -1)) * VAA(5, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o4", 0) <> -1)) * VAA(6, ColonnaAliquote(Ideazione_Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("o5", 0) <> -1)) * VAA(7, ColonnaAliquote(Ideazione_Classe))
-        End If
+        Aliquota = AliquotaIntegrativaDellaFase("PP", AliquoteIntegrative, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             ' If the base part already printed the phase heading, the integratives are listed
@@ -1198,19 +1297,7 @@ PassaAvantiDL:
 
 
         '  Parte delle prestazioni BASE
-        If Ideazione = False Then
-            ' Rows c, d and e are VAB 3 to 5. For example, "ce" in column 1 gives 0.23 + 0.07 =
-            ' 0.30.
-            Aliquota =
-            (-CInt(AliquoteBase.IndexOf("c", 0) <> -1)) * VAB(3, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("d", 0) <> -1)) * VAB(4, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("e", 0) <> -1)) * VAB(5, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota =
-                    (-CInt(AliquoteBase.IndexOf("c", 0) <> -1)) * VAB(3, ColonnaAliquote(Ideazione_Classe)) -
-                    (CInt(AliquoteBase.IndexOf("d", 0) <> -1)) * VAB(4, ColonnaAliquote(Ideazione_Classe)) -
-                    (CInt(AliquoteBase.IndexOf("e", 0) <> -1)) * VAB(5, ColonnaAliquote(Ideazione_Classe))
-        End If
+        Aliquota = AliquotaBaseDellaFase("PD", AliquoteBase, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
 
@@ -1235,25 +1322,7 @@ PassaAvantiDL:
 
         End If
 
-        If Ideazione = False Then
-            ' Rows p, q and r1 to r4 are VAA 8 to 13. For example, "q" in column 5 gives 0.08.
-            Aliquota =
-            (-CInt(AliquoteIntegrative.IndexOf("p", 0) <> -1)) * VAA(8, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("q", 0) <> -1)) * VAA(9, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r1", 0) <> -1)) * VAA(10, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r2", 0) <> -1)) * VAA(11, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r3", 0) <> -1)) * VAA(12, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteIntegrative.IndexOf("r4", 0) <> -1)) * VAA(13, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota =
-                (-CInt(AliquoteIntegrative.IndexOf("p", 0) <> -1)) * VAA(8, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("q", 0) <> -1)) * VAA(9, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r1", 0) <> -1)) * VAA(10, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r2", 0) <> -1)) * VAA(11, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r3", 0) <> -1)) * VAA(12, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteIntegrative.IndexOf("r4", 0) <> -1)) * VAA(13, ColonnaAliquote(Ideazione_Classe))
-
-        End If
+        Aliquota = AliquotaIntegrativaDellaFase("PD", AliquoteIntegrative, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             If Not CalcoloBase Then
@@ -1307,22 +1376,7 @@ PassaAvantiDL:
 
         '  Parte delle prestazioni BASE
 
-        If Ideazione = False Then
-            ' Rows f, g, h and i are VAB 6 to 9. For example, "fg" in column 5 gives 0.04 + 0.10 =
-            ' 0.14.
-            Aliquota =
-            (-CInt(AliquoteBase.IndexOf("f", 0) <> -1)) * VAB(6, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("g", 0) <> -1)) * VAB(7, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("h", 0) <> -1)) * VAB(8, ColonnaAliquote(Dati(Classe).Classe)) -
-            (CInt(AliquoteBase.IndexOf("i", 0) <> -1)) * VAB(9, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota =
-                (-CInt(AliquoteBase.IndexOf("f", 0) <> -1)) * VAB(6, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteBase.IndexOf("g", 0) <> -1)) * VAB(7, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteBase.IndexOf("h", 0) <> -1)) * VAB(8, ColonnaAliquote(Ideazione_Classe)) -
-                (CInt(AliquoteBase.IndexOf("i", 0) <> -1)) * VAB(9, ColonnaAliquote(Ideazione_Classe))
-
-        End If
+        Aliquota = AliquotaBaseDellaFase("PE", AliquoteBase, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
 
@@ -1347,13 +1401,7 @@ PassaAvantiDL:
 
         End If
 
-        If Ideazione = False Then
-            ' Only row s (VAA 14) is integrative for this phase.
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("s", 0) <> -1)) * VAA(14, ColonnaAliquote(Dati(Classe).Classe))
-        Else
-            Aliquota = (-CInt(AliquoteIntegrative.IndexOf("s", 0) <> -1)) * VAA(14, ColonnaAliquote(Ideazione_Classe))
-
-        End If
+        Aliquota = AliquotaIntegrativaDellaFase("PE", AliquoteIntegrative, If(Ideazione, Ideazione_Classe, Dati(Classe).Classe))
 
         If Aliquota <> 0 Then
             If Not CalcoloBase Then
@@ -1412,8 +1460,7 @@ PassaAvantiDL:
         AliquoteBase = Dati(Classe).S7.Replace("l1", "w")
 
         'prestazioni DL base
-        Aliquota = (-CInt(AliquoteBase.IndexOf("l", 0) <> -1)) * VAB(10, ColonnaAliquote(Dati(Classe).Classe)) -
-          (CInt(AliquoteBase.IndexOf("w", 0) <> -1)) * VAB(11, ColonnaAliquote(Dati(Classe).Classe))
+        Aliquota = AliquotaBaseDellaFase("DL", Dati(Classe).S7, Dati(Classe).Classe)
 
         If Aliquota <> 0 Then
             ' This is the fee with the l row alone, returned through OnorarioSoloDL. The caller
@@ -1442,9 +1489,7 @@ PassaAvantiDL:
         ' N7 = 1 takes the plain sum of rows l2, l3 and l4. Every other count goes to the branch
         ' below, which scales the l4 row.
         If varaliq = 1 Then
-            Aliquota = (-CInt(Dati(Classe).S8.IndexOf("l2", 0) <> -1)) * VAA(15, ColonnaAliquote(Dati(Classe).Classe)) -
-                   (CInt(Dati(Classe).S8.IndexOf("l3", 0) <> -1)) * VAA(16, ColonnaAliquote(Dati(Classe).Classe)) -
-                   (CInt(Dati(Classe).S8.IndexOf("l4", 0) <> -1)) * VAA(17, ColonnaAliquote(Dati(Classe).Classe))
+            Aliquota = AliquotaIntegrativaDellaFase("DL", Dati(Classe).S8, Dati(Classe).Classe)
 
             If Aliquota <> 0 Then
                 Numero += 1
@@ -1465,9 +1510,7 @@ PassaAvantiDL:
             ' With N7 other than 1, * binds before -, so only the l4 term is multiplied by N7 and
             ' l2 and l3 are added once. For example, column 1 with S8 = "l2 l4" and N7 = 3 gives
             ' 0.02 + 0.1 * 3 = 0.32. With N7 = 0 the l4 term drops out.
-            Aliquota = (-CInt(Dati(Classe).S8.IndexOf("l2", 0) <> -1)) * VAA(15, ColonnaAliquote(Dati(Classe).Classe)) -
-                       (CInt(Dati(Classe).S8.IndexOf("l3", 0) <> -1)) * VAA(16, ColonnaAliquote(Dati(Classe).Classe)) -
-                       (CInt(Dati(Classe).S8.IndexOf("l4", 0) <> -1)) * VAA(17, ColonnaAliquote(Dati(Classe).Classe)) * Dati(Classe).N7
+            Aliquota = AliquotaIntegrativaDellaFase("DL", Dati(Classe).S8, Dati(Classe).Classe, Dati(Classe).N7)
 
             If Aliquota <> 0 Then
                 Numero += 1
@@ -1526,6 +1569,79 @@ PassaAvantiDL:
 
         ColonnaAliquote = Colonna
 
+    End Function
+
+    'Aliquota delle prestazioni BASE della fase (PP, PD, PE, DL) per la classe: calcolo senza stampa,
+    'condiviso con il Quadro Economico. AssegnaValoriAliquote deve essere gia' stata eseguita.
+    Public Function AliquotaBaseDellaFase(ByVal sFase As String, ByVal AliquoteBase As String, ByVal Classe As String) As Double
+        Dim c As Int16 = ColonnaAliquote(Classe)
+
+        ' VB converts True to -1, so -CInt(found) is 1 and "- CInt(found) * x" adds x. The rate is
+        ' therefore the sum of the VAB rows whose letters appear anywhere in AliquoteBase. For
+        ' example, "ab" in column 1 gives 0.09 + 0.01 = 0.10. With no letter the rate is 0.
+        Select Case sFase
+            Case "PP"
+                Return (-CInt(AliquoteBase.IndexOf("a", 0) <> -1)) * VAB(1, c) -
+                    (CInt(AliquoteBase.IndexOf("b", 0) <> -1)) * VAB(2, c)
+            Case "PD"
+                ' Rows c, d and e are VAB 3 to 5. For example, "ce" in column 1 gives 0.23 + 0.07 =
+                ' 0.30.
+                Return (-CInt(AliquoteBase.IndexOf("c", 0) <> -1)) * VAB(3, c) -
+                    (CInt(AliquoteBase.IndexOf("d", 0) <> -1)) * VAB(4, c) -
+                    (CInt(AliquoteBase.IndexOf("e", 0) <> -1)) * VAB(5, c)
+            Case "PE"
+                ' Rows f, g, h and i are VAB 6 to 9. For example, "fg" in column 5 gives 0.04 +
+                ' 0.10 = 0.14.
+                Return (-CInt(AliquoteBase.IndexOf("f", 0) <> -1)) * VAB(6, c) -
+                    (CInt(AliquoteBase.IndexOf("g", 0) <> -1)) * VAB(7, c) -
+                    (CInt(AliquoteBase.IndexOf("h", 0) <> -1)) * VAB(8, c) -
+                    (CInt(AliquoteBase.IndexOf("i", 0) <> -1)) * VAB(9, c)
+            Case "DL"
+                ' Hiding "l1" as "w" makes the "l" test match only a standalone l: rows 10 and 11.
+                AliquoteBase = AliquoteBase.Replace("l1", "w")
+                Return (-CInt(AliquoteBase.IndexOf("l", 0) <> -1)) * VAB(10, c) -
+                    (CInt(AliquoteBase.IndexOf("w", 0) <> -1)) * VAB(11, c)
+        End Select
+        Return 0
+    End Function
+
+    'Aliquota delle prestazioni INTEGRATIVE della fase per la classe (per la D.L. la l4 vale per
+    'ogni direttore operativo): calcolo senza stampa, condiviso con il Quadro Economico.
+    Public Function AliquotaIntegrativaDellaFase(ByVal sFase As String, ByVal AliquoteIntegrative As String, ByVal Classe As String, Optional ByVal nDirettori As Double = 1) As Double
+        Dim c As Int16 = ColonnaAliquote(Classe)
+
+        ' The same sign trick as the base rates. Letters match as substrings anywhere in the
+        ' string, not as separate tokens.
+        Select Case sFase
+            Case "PP"
+                ' Rows m, n and o1 to o5 are VAA 1 to 7. For example, "m+o2" in column 1 gives 0.03
+                ' + 0.015 = 0.045.
+                Return (-CInt(AliquoteIntegrative.IndexOf("m", 0) <> -1)) * VAA(1, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("n", 0) <> -1)) * VAA(2, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o1", 0) <> -1)) * VAA(3, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o2", 0) <> -1)) * VAA(4, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o3", 0) <> -1)) * VAA(5, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o4", 0) <> -1)) * VAA(6, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("o5", 0) <> -1)) * VAA(7, c)
+            Case "PD"
+                ' Rows p, q and r1 to r4 are VAA 8 to 13. For example, "q" in column 5 gives 0.08.
+                Return (-CInt(AliquoteIntegrative.IndexOf("p", 0) <> -1)) * VAA(8, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("q", 0) <> -1)) * VAA(9, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r1", 0) <> -1)) * VAA(10, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r2", 0) <> -1)) * VAA(11, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r3", 0) <> -1)) * VAA(12, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("r4", 0) <> -1)) * VAA(13, c)
+            Case "PE"
+                ' Only row s (VAA 14) is integrative for this phase.
+                Return (-CInt(AliquoteIntegrative.IndexOf("s", 0) <> -1)) * VAA(14, c)
+            Case "DL"
+                ' Rows l2, l3 and l4 are VAA 15 to 17; * binds before -, so only the l4 term is
+                ' multiplied by nDirettori.
+                Return (-CInt(AliquoteIntegrative.IndexOf("l2", 0) <> -1)) * VAA(15, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("l3", 0) <> -1)) * VAA(16, c) -
+                    (CInt(AliquoteIntegrative.IndexOf("l4", 0) <> -1)) * VAA(17, c) * nDirettori
+        End Select
+        Return 0
     End Function
 
     'Funzione che mi restituisce la parte di una stringa delle aliquote che si riferisce alla fase richiesta
