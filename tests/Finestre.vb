@@ -18,16 +18,32 @@ Public Module Finestre
 
     ''' <summary>
     ''' Queues the answer to the next file dialog (Mono draws it as a form of its own, DialogForm):
-    ''' the file name is typed and the dialog confirmed.
+    ''' the file name is typed and the dialog confirmed, or, with Nothing, the dialog is cancelled.
     ''' </summary>
     Public Sub PrevediFile(ByVal NomeFile As String)
+        Dim Privato = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         SyncLock Attese
             Attese.Add(New KeyValuePair(Of Type, Action(Of Form))(Nothing,
                 Sub(f)
-                    Dim Dialogo = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
-                    Dim Campo = Function(Nome As String) GetType(FileDialog).GetField(Nome, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Dialogo)
-                    CType(Campo("fileNameComboBox"), ComboBox).Text = NomeFile
-                    CType(Campo("openSaveButton"), Button).PerformClick()
+                    Dim Dialogo = f.GetType().GetField("owner", Privato).GetValue(f)
+                    Dim Campo = Function(Nome As String) GetType(FileDialog).GetField(Nome, Privato).GetValue(Dialogo)
+                    ' The dialog reads the folder on a thread that reports back to the window: let it
+                    ' finish first, or it reports to a closed window and the process ends.
+                    Dim Vfs As Object = Campo("vfs")
+                    Dim Lettura As Reflection.FieldInfo = Vfs.GetType().GetField("worker", Privato)
+                    Do
+                        Application.DoEvents()
+                        Dim Lettore As Threading.Thread = CType(Lettura.GetValue(Vfs), Threading.Thread)
+                        If Lettore Is Nothing OrElse Not Lettore.IsAlive Then Exit Do
+                        Threading.Thread.Sleep(10)
+                    Loop
+                    Application.DoEvents()
+                    If NomeFile Is Nothing Then
+                        CType(Campo("cancelButton"), Button).PerformClick()
+                    Else
+                        CType(Campo("fileNameComboBox"), ComboBox).Text = NomeFile
+                        CType(Campo("openSaveButton"), Button).PerformClick()
+                    End If
                 End Sub))
         End SyncLock
     End Sub

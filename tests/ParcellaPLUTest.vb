@@ -62,38 +62,6 @@ Public Class ParcellaPLUTest
         Directory.Delete(Cartella, True)
     End Sub
 
-    ''' <summary>
-    ''' Answers the next file dialog (Mono's form of the dialog): the file named, or ANNULLA when
-    ''' Scelto is Nothing.
-    ''' </summary>
-    Private Sub PrevedeScelta(ByVal Scelto As String)
-        Dim Privato = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim TipoFinestra As Type = GetType(CommonDialog).GetNestedType("DialogForm", Reflection.BindingFlags.NonPublic)
-        Dim Azione As Action(Of Form) =
-            Sub(f)
-                Dim Dialogo As Object = TipoFinestra.GetField("owner", Privato).GetValue(f)
-                Dim Campo = Function(Nome As String) GetType(FileDialog).GetField(Nome, Privato).GetValue(Dialogo)
-                ' The dialog reads the folder on a thread that reports back to the window: let it
-                ' finish first, or it reports to a closed window and the process ends.
-                Dim Vfs As Object = Campo("vfs")
-                Dim Lettura As Reflection.FieldInfo = Vfs.GetType().GetField("worker", Privato)
-                Do
-                    Application.DoEvents()
-                    Dim Lettore As Threading.Thread = Lettura.GetValue(Vfs)
-                    If Lettore Is Nothing OrElse Not Lettore.IsAlive Then Exit Do
-                    Threading.Thread.Sleep(10)
-                Loop
-                Application.DoEvents()
-                If Scelto Is Nothing Then
-                    CType(Campo("cancelButton"), Button).PerformClick()
-                Else
-                    CType(Campo("fileNameComboBox"), ComboBox).Text = Scelto
-                    CType(Campo("openSaveButton"), Button).PerformClick()
-                End If
-            End Sub
-        GetType(Finestre).GetMethod("Prevedi").MakeGenericMethod(TipoFinestra).Invoke(Nothing, {Azione})
-    End Sub
-
     Private Intestato As String
     Private Delegate Sub Inserimento(ByRef FileTemporaneo As String, ByRef Interrotto As Boolean)
 
@@ -137,9 +105,9 @@ Public Class ParcellaPLUTest
                             AddressOf COS_DATI)
         Dim Scelti As String = FilePPE, Secondo As String = FileCOS
         Return Inserisce("PLU", True, Sub()
-                                          PrevedeScelta(Scelti)
-                                          PrevedeScelta(Secondo)
-                                          PrevedeScelta(Nothing)
+                                          Finestre.PrevediFile(Scelti)
+                                          Finestre.PrevediFile(Secondo)
+                                          Finestre.PrevediFile(Nothing)
                                       End Sub,
                          AddressOf PLU_DATI)
     End Function
@@ -172,7 +140,7 @@ Public Class ParcellaPLUTest
         Dim FilePLU As String = PLU_PPE_COS(FilePPE, FileCOS)
 
         ' Apri: the header comes back, ANNULLA keeps the saved parcels.
-        Inserisce("PLU", False, Sub() PrevedeScelta(Nothing), AddressOf PLU_DATI)
+        Inserisce("PLU", False, Sub() Finestre.PrevediFile(Nothing), AddressOf PLU_DATI)
         Assert.Equal("PLURI-PRESTAZIONE  (PLU);Comune di Prova", Intestato)
 
         Dim Onorario, Accessori As Double
@@ -216,7 +184,7 @@ Public Class ParcellaPLUTest
         ' Apri: the missing parcel is dropped with a warning; a new file dialog ANNULLA keeps the rest.
         Finestre.Azzera()
         Finestre.Prevedi(Of PIA_5_C_Intestazione)(Sub(f) f.cmdOK.PerformClick())
-        PrevedeScelta(Nothing)
+        Finestre.PrevediFile(Nothing)
         gsParcella = "PLU" : gNuovaParcella = False : gsFileDatiParcella = FilePLU
         Dim Temporaneo As String = "", Interrotto As Boolean
         PLU_DATI(Temporaneo, Interrotto)
@@ -226,7 +194,7 @@ Public Class ParcellaPLUTest
 
         ' A new PLU parcel with no parcel chosen is interrupted.
         Finestre.Prevedi(Of PIA_5_C_Intestazione)(Sub(f) f.cmdOK.PerformClick())
-        PrevedeScelta(Nothing)
+        Finestre.PrevediFile(Nothing)
         gNuovaParcella = True : Temporaneo = ""
         PLU_DATI(Temporaneo, Interrotto)
         Assert.True(Interrotto)
@@ -245,8 +213,8 @@ Public Class ParcellaPLUTest
                                                                                          End Sub),
                                           AddressOf SUP_DATI)
         Dim FilePLU As String = Inserisce("PLU", True, Sub()
-                                                           PrevedeScelta(FileSUP)
-                                                           PrevedeScelta(Nothing)
+                                                           Finestre.PrevediFile(FileSUP)
+                                                           Finestre.PrevediFile(Nothing)
                                                        End Sub, AddressOf PLU_DATI)
         Dim Onorario, Accessori As Double
         Dim Testo As String = Calcola("PLU", FilePLU, Onorario, Accessori)
