@@ -67,6 +67,20 @@ Public Module Finestre
         End Get
     End Property
 
+    ''' <summary>
+    ''' Mono enables the windows a modal window's ShowDialog disabled only when that window closes,
+    ''' not when it hides itself (the program's Me.Visible = False), which ends ShowDialog too:
+    ''' they are enabled again then, as Windows does.
+    ''' </summary>
+    Private Sub Nascosta(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Disabilitate = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If Disabilitate IsNot Nothing AndAlso Not CType(sender, Form).Visible Then
+            For Each f As Form In CType(Disabilitate.GetValue(sender), ArrayList)
+                f.Enabled = True
+            Next
+        End If
+    End Sub
+
     Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
         Dim Aperte As New List(Of Form)
         For Each f As Form In Application.OpenForms
@@ -93,6 +107,8 @@ Public Module Finestre
                 End If
             End SyncLock
             If Azione IsNot Nothing Then
+                RemoveHandler f.VisibleChanged, AddressOf Nascosta
+                AddHandler f.VisibleChanged, AddressOf Nascosta
                 ' Run outside the Tick handler: a timer does not tick again while its handler runs.
                 InAzione = True
                 ' InAzione only holds back the next one until this one starts, so a window that

@@ -9,178 +9,141 @@ Imports LORLANO
 Public Class ParcelleLottiAGP_INC_GEOTest
     Implements IDisposable
 
-    Private ReadOnly Salvati As New Dictionary(Of Reflection.FieldInfo, Object)
-    Private ReadOnly Cartella As String
-
     Public Sub New()
-        ' Le variabili globali del programma si ripristinano alla fine di ogni prova.
-        For Each Campo In GetType(PiaModuloRutine).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
-            Salvati(Campo) = Campo.GetValue(Nothing)
-        Next
-        Cartella = Path.Combine(Path.GetTempPath(), "PIA_lotti_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Cartella)
-        ' Come all'avvio del programma: cartelle, UTENTE.PER predefinito e criteri predefiniti,
-        ' con i compensi accessori alla percentuale assegnata del 10%.
-        gsCartellaPia = Cartella & "\"
-        gsCartellaParcelle = gsCartellaPia & "parcelle\"
-        File.WriteAllText(Path.Combine(Cartella, "UTENTE.PER"), """ENTE""" & vbCrLf & String.Concat(Enumerable.Repeat("""""" & vbCrLf, 10)) & """CATANZARO"","""","""",""Ingegnere""" & vbCrLf)
-        For Each Nome In {"CFINC.PIA", "CFGEO.PIA"}
-            If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Nome)) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Nome), Path.Combine(Cartella, Nome))
-        Next
-        gcaTipoDiPercentuale = "ASSEGNATA" : gcaPercentualeAssegnata = 10 : gcaImportoCalcoloCA = 0
-        gccNDecimaliPercentuali = 0 : gccIncaricoParzialeConCA = "SI" : gccProveGEOConCA = True
-        gcsAggiunte = "NO" : gcsINARCASSA = "NO" : gcsINPS = "NO" : gcsIVA = "NO" : gcsTassaOrdine = "NO" : gcsParereOrdine = "NO"
-        gcpPerizie = "A"c : gcsPrestazioniParziali = False : gbMultiPrestazione = False
-        gNuovaParcella = True
-        Finestre.Azzera()
+        Programma.Prepara()
+        ' Compensi accessori alla percentuale assegnata del 10%.
+        gcaTipoDiPercentuale = "ASSEGNATA" : gcaPercentualeAssegnata = 10
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each Voce In Salvati
-            Voce.Key.SetValue(Nothing, Voce.Value)
-        Next
-        Directory.Delete(Cartella, True)
+        Programma.Ripristina()
     End Sub
-
-    ''' <summary>Accetta l'intestazione, scrivendo il committente se dato.</summary>
-    Private Sub PreviediIntestazione(Optional ByVal Committente As String = Nothing)
-        Finestre.Prevedi(Of PIA_5_C_Intestazione)(Sub(f)
-                                                      If Committente IsNot Nothing Then f.txtIntestazione1.Text = Committente
-                                                      f.cmdOK.PerformClick()
-                                                  End Sub)
-    End Sub
-
-    ''' <summary>
-    ''' Come PIA_5_C_UlterioriDati: accoda i dati complementari al file temporaneo e lo salva come
-    ''' parcelle\TIPO\DATI PARCELLA.TIPO, che diventa il file della parcella.
-    ''' </summary>
-    Private Sub Salva(ByVal FileTemporaneo As String)
-        Dim lFile As Integer = FreeFile()
-        FileOpen(lFile, FileTemporaneo, OpenMode.Append)
-        WriteLine(lFile, gctPercentualeRiduzione, gctAccontiRicevuti, gctTipoDiRiduzione, gctApplicazioneRiduzione, gctDifficoltà, gctUrgenza)
-        FileClose(lFile)
-        gsFileDatiParcella = gsCartellaParcelle & gsParcella & "\" & "DATI PARCELLA." & gsParcella
-        Directory.CreateDirectory(gsCartellaParcelle & gsParcella)
-        File.Copy(FileTemporaneo, gsFileDatiParcella, True)
-        File.Delete(FileTemporaneo)
-        gNuovaParcella = False
-    End Sub
-
-    ''' <summary>
-    ''' Come LanciaCalcoloParcella, col calcolo del tipo sul file salvato. Un numero di file vale
-    ''' solo nell'assembly che apre il file, e PARCELLA.RTF lo apre LanciaCalcoloParcella
-    ''' (PIA_0_MAIN.5, fuori dalla build): qui il file di uscita lo apre ScriveDatiIntestazione,
-    ''' che lascia aperto parcelle\TIPO\$tempPIA, e lo chiude LeggeDatiComplementari, che su un
-    ''' file in scrittura fallisce e lo chiude con un messaggio. Rende il testo scritto.
-    ''' </summary>
-    Private Delegate Sub CalcoloOnorario(ByRef Onorario As Double, ByRef Compensi As Double, ByRef Eseguito As Boolean)
-    Private Function Calcola(ByVal Calcolo As CalcoloOnorario, ByRef Onorario As Double, ByRef Compensi As Double) As String
-        Dim Eseguito As Boolean = True, CartellaPia As String = gsCartellaPia
-        gsCartellaPia = gsCartellaParcelle & gsParcella & "\"
-        Assert.True(ScriveDatiIntestazione(giFileOutput, "", {""}, {""}, {""}, {""}))
-        gsCartellaPia = CartellaPia
-        Calcolo(Onorario, Compensi, Eseguito)
-        Dim Messaggi As Integer = Finestre.Messaggi.Count
-        Assert.False(LeggeDatiComplementari(giFileOutput))
-        Finestre.Messaggi.RemoveAt(Messaggi)
-        Assert.True(Eseguito, "calcolo " & String.Join("|", Finestre.Messaggi))
-        Return File.ReadAllText(gsCartellaParcelle & gsParcella & "\$tempPIA")
-    End Function
 
     <Fact>
     Public Sub AGP_DueLotti_SalvatiRiapertiECalcolati()
-        gsParcella = "AGP"
-        PreviediIntestazione("Comune di Prova")
-        Finestre.Prevedi(Of PIA_5_P_AGP)(Sub(f)
-                                             f.ClasseCategoria1.ClasseCategoria = "1/c"
-                                             f.N1.Valore = 103291.38
-                                             f.N2.Valore = 20000
-                                             f.SUCCESSIVO.PerformClick()
-                                             f.ClasseCategoria1.ClasseCategoria = "2/a"
-                                             f.N1.Valore = 51645.69
-                                             f.SUCCESSIVO.PerformClick()
-                                             f.cmdPROCEDI.PerformClick()
-                                         End Sub)
-        Dim Temporaneo As String = "", Interrotto As Boolean
-        AGP_DATi(Temporaneo, Interrotto)
+        Dim Dati As String = Programma.Nuova("AGP", Sub()
+                                                        Programma.Intestazione()
+                                                        Finestre.Prevedi(Of PIA_5_P_AGP)(Sub(f)
+                                                                                             f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                                             f.N1.Valore = 103291.38
+                                                                                             f.N2.Valore = 20000
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.ClasseCategoria1.ClasseCategoria = "2/a"
+                                                                                             f.N1.Valore = 51645.69
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.cmdPROCEDI.PerformClick()
+                                                                                         End Sub)
+                                                    End Sub)
         Assert.Empty(Finestre.Messaggi)
-        Assert.False(Interrotto)
-        Assert.True(Finestre.TutteEseguite, "finestre")
-        Assert.Equal(gsCartellaPia & "$tempPIA", Temporaneo)
-        Salva(Temporaneo)
 
         ' Riaperta, la parcella mostra gli stessi lotti e valori.
         Dim Letti As New List(Of String)
-        Finestre.Prevedi(Of PIA_5_C_Intestazione)(Sub(f)
-                                                      Letti.Add(f.txtIntestazione1.Text.Trim())
-                                                      f.cmdOK.PerformClick()
-                                                  End Sub)
-        Finestre.Prevedi(Of PIA_5_P_AGP)(Sub(f)
-                                             Letti.Add(f.NumeroLotti & " " & f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.N1.Valore & " " & f.N2.Valore & " " & f.PeriodoTariffario)
-                                             f.SUCCESSIVO.PerformClick()
-                                             Letti.Add(f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.N1.Valore & " " & f.N2.Valore)
-                                             f.cmdABBANDONA.PerformClick()
-                                         End Sub)
-        AGP_DATi(Temporaneo, Interrotto)
-        Assert.True(Interrotto)
+        Programma.Apri("AGP", Dati, Sub()
+                                        Programma.Intestazione(Letti)
+                                        Finestre.Prevedi(Of PIA_5_P_AGP)(Sub(f)
+                                                                             Letti.Add(f.NumeroLotti & " " & f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.N1.Valore & " " & f.N2.Valore & " " & f.PeriodoTariffario)
+                                                                             f.SUCCESSIVO.PerformClick()
+                                                                             Letti.Add(f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.N1.Valore & " " & f.N2.Valore)
+                                                                             f.cmdABBANDONA.PerformClick()
+                                                                         End Sub)
+                                    End Sub, Completa:=False)
+        Assert.True(Finestre.TutteEseguite, "finestre")
         Assert.Equal({"Comune di Prova", "2 LOTTO n° 1 1/c 103291,38 20000 5", "LOTTO n° 2 2/a 51645,69 0"}, Letti)
 
         ' Tabella A, tariffa 1987 (moltiplicatore 1,9044): 1/c a 103291,38 vale 5,2325%, 2/a a
         ' 51645,69 vale 4,025%; aliquota 0,1 per entrambe; 0,2 per le variazioni percentuali (N1),
         ' 0,4 per le nuove analisi (N2).
-        Dim Onorario, Compensi As Double
-        Dim Testo As String = Calcola(AddressOf AGP_ONORARIO, Onorario, Compensi)
+        Dim Testo As String = Programma.Calcola("AGP", Dati)
         Dim Atteso As Double = 0.4 * 0.1 * 5.2325 * 1.9044 / 100 * 20000 + 0.2 * 0.1 * 5.2325 * 1.9044 / 100 * 103291.38 + 0.2 * 0.1 * 4.025 * 1.9044 / 100 * 51645.69
+        Dim Onorario As Double = Programma.Importo(Testo, "Onorario Base :")
         Assert.InRange(Onorario, Atteso - 0.03, Atteso + 0.03)
-        Assert.InRange(Compensi, Onorario / 10 - 0.01, Onorario / 10 + 0.01)
+        Assert.InRange(Programma.Importo(Testo, "x 10% ="), Onorario / 10 - 0.01, Onorario / 10 + 0.01)
         Assert.Contains("PARCELLA DELLE COMPETENZE PROFESSIONALI", Testo)
     End Sub
 
     <Fact>
-    Public Sub INC_TipologiaEDueLotti_SalvatiERiaperti()
-        gsParcella = "INC"
-        PreviediIntestazione()
-        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f)
-                                                   Assert.False(f.Opzione4.Enabled)
-                                                   f.Opzione2.Checked = True
-                                                   f.cmdOK.PerformClick()
-                                               End Sub)
-        Finestre.Prevedi(Of PIA_5_P_INC)(Sub(f)
-                                             f.ClasseCategoria1.ClasseCategoria = "3/b"
-                                             f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("4")
-                                             f.N4.Valore = 50000
-                                             f.SUCCESSIVO.PerformClick()
-                                             f.ClasseCategoria1.ClasseCategoria = "1/a"
-                                             f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("5")
-                                             f.N1.Valore = 100000
-                                             f.N4.Valore = 120000
-                                             f.SUCCESSIVO.PerformClick()
-                                             f.cmdPROCEDI.PerformClick()
-                                         End Sub)
-        Dim Temporaneo As String = "", Interrotto As Boolean
-        INC_DATI(Temporaneo, Interrotto)
+    Public Sub INC_TipologiaEDueLotti_SalvatiRiapertiECalcolati()
+        Dim Dati As String = Programma.Nuova("INC", Sub()
+                                                        Programma.Intestazione()
+                                                        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f)
+                                                                                                   Assert.False(f.Opzione4.Enabled)
+                                                                                                   f.Opzione2.Checked = True
+                                                                                                   f.cmdOK.PerformClick()
+                                                                                               End Sub)
+                                                        Finestre.Prevedi(Of PIA_5_P_INC)(Sub(f)
+                                                                                             f.ClasseCategoria1.ClasseCategoria = "3/b"
+                                                                                             f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("4")
+                                                                                             f.N4.Valore = 50000
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.ClasseCategoria1.ClasseCategoria = "1/a"
+                                                                                             f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("5")
+                                                                                             f.N1.Valore = 100000
+                                                                                             f.N4.Valore = 120000
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.cmdPROCEDI.PerformClick()
+                                                                                         End Sub)
+                                                    End Sub)
         Assert.Empty(Finestre.Messaggi)
-        Assert.False(Interrotto)
-        Salva(Temporaneo)
 
         ' Riaperti, i lotti tornano ordinati per classe e la tipologia è quella scelta.
         Dim Letti As New List(Of String)
-        PreviediIntestazione()
-        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f)
-                                                   Letti.Add(f.Tipo)
-                                                   f.cmdOK.PerformClick()
-                                               End Sub)
-        Finestre.Prevedi(Of PIA_5_P_INC)(Sub(f)
-                                             For Lotto As Integer = 1 To 2
-                                                 Letti.Add(f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.cboTariffa.Text.Substring(0, 1) & " " & f.N1.Valore & " " & f.N4.Valore)
-                                                 f.SUCCESSIVO.PerformClick()
-                                             Next
-                                             f.cmdABBANDONA.PerformClick()
-                                         End Sub)
-        INC_DATI(Temporaneo, Interrotto)
-        Assert.True(Interrotto)
+        Programma.Apri("INC", Dati, Sub()
+                                        Programma.Intestazione()
+                                        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f)
+                                                                                   Letti.Add(f.Tipo)
+                                                                                   f.cmdOK.PerformClick()
+                                                                               End Sub)
+                                        Finestre.Prevedi(Of PIA_5_P_INC)(Sub(f)
+                                                                             For Lotto As Integer = 1 To 2
+                                                                                 Letti.Add(f.lblLOTTO.Text & " " & f.ClasseCategoria1.ClasseCategoria & " " & f.cboTariffa.Text.Substring(0, 1) & " " & f.N1.Valore & " " & f.N4.Valore)
+                                                                                 f.SUCCESSIVO.PerformClick()
+                                                                             Next
+                                                                             f.cmdABBANDONA.PerformClick()
+                                                                         End Sub)
+                                    End Sub, Completa:=False)
         Assert.True(Finestre.TutteEseguite, "finestre")
         Assert.Equal({"CONSUNTIVA", "LOTTO n° 1 1/a 5 100000 120000", "LOTTO n° 2 3/b 4 0 50000"}, Letti)
+
+        ' Tabella A 1/a a 120.000,00, fra 3,22% a 103.291,38 e 3,059% a 129.114,22: 3,1158252%,
+        ' x 1,9044 (tariffa 1987) = 5,93377761%; (1/2)g+i+l vale 0,225: 0,225 x 5,93377761% x
+        ' 120.000,00 = 1.602,11. Con il lotto 3/b (1.329,77) e il 10% di compensi: 3.225,06.
+        Dim Testo As String = Programma.Calcola("INC", Dati)
+        Assert.Equal(1602.11, Programma.Importo(Testo, "0,225 x 5,93377761% x 120.000,00 ="))
+        Assert.Equal(3225.06, Programma.Importo(Testo, "TOTALE (Onorari e Compensi)"))
+    End Sub
+
+    <Fact>
+    Public Sub GEO_LottoConProveSalvatoRiapertoECalcolato()
+        Dim Dati As String = Programma.Nuova("GEO", Sub()
+                                                        Programma.Intestazione()
+                                                        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                                        Finestre.Prevedi(Of PIA_5_P_GEO)(Sub(f)
+                                                                                             f.cboClasse.SelectedIndex = f.cboClasse.FindStringExact("c")
+                                                                                             f.N1.Valore = 516456.9
+                                                                                             f.PrestazioniLP.PerformClick()
+                                                                                             f.CostoProve.Valore = 10000
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.cmdPROCEDI.PerformClick()
+                                                                                         End Sub)
+                                                        Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                    End Sub)
+        Assert.Empty(Finestre.Messaggi)
+        Dim Letti As New List(Of String)
+        Programma.Apri("GEO", Dati, Sub()
+                                        Programma.Intestazione(Letti)
+                                        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                        Finestre.Prevedi(Of PIA_5_P_GEO)(Sub(f)
+                                                                             Letti.Add(f.NumeroLotti & " " & f.cboClasse.Text & " " & f.N1.Valore & " " & f(1).S1 & " " & f.CostoProve.Valore)
+                                                                             f.cmdPROCEDI.PerformClick()
+                                                                         End Sub)
+                                    End Sub)
+        Assert.True(Finestre.TutteEseguite, "finestre")
+        Assert.Equal({"Comune di Prova", "1 c 516456,9 111100 10000"}, Letti)
+        ' CFGEO.PIA: classe c a 516.456,90 1,3%; prestazioni a+b+c+d 0,75: 5.035,45; incarico
+        ' parziale +25% 1.258,86; 10% delle prove 1.000,00; compensi 10% 729,43: totale 8.023,74.
+        Dim Testo As String = Programma.Calcola("GEO", Dati)
+        Assert.Equal(5035.45, Programma.Importo(Testo, "0,75 x 1,3% x 516.456,90 ="))
+        Assert.Equal(8023.74, Programma.Importo(Testo, "TOTALE (Onorari e Compensi)"))
     End Sub
 
     ''' <summary>Una form AGP con i lotti dati: classi 1/a, 2/a ..., importi 1000, 2000 ...</summary>
