@@ -2,7 +2,8 @@ Imports LORLANO
 
 ''' <summary>
 ''' Onorario per misure e contabilità (Tabella E): the form CALCOLI a VIDEO > ONORARIO CONTABILITÀ
-''' LAVORI, the fee note routine CalcolaEStampaOnorarioContabilità and the engine both rest on.
+''' LAVORI and the engine it shares with the fee note routine CalcolaEStampaOnorarioContabilità
+''' (whose fee note is checked through an INF parcel, ParcellePES_SIC_INFTest).
 ''' Band rates are the class's Fosculti times the tariff factor (1.9044 for tariff 5), cut to five
 ''' decimals: band 1 1.83965%, band 2 1.68634%, band 3 1.53304%, band 4 1.22643%; class 2 x 0.7.
 ''' Each line's fee is cut to cents.
@@ -41,50 +42,6 @@ Public Class ContabilitaTest
         ' Class I, tariff 1987, normal works: band 1 whole (2582,28 x 1,83965% = 47,50), the
         ' rest at band 2 (7417,72 x 1,68634% = 125,08); accessory fees 20% of 172,58 = 34,51.
         Assert.Equal({10000, 172.58, 20, 207.09}, Letti.Select(Function(v) Math.Round(v, 2)).ToArray())
-    End Sub
-
-    ''' <summary>
-    ''' VB's file numbers are kept per calling assembly: PARCELLA.RTF is opened (as PIA_0_MAIN.5
-    ''' does) and closed in the program's own table, through the runtime's routines behind
-    ''' FileOpen and FileClose.
-    ''' </summary>
-    Private Shared Sub ComeIlProgramma(ByVal Metodo As String, ByVal ParamArray Argomenti() As Object)
-        Dim Tipi = {GetType(Reflection.Assembly)}.Concat(Argomenti.Select(Function(a) a.GetType())).ToArray()
-        GetType(FileSystem).GetMethod(Metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, Tipi, Nothing).
-            Invoke(Nothing, New Object() {GetType(PIA_4_2_Contabilità).Assembly}.Concat(Argomenti).ToArray())
-    End Sub
-
-    <Fact>
-    Public Sub Parcella_LottiDiContabilitaTmp_StampatiNellaParcella()
-        Dim Cartella As String = Path.Combine(Path.GetTempPath(), "PiaContab" & Guid.NewGuid().ToString("N")) & "\"
-        Directory.CreateDirectory(Cartella)
-        Dim VecchiaCartella As String = gsCartellaPia, VecchioFile As Integer = giFileOutput
-        gsCartellaPia = Cartella
-        Dim Esito As Boolean, Onorario As Double
-        Try
-            ' As ModuloINF.ScriviLottoContabile writes it: class 2, tariff 5, work type 1, amount.
-            Dim NumeroFile As Integer = FreeFile()
-            FileOpen(NumeroFile, Cartella & "Contabilita.tmp", OpenMode.Output)
-            WriteLine(NumeroFile, "2", "5", "1", 30000.0)
-            FileClose(NumeroFile)
-            giFileOutput = 200
-            ComeIlProgramma("vbIOOpenFile", giFileOutput, Cartella & "PARCELLA.RTF", OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
-            Inizializza_FileRTF(giFileOutput)
-            Onorario = CalcolaEStampaOnorarioContabilità(Esito)
-            Finalizza_FileRTF(giFileOutput)
-            ComeIlProgramma("CloseAllFiles")
-        Finally
-            gsCartellaPia = VecchiaCartella : giFileOutput = VecchioFile
-        End Try
-        ' 0,7 x (2582,28 x 1,83965% + 7746,86 x 1,68634% + 15493,70 x 1,53304% + 4177,16 x 1,22643%)
-        Assert.True(Esito)
-        Assert.Equal(33.25 + 91.44 + 166.26 + 35.86, Onorario, 2)
-        Dim Testo As String = File.ReadAllText(Cartella & "PARCELLA.RTF")
-        Assert.Contains("30.000,00", Testo)
-        Assert.Contains("TOTALI", Testo)
-        Assert.Contains("326,81", Testo)
-        Assert.False(File.Exists(Cartella & "Contabilita.tmp"))
-        Directory.Delete(Cartella, True)
     End Sub
 
     Private Shared Function Onorario(ByVal ParamArray Lotti() As LottoContabile) As Double
