@@ -234,9 +234,9 @@ Module PiaModulo412
                     If PerAltriImpianti = True Then
                         TracciaLinea()
                         If Imp <= 774.69 Then
-                            ScriveONORARIO(-1, "Sommano : ", Imp)
+                            ScriveONORARIO(-1, "Sommano : ", Imp, -2)
                         Else
-                            ScriveONORARIO(-1, "Sommano : ", Imp, , , , , , , , , , True)
+                            ScriveONORARIO(-1, "Sommano : ", Imp, -2, , , , , , , , , True)
                         End If
                     End If
                     ' Any full-report fee at or below 774.69 is replaced by that minimum. The
@@ -294,7 +294,7 @@ Module PiaModulo412
                 nVoci = nVoci + 1
                 Stampa_Paragrafo(giFileOutput, 0, Format(nVoci, "# - ") & "MAGGIORAZIONE PER INCARICO SENZA PROGETTAZIONE DEGLI IMPIANTI", True)
                 Inc = ScriveONORARIO(5, "", OnorarioParcella, -2, mIncaricoParziale, 102)
-                ScriveONORARIO(-1, "Sommano : ", OnorarioParcella + Inc)
+                ScriveONORARIO(-1, "Sommano : ", OnorarioParcella + Inc, -2)
             Else
                 Inc = 0
             End If
@@ -307,7 +307,7 @@ Module PiaModulo412
                 nVoci = nVoci + 1
                 Stampa_Paragrafo(giFileOutput, 0, Format(nVoci, "# -") & " SPESE ED ONERI CONGLOBATI", True)
                 CompensiAccessoriParcella = ScriveONORARIO(5, "", mmm, -2, mSpese, 102)
-                ScriveONORARIO(-1, "Sommano : ", OnorarioParcella + CompensiAccessoriParcella)
+                ScriveONORARIO(-1, "Sommano : ", OnorarioParcella + CompensiAccessoriParcella, -2)
             End If
 
             If TipoDiPrestazione = 1 AndAlso mStratografico <> 0 Then
@@ -322,7 +322,7 @@ Module PiaModulo412
             OnorarioParcella = OnorarioParcella + mmS
 
             TracciaLinea()
-            ScriveONORARIO(-1, "\b Totale compenso riferito a Giugno/1996 : \b0 ", OnorarioParcella + CompensiAccessoriParcella, , , , , , , , , , True)
+            ScriveONORARIO(-1, "\b Totale compenso riferito a Giugno/1996 : \b0 ", OnorarioParcella + CompensiAccessoriParcella, -2, , , , , , , , , True)
 
 
             ' This revalues the whole June 1996 total to the billing month. The increase goes into

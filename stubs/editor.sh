@@ -3,4 +3,4 @@
 # PMImpianti.PIA and TECNICI.PER with (gsEDITORASCII in INTERFACCIA.PER). It edits nothing: it
 # records the file it was given, one line a call, in aperti-editor.log beside itself (or in
 # $PIA_STUB_LOG) and exits.
-echo "$*" >> "${PIA_STUB_LOG:-$(dirname "$0")/aperti-editor.log}"
+printf '%s\n' "$*" >> "${PIA_STUB_LOG:-$(dirname "$0")/aperti-editor.log}"

@@ -74,12 +74,18 @@ Public Module Programma
 
     ''' <summary>
     ''' INPUT DATI > Nuova: Risposte queues the answers to the type's windows, then the complementary data are
-    ''' confirmed and the parcel saved as Salvata(Tipo); with Salva False the entry is expected to
-    ''' stop before them.
+    ''' confirmed (after Complementari, if given) and the parcel saved as Salvata(Tipo); with Salva
+    ''' False the entry is expected to stop before them.
     ''' </summary>
-    Public Function Nuova(ByVal Tipo As String, ByVal Risposte As Action, Optional ByVal Salva As Boolean = True) As String
+    Public Function Nuova(ByVal Tipo As String, ByVal Risposte As Action, Optional ByVal Salva As Boolean = True, Optional ByVal Complementari As Action(Of PIA_5_C_UlterioriDati) = Nothing) As String
         Risposte()
-        If Salva Then Salvataggio(Salvata(Tipo))
+        If Salva Then
+            Finestre.Prevedi(Of PIA_5_C_UlterioriDati)(Sub(f)
+                                                          If Complementari IsNot Nothing Then Complementari(f)
+                                                          f.cmdOK.PerformClick()
+                                                      End Sub)
+            Finestre.PrevediFile(Salvata(Tipo))
+        End If
         Menu(Tipo, "id_n")
         Return Salvata(Tipo)
     End Function
@@ -90,11 +96,6 @@ Public Module Programma
         Risposte()
         If Completa Then Finestre.Prevedi(Of PIA_5_C_UlterioriDati)(Sub(f) f.cmdAbbandona.PerformClick())
         Menu(Tipo, "id_a")
-    End Sub
-
-    Private Sub Salvataggio(ByVal Nome As String)
-        Finestre.Prevedi(Of PIA_5_C_UlterioriDati)(Sub(f) f.cmdOK.PerformClick())
-        Finestre.PrevediFile(Nome)
     End Sub
 
     ''' <summary>
@@ -116,7 +117,7 @@ Public Module Programma
             If Not Eseguito OrElse File.Exists(Registro) Then Exit For
             Threading.Thread.Sleep(50)
         Next
-        Assert.Equal(If(Eseguito, {Rtf}, {}), If(File.Exists(Registro), File.ReadAllLines(Registro), {}))
+        Assert.Equal(String.Join("|", If(Eseguito, {Rtf}, {})), String.Join("|", If(File.Exists(Registro), File.ReadAllLines(Registro), {})))
         Return File.ReadAllText(Rtf.Replace("\", "/"))
     End Function
 
