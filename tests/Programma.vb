@@ -73,9 +73,9 @@ Public Module Programma
     End Function
 
     ''' <summary>
-    ''' INPUT DATI > Nuova: Risposte queues the answers to the type's windows, then the complementary data are
-    ''' confirmed (after Complementari, if given) and the parcel saved as Salvata(Tipo); with Salva
-    ''' False the entry is expected to stop before them.
+    ''' INPUT DATI > Nuova: Risposte queues the answers to the type's windows, then the
+    ''' complementary data are confirmed (after Complementari, if given) and the parcel saved as
+    ''' Salvata(Tipo); with Salva False the entry is expected to stop before them.
     ''' </summary>
     Public Function Nuova(ByVal Tipo As String, ByVal Risposte As Action, Optional ByVal Salva As Boolean = True, Optional ByVal Complementari As Action(Of PIA_5_C_UlterioriDati) = Nothing) As String
         Risposte()
@@ -99,18 +99,15 @@ Public Module Programma
     End Sub
 
     ''' <summary>
-    ''' CALCOLO on the file, the criteria confirmed (after Criteri, if given): returns the text of
-    ''' PARCELLA.RTF, once the word processor has it; with Eseguito False the calculation is
-    ''' expected to fail, and nothing reaches the word processor.
+    ''' CALCOLO on the file, the criteria confirmed as they stand: returns the text of PARCELLA.RTF
+    ''' once the word processor has it; with Eseguito False the calculation is expected to fail,
+    ''' and nothing reaches the word processor.
     ''' </summary>
-    Public Function Calcola(ByVal Tipo As String, ByVal Dati As String, Optional ByVal Criteri As Action(Of PIA_3_5_CriteriCalcolo) = Nothing, Optional ByVal Eseguito As Boolean = True) As String
+    Public Function Calcola(ByVal Tipo As String, ByVal Dati As String, Optional ByVal Eseguito As Boolean = True) As String
         Dim Rtf As String = gsCartellaParcelle & Tipo & "\PARCELLA.RTF"
         File.Delete(Registro)
         Finestre.PrevediFile(Dati)
-        Finestre.Prevedi(Of PIA_3_5_CriteriCalcolo)(Sub(f)
-                                                              If Criteri IsNot Nothing Then Criteri(f)
-                                                              f.Procedi.PerformClick()
-                                                          End Sub)
+        Finestre.Prevedi(Of PIA_3_5_CriteriCalcolo)(Sub(f) f.Procedi.PerformClick())
         Menu(Tipo, "vs")
         Assert.True(Finestre.TutteEseguite, "finestre attese")
         For Attesa As Integer = 1 To 100

@@ -98,8 +98,23 @@ Public Class QuadroEconomicoTest
     End Sub
     <Fact>
     Public Sub OnorarioClasseComeInESL()
-        Dim OnorarioQE As Double
-        ' Queued first: its timer also closes any message box of the ESL calculation.
+        ' ESL: one lot of class 1c, 500000 designed and directed, the same services as below, with
+        ' no accessory fees: its fee note's total is the fee.
+        Dim OnorarioQE, OnorarioESL As Double
+        Programma.Prepara()
+        Try
+            gcaTipoDiPercentuale = "ASSEGNATA"
+            Dim n As Integer = FreeFile()
+            FileOpen(n, Programma.Salvata("ESL"), OpenMode.Output)
+            WriteLine(n, "ESL", 0, "", 0, "", 0, "", 0, "", "NORMALE", 1, "NO", False, 0, "", "", "")
+            WriteLine(n, "1c", 500000, 0, 0, 500000, 0, "a+b+c+f", "m+q+s", "", "", "", "", "l", "l2+l4", 1, False, "")
+            WriteLine(n, "A", 0, 0, "", 0, 0, 0)
+            FileClose(n)
+            OnorarioESL = Programma.Importo(Programma.Calcola("ESL", Programma.Salvata("ESL")), "TOTALE (Onorari e Compensi)")
+            Assert.Empty(Finestre.Messaggi)
+        Finally
+            Programma.Ripristina()
+        End Try
         Finestre.Prevedi(Of PIA_6_5_QE)(
             Sub(f)
                 f.LAV_C_1.Text = "1c" : f.LAV_I2_C1.Valore = 500000
@@ -109,33 +124,8 @@ Public Class QuadroEconomicoTest
                 OnorarioQE = f.I8_C1.Valore
                 f.Close()
             End Sub)
-        ' ESL: one lot of class 1c, 500000 designed and directed, the same services as below.
-        Dim FileDati As String = Path.Combine(Cartella, "ESL.DAT"), Parcella As String = gsParcella, Multi As Boolean = gbMultiPrestazione
-        Dim n As Integer = FreeFile()
-        FileOpen(n, FileDati, OpenMode.Output)
-        WriteLine(n, "ESL", 0, "", 0, "", 0, "", 0, "", "NORMALE", 1, "NO", False, 0, "", "", "")
-        WriteLine(n, "1c", 500000, 0, 0, 500000, 0, "a+b+c+f", "m+q+s", "", "", "", "", "l", "l2+l4", 1, False, "")
-        WriteLine(n, "A", 0, 0, "", 0, 0, 0)
-        FileClose(n)
-        Dim OnorarioESL, Compensi As Double, Eseguito As Boolean = True
-        gsParcella = "ESL" : gsFileDatiParcella = FileDati : gbMultiPrestazione = True
-        ' PARCELLA.RTF is opened in the program's own file table (the VB runtime keeps one per assembly).
-        Dim Programma As Reflection.Assembly = GetType(PIA_6_5_QE).Assembly
-        giFileOutput = FreeFile()
-        GetType(FileSystem).GetMethod("vbIOOpenFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).
-            Invoke(Nothing, New Object() {Programma, giFileOutput, Path.Combine(Cartella, "PARCELLA.RTF"), OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1})
-        Try
-            ESL_ONORARIO(OnorarioESL, Compensi, Eseguito)
-        Finally
-            GetType(FileSystem).GetMethod("CloseAllFiles", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(Reflection.Assembly)}, Nothing).
-                Invoke(Nothing, New Object() {Programma})
-            gsParcella = Parcella : gbMultiPrestazione = Multi
-        End Try
-
         Mostra("")
 
-        Assert.True(Eseguito)
-        Assert.Empty(Finestre.Messaggi)
         Assert.True(OnorarioESL > 0)
         Assert.Equal(OnorarioESL, OnorarioQE, 2)
     End Sub
