@@ -12,7 +12,7 @@ Partial Module PiaModuloRutine
         Dim NrDataParcella As String
         Dim AltreInfo As String = ""
         Dim sFileDocumentazi As String = ""
-        Dim NrDocumentazione As Short
+        Dim NrDocumentazione, UltimaRiga As Short
 
         'LETTURA FILE CONTENTENTE LA DOCUMENTAZIONE RICEVUTA
         Dim NoteDocumentazione() As String
@@ -173,12 +173,18 @@ Partial Module PiaModuloRutine
         Try
             FileOpen(Indice, sFileDocumentazi, OpenMode.Input)
             Input(Indice, vbNullString)
+            ' The data file gives each section as its upper bound and its lines
+            ' (ScriveDatiIntestazione): the first line of the client and of the work are taken.
+            Input(Indice, UltimaRiga)
             Input(Indice, Commenti)
             If Commenti <> "" Then
                 sCommittente = Commenti
             Else
                 sCommittente = "YYYYYYYY YYYYYYY"
             End If
+            For i = 1 To UltimaRiga + 1
+                Input(Indice, vbNullString)
+            Next i
             Input(Indice, Commenti)
             If Commenti <> "" Then
                 sDescrizioneLavoro = Commenti
