@@ -756,8 +756,10 @@ Partial Public NotInheritable Class PIA_0_MAIN
         LbMain.Text = "Visualizzazione del PROMEMORIA GENERALE o NOTE PERSONALI"
 
         Dim pX As New PIA_7_3_RTF
-        ' The notes viewer is told which file to show through NomeFile before it opens.
-        pX.NomeFile = "PMNote.PIA"
+        ' The notes viewer is told which file to show through NomeFile before it opens: the one in
+        ' the program folder, as Pia0Main_Activated checks it (a parcel calculation moves the
+        ' current folder).
+        pX.NomeFile = gsCartellaPia & "PMNote.PIA"
         pX.ShowDialog()
         pX.Dispose()
 
