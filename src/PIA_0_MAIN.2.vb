@@ -43,6 +43,8 @@ Partial Public NotInheritable Class PIA_0_MAIN
 
         LbMain.Text = "Per iniziare ad operare premere un tasto o cliccare su BENVENUTO."
 
+        AddHandler Application.Idle, AddressOf RiabilitaFinestraInCima
+
         ' Apre la FORM della PRESENTAZIONE
         Presentazione.QuadroIniziale = True
         ' ShowDialog blocks, so the folders and files below are handled only after the welcome
@@ -297,6 +299,21 @@ Partial Public NotInheritable Class PIA_0_MAIN
         ' Reset only when startup reaches the end. It is skipped if reading CRITERI.PER fails.
         gbMultiPrestazione = False
 
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a dialog ended by hiding it (Visible = False, as the program's dialogs end) leaves
+    ''' the windows it disabled disabled. Whenever the program is idle, the last visible modal
+    ''' window, or every visible window when none is modal, is enabled again.
+    ''' </summary>
+    Friend Shared Sub RiabilitaFinestraInCima(ByVal sender As Object, ByVal e As EventArgs)
+        Dim InCima As Form = Nothing
+        For Each Finestra As Form In Application.OpenForms
+            If Finestra.Visible AndAlso Finestra.Modal Then InCima = Finestra
+        Next
+        For Each Finestra As Form In Application.OpenForms
+            If Finestra.Visible AndAlso Not Finestra.Enabled AndAlso (InCima Is Nothing OrElse Finestra Is InCima) Then Finestra.Enabled = True
+        Next
     End Sub
 
 End Class
