@@ -304,7 +304,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
     ''' <summary>
     ''' Under Mono a dialog ended by hiding it (Visible = False, as the program's dialogs end) leaves
     ''' the windows it disabled disabled. Whenever the program is idle, the last visible modal
-    ''' window, or every visible window when none is modal, is enabled again.
+    ''' window, or every visible window when none is modal, is enabled and activated again.
     ''' </summary>
     Friend Shared Sub RiabilitaFinestraInCima(ByVal sender As Object, ByVal e As EventArgs)
         Dim InCima As Form = Nothing
@@ -312,7 +312,10 @@ Partial Public NotInheritable Class PIA_0_MAIN
             If Finestra.Visible AndAlso Finestra.Modal Then InCima = Finestra
         Next
         For Each Finestra As Form In Application.OpenForms
-            If Finestra.Visible AndAlso Not Finestra.Enabled AndAlso (InCima Is Nothing OrElse Finestra Is InCima) Then Finestra.Enabled = True
+            If Finestra.Visible AndAlso Not Finestra.Enabled AndAlso (InCima Is Nothing OrElse Finestra Is InCima) Then
+                Finestra.Enabled = True
+                Finestra.Activate()
+            End If
         Next
     End Sub
 

@@ -151,7 +151,8 @@ SalvaAnCOra:
             gsFileDatiParcella = gsCartellaParcelle & gsParcella & "\" & "DATI PARCELLA." & gsParcella
         End If
 
-        lt = InStrRev(gsFileDatiParcella, "\", -1, CompareMethod.Text)
+        ' The file dialogs give "/" as separator under Mono, the program builds names with "\".
+        lt = Math.Max(InStrRev(gsFileDatiParcella, "\", -1, CompareMethod.Text), InStrRev(gsFileDatiParcella, "/", -1, CompareMethod.Text))
         ' Drops the last four characters, assuming a dot plus a three-character extension:
         ' "C:\P\GEO\DATI PARCELLA.GEO" proposes "DATI PARCELLA".
         Salvataggio.FileName = Mid(gsFileDatiParcella, lt + 1, gsFileDatiParcella.Length - 4 - lt)

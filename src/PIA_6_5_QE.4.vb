@@ -75,7 +75,8 @@ Partial Public NotInheritable Class PIA_6_5_QE
             Else
                 sAppoggio = mQuadroEsistente
             End If
-            Dim lPos As Integer = InStrRev(sAppoggio, "\", -1, CompareMethod.Text)
+            ' The file dialogs give "/" as separator under Mono, the program builds names with "\".
+            Dim lPos As Integer = Math.Max(InStrRev(sAppoggio, "\", -1, CompareMethod.Text), InStrRev(sAppoggio, "/", -1, CompareMethod.Text))
             ' Keeps only the file name and drops its last three characters. For "C:\P\QE\A.QE" the
             ' last "\" is at 7 and the length is 12, so Mid takes 12-3-7 = 2 characters from
             ' position 8, giving "A.". The default extension is then added by the dialog. A name
