@@ -118,9 +118,8 @@ Public NotInheritable Class PIA_4_1_Percentuali
     oPercentuali = Nothing
   End Sub
   Private Sub cmdEsci_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdESCI.Click
-    ' Closing a dialog only hides it, so this instance keeps its inputs; under Mono, hiding it with
-    ' Visible = False would leave the main window disabled.
-    Me.Close()
+    ' Hiding keeps this instance and its inputs for the next time it is shown.
+    Me.Visible = False
   End Sub
   ''' <summary>
   ''' Vero True gives the compact single-rate layout; False gives the two-rate layout with

@@ -43,7 +43,7 @@ Public NotInheritable Class PIA_4_3_Inarsind
 
     End Sub
     Private Sub cmdEsci_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ESCI.Click
-        Close()
+        Visible = False
     End Sub
 
     Private Sub cmdHELP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHELP.Click

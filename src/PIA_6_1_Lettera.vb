@@ -194,16 +194,15 @@ Public NotInheritable Class PIA_6_1_Lettera
         End If
 
         mAbbandona = False
-        ' Closing a dialog only hides it, so the values stay readable by the caller after the
-        ' dialog returns; under Mono, hiding it with Visible = False would leave the main window
-        ' disabled.
-        Me.Close()
+        ' Hiding rather than closing keeps the values readable by the caller after the dialog
+        ' returns.
+        Me.Visible = False
     End Sub
     '-> cmdOK_Click
 
     Private Sub cmdABBANDONA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdABBANDONA.Click
         mAbbandona = True
-        Me.Close()
+        Me.Visible = False
     End Sub
 
     Dim mNuova As Boolean

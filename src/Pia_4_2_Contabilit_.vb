@@ -185,9 +185,8 @@ Partial Public NotInheritable Class PIA_4_2_Contabilità
     End Sub
 
     Private Sub cmdEsci_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdESCI.Click
-        ' Closing a dialog only hides it, so the entered lots stay in this instance; under Mono,
-        ' hiding it with Visible = False would leave the main window disabled.
-        Me.Close()
+        ' The form is only hidden, so the entered lots stay in this instance.
+        Me.Visible = False
     End Sub
 
     Private Sub cmdAvvertenza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAvvertenza.Click
