@@ -316,6 +316,8 @@ Public Class FinestraPrincipaleTest
             Finestre.Prevedi(Of PIA_6_1_Lettera)(Sub(f) Box(f, "cmdABBANDONA").PerformClick())
             Avviata.Menu6_1_id_n.PerformClick()
             Assert.True(Finestre.TutteEseguite)
+            ' As when the program goes back to waiting for the user.
+            Application.DoEvents()
             Assert.True(Avviata.Enabled)
         End Using
     End Sub
