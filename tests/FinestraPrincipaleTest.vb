@@ -316,12 +316,8 @@ Public Class FinestraPrincipaleTest
             Finestre.Prevedi(Of PIA_6_1_Lettera)(Sub(f) Box(f, "cmdABBANDONA").PerformClick())
             Avviata.Menu6_1_id_n.PerformClick()
             Assert.True(Finestre.TutteEseguite)
-            ' As when the program goes back to waiting for the user (Idle comes once the queue is empty).
-            Dim Limite As Date = Date.Now.AddSeconds(5)
-            Do
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop Until Avviata.Enabled OrElse Date.Now > Limite
+            ' As when the program goes back to waiting for the user: the message loop raises Idle.
+            Application.RaiseIdle(EventArgs.Empty)
             Assert.True(Avviata.Enabled)
         End Using
     End Sub
