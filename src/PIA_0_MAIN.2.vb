@@ -303,8 +303,9 @@ Partial Public NotInheritable Class PIA_0_MAIN
 
     ''' <summary>
     ''' Under Mono a dialog ended by hiding it (Visible = False, as the program's dialogs end) leaves
-    ''' the windows it disabled disabled. Whenever the program is idle, the last visible modal
-    ''' window, or every visible window when none is modal, is enabled and activated again.
+    ''' the windows it disabled disabled, and the window below is not activated again. Whenever the
+    ''' program is idle, the last visible modal window, or every visible window when none is modal,
+    ''' is enabled again; when the last modal window has gone, the window below is activated.
     ''' </summary>
     Friend Shared Sub RiabilitaFinestraInCima(ByVal sender As Object, ByVal e As EventArgs)
         Dim InCima As Form = Nothing
@@ -312,11 +313,16 @@ Partial Public NotInheritable Class PIA_0_MAIN
             If Finestra.Visible AndAlso Finestra.Modal Then InCima = Finestra
         Next
         For Each Finestra As Form In Application.OpenForms
-            If Finestra.Visible AndAlso Not Finestra.Enabled AndAlso (InCima Is Nothing OrElse Finestra Is InCima) Then
+            If Finestra.Visible AndAlso (InCima Is Nothing OrElse Finestra Is InCima) AndAlso
+               (Not Finestra.Enabled OrElse (InCima Is Nothing AndAlso ModaleAllUltimaAttesa)) Then
                 Finestra.Enabled = True
                 Finestra.Activate()
+                ' Mono raises no Activated for a window it still takes as active.
+                If TypeOf Finestra Is PIA_0_MAIN Then DirectCast(Finestra, PIA_0_MAIN).OnActivated(EventArgs.Empty)
             End If
         Next
+        ModaleAllUltimaAttesa = InCima IsNot Nothing
     End Sub
+    Private Shared ModaleAllUltimaAttesa As Boolean
 
 End Class
