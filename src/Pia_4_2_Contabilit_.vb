@@ -247,6 +247,8 @@ Partial Public NotInheritable Class PIA_4_2_Contabilità
         ' "2" selects "2  - LAVORI non EDILI". The class must be set before the work type, because
         ' changing the class rebuilds the work type list.
         cboCLASSECONTABILE.SelectedIndex = cboCLASSECONTABILE.FindString(DatiLotti(Lotto).ClasseContabile.Substring(0, 1))
+        ' The tariff list is rebuilt before the lot's own period is selected in it.
+        AGGIORNA_TARIFFE_ACCETTABILI(DatiLotti)
         cboPeriodoTariffario.SelectedIndex = cboPeriodoTariffario.FindString(DatiLotti(Lotto).Tariffa.Substring(0, 1))
         cboTIPOLOGIALAVORI.SelectedIndex = cboTIPOLOGIALAVORI.FindString(DatiLotti(Lotto).TipologiaLavori.Substring(0, 1))
         cdImportoLotto.Valore = DatiLotti(Lotto).Importo
@@ -255,7 +257,6 @@ Partial Public NotInheritable Class PIA_4_2_Contabilità
 
         ' Totals and highlighting cover only saved lots, not an unsaved lot on screen.
         AGGIORNATOTALI(nLottiInseriti, DatiLotti)
-        AGGIORNA_TARIFFE_ACCETTABILI(DatiLotti)
     End Sub
 
     Private Sub INPUT_LOTTO(ByRef Riuscito As Boolean)

@@ -44,22 +44,53 @@ Public Class ContabilitaTest
         Assert.Equal({10000, 172.58, 20, 207.09}, Letti.Select(Function(v) Math.Round(v, 2)).ToArray())
     End Sub
 
-    Private Shared Function Onorario(ByVal ParamArray Lotti() As LottoContabile) As Double
+    <Fact>
+    Public Sub Finestra_LottoRivistoTieneIlSuoPeriodo()
+        Dim Periodo As String = Nothing, Letto As Double
+        Finestre.Azzera()
+        Finestre.Prevedi(Of PIA_4_2_Contabilità)(
+            Sub(f)
+                Dim Lotto = Sub(Classe As Integer, Tariffa As String, Importo As String)
+                                CType(Box(f, "cboCLASSECONTABILE"), ComboBox).SelectedIndex = Classe
+                                Dim Periodi = CType(Box(f, "cboPeriodoTariffario"), ComboBox)
+                                Periodi.SelectedIndex = Periodi.FindString(Tariffa)
+                                CType(Box(f, "cdImportoLotto"), BoxNumerico.BoxNumerico).Text = Importo
+                                CType(Box(f, "SUCCESSIVO"), Button).PerformClick()
+                            End Sub
+                Lotto(0, "3", "20000")
+                Lotto(1, "5", "80000")
+                CType(Box(f, "PRECEDENTE"), Button).PerformClick()
+                CType(Box(f, "PRECEDENTE"), Button).PerformClick()
+                Periodo = Box(f, "cboPeriodoTariffario").Text
+                CType(Box(f, "SUCCESSIVO"), Button).PerformClick()
+                Letto = CType(Box(f, "cdOnorario"), BoxNumerico.BoxNumerico).Valore
+                CType(Box(f, "cmdESCI"), Button).PerformClick()
+            End Sub)
+        Using Finestra As New PIA_4_2_Contabilità
+            Finestra.ShowDialog()
+        End Using
+        Assert.True(Finestre.TutteEseguite)
+        Assert.StartsWith("3 - Tariffa 1976", Periodo)
+        Assert.Equal(Onorario(g_cont_ImportoCongiunto, New LottoContabile("1", "3", "1", 20000), New LottoContabile("2", "5", "1", 80000)), Letto, 2)
+    End Sub
+
+    Private Shared Function Onorario(ByVal SuImportoTotale As Boolean, ByVal ParamArray Lotti() As LottoContabile) As Double
         Dim Calcolo As New PiaClasseOnorarioContabilità
         For I As Integer = 1 To Lotti.Length
             Calcolo(I) = Lotti(I - 1)
         Next
         Calcolo.NumeroLotti = Lotti.Length
+        Calcolo.CalcoloSuImportoTotale = SuImportoTotale
         Return Calcolo.OnorarioContabilità
     End Function
 
     <Fact>
     Public Sub ClassiSeparate_OgniClasseSaleLeSueFasce()
         ' A small class 2 lot after a class I lot past band 1 pays only its own band 1 share.
-        Assert.Equal(172.58 + 12.87, Onorario(New LottoContabile("1", "5", "1", 10000), New LottoContabile("2", "5", "1", 1000)), 2)
+        Assert.Equal(172.58 + 12.87, Onorario(False, New LottoContabile("1", "5", "1", 10000), New LottoContabile("2", "5", "1", 1000)), 2)
         ' A lot ending exactly on a band limit leaves nothing pending for the next lot of its class.
         ' 2082,28 and 500 at band 1 (38,30 + 9,19), the third lot at band 2 (16,86).
-        Assert.Equal(38.3 + 9.19 + 16.86, Onorario(New LottoContabile("1", "5", "1", 2082.28), New LottoContabile("1", "5", "1", 500), New LottoContabile("1", "5", "1", 1000)), 2)
+        Assert.Equal(38.3 + 9.19 + 16.86, Onorario(False, New LottoContabile("1", "5", "1", 2082.28), New LottoContabile("1", "5", "1", 500), New LottoContabile("1", "5", "1", 1000)), 2)
     End Sub
 
     <Fact>
