@@ -280,7 +280,7 @@ Module PiaModulo412
                     Stampa_Paragrafo(giFileOutput, 0, Format(nVoci, "# - ") & "INCREMENTO PER DIFFICOLTÀ", True)
                     Curr = ScriveONORARIO(5, "", Imp, -2, (Difficolta - 1) * 100, 102)
                     TracciaLinea()
-                    ScriveONORARIO(45, "Sommano : ", Imp + Curr)
+                    ScriveONORARIO(45, "Sommano : ", Imp + Curr, -2)
                 Else
                     Curr = 0
                 End If
