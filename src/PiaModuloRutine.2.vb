@@ -137,7 +137,7 @@ Partial Module PiaModuloRutine
                     End If
                     If Verificaanalisi = False Then
                         TracciaLinea(55, 69)
-                        ScriveIMPORTO(20, "IMPORTO TOTALE nella CLASSE", tLavoriP(i), 52, True, True)
+                        ScriveIMPORTO(20, "IMPORTO TOTALE nella CLASSE", tLavoriP(i) + tLavoriD(i), 52, True, True)
                     End If
 
                 Next i
