@@ -133,7 +133,7 @@ Partial Module PiaModuloRutine
         If Raccordo <> 1 Then
             Scrivi_StringaeNumero(giFileOutput, 5, "COEFFICIENTE DI RACCORDO FRA LE BASI", Raccordo, -4, 60, 53, ":"c, False, " "c)
         End If
-        If AnnoF > 1992 OrElse (AnnoF = 1992 And MeseF > 1) Then
+        If (AnnoI < 1992 OrElse (AnnoI = 1992 And MeseI = 1)) AndAlso (AnnoF > 1992 OrElse (AnnoF = 1992 And MeseF > 1)) Then
             Scrivi_StringaeNumero(giFileOutput, 5, "COEFFICIENTE DI RACCORDO CON/SENZA TABACCHI", 1.0009, -4, 60, 53, ":"c, False, " "c)
         End If
         Scrivi_StringaeNumero(giFileOutput, 5, "Rivalutazione da " & dataI & " a " & dataF, PercRivalutazione, 102, 60, 53, ":"c, False, " "c)
