@@ -23,7 +23,7 @@ Public Class PIA_5_C_ScelteVarie
         End Get
         Set(value As Integer)
             ' The setter only preselects an option. mRisposta changes only on PROCEDI. Values
-            ' other than 1 to 3 are ignored.
+            ' other than 1 to 4 are ignored.
             Select Case value
                 Case 1
                     Me.Opzione1.Checked = True
@@ -31,6 +31,8 @@ Public Class PIA_5_C_ScelteVarie
                     Me.Opzione2.Checked = True
                 Case 3
                     Me.Opzione3.Checked = True
+                Case 4
+                    Me.Opzione4.Checked = True
             End Select
         End Set
     End Property
@@ -87,6 +89,7 @@ Public Class PIA_5_C_ScelteVarie
         End If
         If Opzione2.Checked = True Then mRisposta = 2
         If Opzione3.Checked = True Then mRisposta = 3
+        If Opzione4.Checked = True Then mRisposta = 4
         ' The form is hidden rather than closed, so the caller can still read the answer from this
         ' instance.
         Me.Visible = False

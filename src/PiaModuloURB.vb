@@ -57,7 +57,7 @@ Module PiaModuloURB
                     Input(F, Integrazioni2) : Input(F, Integrazioni3) : Input(F, Integrazioni4)
                     Input(F, PIntegrazioni1) : Input(F, PIntegrazioni2) : Input(F, PIntegrazioni3) : Input(F, PIntegrazioni4)
                     Input(F, CompensoRegolamento) : Input(F, RimborsoSpese)
-                Case Is = 3
+                Case Is = 3, 4
                     Input(F, Superficie) : Input(F, VolumeCostruito) : Input(F, VolumeProgetto)
                     Input(F, Prestazioni_1) : Input(F, Prestazioni_2)
                     Input(F, Maggiorazione1) : Input(F, Maggiorazione2) : Input(F, Riduzione)
@@ -200,7 +200,7 @@ Module PiaModuloURB
                 Catch Eccezione As Exception
                     ErroreIO(6, "", Eccezione.Message) : Interrotto = True : Exit Sub ' errore scrittura file generale
                 End Try
-            Case Is = 3
+            Case Is = 3, 4
                 Dim FinestraURB2 As New PIA_5_P_URB_2
                 If StrumentoUrbanistico = 3 Then FinestraURB2.Text = "INPUT DATI PARCELLA PIANO PARTICOLAREGGIATO e DI ZONA 2/A" Else FinestraURB2.Text = "INPUT DATI PARCELLA PIANO .......... 2/B"
                 FinestraURB2.Superfice.Valore = Superficie : FinestraURB2.VolumetriaE.Valore = VolumeCostruito : FinestraURB2.VolumetriaP.Valore = VolumeProgetto
