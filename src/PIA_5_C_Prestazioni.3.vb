@@ -82,25 +82,27 @@ Partial Public NotInheritable Class PIA_5_C_Prestazioni
         ' Any other fee type leaves every fee-type tab in place.
         Select Case gsParcella
             Case "ESL"
-                TabControl1.TabPages.Remove(TabPage3)   'PDL
-                TabControl1.TabPages.Remove(TabPage4)   'INF
-                TabControl1.TabPages.Remove(TabPage5)   'GEO
-                ' The tab is selected after the removals so that it is one of the pages still in
-                ' the control.
+                ' The kept tab is selected before the others are removed, so the selected page is
+                ' never removed: under Mono a page selected after the removal of the selected one
+                ' stays hidden.
                 TabControl1.SelectedTab = TabPage1
+                TabControl1.TabPages.Remove(TabPage3)   'PDL
+                TabControl1.TabPages.Remove(TabPage4)   'INF
+                TabControl1.TabPages.Remove(TabPage5)   'GEO
             Case "PDL"
+                TabControl1.SelectedTab = TabPage3
                 TabControl1.TabPages.Remove(TabPage1)   'ESL
                 TabControl1.TabPages.Remove(TabPage2)
                 TabControl1.TabPages.Remove(TabPage4)   'INF
                 TabControl1.TabPages.Remove(TabPage5)   'GEO
-                TabControl1.SelectedTab = TabPage3
             Case "INF"
+                TabControl1.SelectedTab = TabPage4
                 TabControl1.TabPages.Remove(TabPage1)   'ESL
                 TabControl1.TabPages.Remove(TabPage2)
                 TabControl1.TabPages.Remove(TabPage3)   'PDL
                 TabControl1.TabPages.Remove(TabPage5)   'GEO
-                TabControl1.SelectedTab = TabPage4
             Case "GEO"
+                TabControl1.SelectedTab = TabPage5
                 TabControl1.TabPages.Remove(TabPage1)   'ESL
                 TabControl1.TabPages.Remove(TabPage2)
                 TabControl1.TabPages.Remove(TabPage3)   'PDL
@@ -108,7 +110,6 @@ Partial Public NotInheritable Class PIA_5_C_Prestazioni
                 ' In the design phase TabPage6 was already removed above, so this second removal
                 ' has nothing to remove.
                 TabControl1.TabPages.Remove(TabPage6)
-                TabControl1.SelectedTab = TabPage5
         End Select
 
         SettaControlli()
