@@ -202,6 +202,8 @@ Partial Public NotInheritable Class PIA_6_5_QE
             LeggeValori(iNumFile, QE_I4, QE_I5, QE_I6, QE_I7, QE_I8, QE_I9, QE_I10, QE_I11, QE_I12)
             LeggeValori(iNumFile, QE_P14, QE_P15, QE_P16, QE_I17, QE_P18, QE_P19)
             FileClose(iNumFile)
+            ' Only the inputs are saved: the quadro is calculated again as CALCOLA does.
+            CalcoloGenerale()
         Catch exc As Exception
             FileClose(iNumFile)
             ErroreIO(3, mQuadroEsistente, exc.Message)
