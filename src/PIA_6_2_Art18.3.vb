@@ -348,7 +348,8 @@ Partial Public NotInheritable Class PIA_6_2_Art18
 
     ''' <summary>
     ''' Quota dell'incentivo per ciascuna fase, da A (responsabile del procedimento) a F (altri
-    ''' componenti dell'ufficio): ripartizione per fasi dell'art. 18 L. 109/94 e dei suoi regolamenti.
+    ''' componenti dell'ufficio). Il programma non contiene la ripartizione per fasi dei regolamenti
+    ''' dell'art. 18 L. 109/94: queste quote sono una scelta fatta qui, da verificare (vedi README).
     ''' </summary>
     Private ReadOnly QuotaFase() As Double = {0.1, 0.5, 0.1, 0.2, 0.05, 0.05}
 
@@ -380,9 +381,10 @@ Partial Public NotInheritable Class PIA_6_2_Art18
             If Fase = 4 AndAlso SegnalaNoCollaudo.Checked Then Continue For
             ImportoFase = cdImportoIncentivo.Valore * QuotaFase(Fase)
             If Fase = 0 OrElse Fase = 5 Then
-                ' fasi A e F: la quota di ciascun componente
+                ' fasi A e F: la quota di ciascun componente, subito dopo la lettera della fase,
+                ' perché il titolo della fase F è già più largo del suo riquadro
                 Incentivo += ImportoFase
-                Riquadri(Fase).Text &= "  -  QUOTA di ciascuno: " & Format(ImportoFase / Contatori(Fase).Valore, "#,##0.00")
+                Riquadri(Fase).Text = Riquadri(Fase).Text.Insert(9, " QUOTA di ciascuno: " & Format(ImportoFase / Contatori(Fase).Valore, "#,##0.00") & " -")
                 Continue For
             End If
             SommaPesi = 0

@@ -39,7 +39,7 @@ Public Class IncentivoArt18Test
             Assert.EndsWith("QUOTA INCENTIVO: 7.000,00", Finestra.gbTecnico1.Text)
             Assert.EndsWith("QUOTA INCENTIVO: 2.800,00", Finestra.gbTecnico2.Text)
             Assert.EndsWith("QUOTA INCENTIVO: 700,00", Finestra.gbTecnico3.Text)
-            Assert.EndsWith("QUOTA di ciascuno: 1.400,00", Finestra.fraFASE1.Text)
+            Assert.StartsWith(" Fase A - QUOTA di ciascuno: 1.400,00 - Responsabile", Finestra.fraFASE1.Text)
             Assert.Empty(Finestre.Messaggi)
         End Using
     End Sub
