@@ -94,8 +94,8 @@ Module PIA_COS
     End Function
 
     ''' <summary>
-    ''' Reads the 30 header fields of CFCOS.PIA in the order PIA_5_P_COS reads them: the five
-    ''' tariff periods, then the five variation captions with their suggested values.
+    ''' Reads the first 30 of the 32 header fields of CFCOS.PIA in the order PIA_5_P_COS reads
+    ''' them: the five tariff periods, then the five variation captions with their suggested values.
     ''' </summary>
     Private Sub LeggeDescrizioni(ByRef Periodo() As String, ByRef Variazione() As String)
         Dim nF As Integer = FreeFile()

@@ -811,11 +811,11 @@ Public NotInheritable Class PiaClassePercentuali
                 Dim i, Z, k, Com As Integer
                 Com = FreeFile()
                 Try
-                    ' CFCOS.PIA starts with the 30 header fields of the COS form. Each period block has four
+                    ' CFCOS.PIA starts with 32 header fields. Each period block then has four
                     ' ignored fields, a row count, one ignored field, and rows of amount,
                     ' percentage and one ignored field.
                     FileOpen(Com, gsCartellaPia + "CFCOS.PIA", OpenMode.Input)
-                    For k = 1 To 30
+                    For k = 1 To 32
                         Input(Com, vbNullString)
                     Next
                     For k = 1 To 5
