@@ -43,7 +43,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
 
         LbMain.Text = "Per iniziare ad operare premere un tasto o cliccare su BENVENUTO."
 
-        AddHandler Application.Idle, AddressOf RiabilitaFinestraInCima
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler Application.Idle, AddressOf RiabilitaFinestraInCima
 
         ' Apre la FORM della PRESENTAZIONE
         Presentazione.QuadroIniziale = True

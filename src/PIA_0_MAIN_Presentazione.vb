@@ -65,6 +65,8 @@ Public NotInheritable Class PIA_0_MAIN_Presentazione
             End If
         End If
 
+        ' Close(), not Dispose(), ends ShowDialog: under Mono a dialog disposed from inside its
+        ' own ShowDialog leaves the main window below it disabled.
         Close()
     End Sub
 
@@ -73,6 +75,7 @@ Public NotInheritable Class PIA_0_MAIN_Presentazione
     End Sub
 
     Private Sub lblSaluto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSaluto.Click
+        ' Close(), not Dispose(): see the KeyUp handler above.
         Close()
     End Sub
 
