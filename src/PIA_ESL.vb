@@ -1454,9 +1454,9 @@ PassaAvantiDL:
 
         Onorario = 0
 
-        ' Hiding "l1" as "w" makes the "l" test match only a standalone l. "l1" alone selects row
-        ' 11 only, and "l l1" selects rows 10 and 11. The True = -1 sign trick below turns the
-        ' expression into the sum of the selected rows.
+        ' Hiding "l1" as "w" makes the "l" test below match only a standalone l, so "l1" alone
+        ' gives no AliquotaSoloDL and "l l1" gives row 10 alone; AliquotaBaseDellaFase sums the
+        ' rows chosen.
         AliquoteBase = Dati(Classe).S7.Replace("l1", "w")
 
         'prestazioni DL base
