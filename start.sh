@@ -1,11 +1,11 @@
 #!/usr/bin/env bash
-# Starts PIA as a user runs it: builds it if needed, then runs PIA10.exe under Mono from the
+# Starts PIA as a user runs it: builds it (incrementally), then runs PIA10.exe under Mono from the
 # program folder (the build output, where its data files lie), in the Italian culture, on the
 # current X display or, where there is none, on a virtual one (Xvfb) with a window manager.
 set -euo pipefail
 root="$(cd "$(dirname "$0")" && pwd)"
 dir="$root/src/bin/Debug/net48"
-[ -f "$dir/PIA10.exe" ] || dotnet build "$root/src/LORLANO.vbproj" -nologo -v q
+dotnet build "$root/src/LORLANO.vbproj" -nologo -v q
 cd "$dir"
 # The word processor and the text editor the program starts: stand-ins from stubs/ until the
 # user picks real ones in PERSONALIZZAZIONE > INTERFACCIAMENTO.
