@@ -91,6 +91,9 @@ Partial Public NotInheritable Class PIA_5_C_Prestazioni
 
             Case "PDL"
 
+                ' A box with no services hands an empty string: no service is ticked.
+                If m_PrestazioniBase = "" Then m_PrestazioniBase = "0000000000"
+
                 'setta le prestazioni
                 If m_PrestazioniBase(0) = "1" Then
                     Prestazione_PDL_a.CheckState = CheckState.Checked
@@ -201,7 +204,9 @@ Partial Public NotInheritable Class PIA_5_C_Prestazioni
 
                 ' Flags follow box numbers, not the letters on the labels. Position 6 sets box 7
                 ' and position 11 sets box 12 even when class 1 hides them. The string therefore
-                ' needs at least 12 characters for every class.
+                ' needs at least 12 characters for every class; a box with no services hands an
+                ' empty string, read as no service ticked.
+                If m_PrestazioniBase = "" Then m_PrestazioniBase = "000000000000"
                 If m_PrestazioniBase(0) = "1" Then
                     Prestazione_INF_1.CheckState = CheckState.Checked
                 Else

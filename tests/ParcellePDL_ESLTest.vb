@@ -92,6 +92,45 @@ Public Class ParcellePDL_ESLTest
     End Sub
 
     <Fact>
+    Public Sub PDL_LavoriDirettiSenzaPrestazioniNelLottoSalvato()
+        Dim Letto As New List(Of String)
+        ' Lot 1 stored with design works only: its direct works box has no services ("").
+        Dim Dati As String = Programma.Nuova("PDL", Sub()
+                                                        Intestazione(Letto)
+                                                        Finestre.Prevedi(Of PIA_5_P_PDL_1)(Sub(f)
+                                                                                               f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                                               f.N1.Valore = 200000
+                                                                                               f.PrestazioniLP.PerformClick()
+                                                                                               f.SUCCESSIVO.PerformClick()
+                                                                                               f.cmdPROCEDI.PerformClick()
+                                                                                           End Sub)
+                                                        Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                        Certificato(False, Letto)
+                                                    End Sub)
+
+        ' Reopened: the direct works' PRESTAZIONI shows no service ticked; the one ticked is stored with the lot.
+        Letto.Clear()
+        Programma.Apri("PDL", Dati, Sub()
+                                        Intestazione(Letto)
+                                        Finestre.Prevedi(Of PIA_5_P_PDL_1)(Sub(f)
+                                                                               f.N4.Valore = 180000
+                                                                               f.PrestazioniLD.PerformClick()
+                                                                               f.SUCCESSIVO.PerformClick()
+                                                                               Letto.Add(f(1).N4 & " " & f(1).S1 & " " & f(1).S4)
+                                                                               f.cmdPROCEDI.PerformClick()
+                                                                           End Sub)
+                                        Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f)
+                                                                                     f.Prestazione_PDL_g.Checked = True
+                                                                                     f.cmdOK.PerformClick()
+                                                                                 End Sub)
+                                        Certificato(False, Letto)
+                                    End Sub)
+        Assert.True(Finestre.TutteEseguite)
+        ' Only the service ticked is in the string the dialog hands back: none was ticked before.
+        Assert.Equal({"Comune di Prova", "180000 1111110000 0000001000", "False"}, Letto.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ESL_NuovaSalvataRiapertaECalcolata()
         Dim Letto As New List(Of String)
         Dim Servizi As Action(Of PIA_5_C_Prestazioni) = Sub(f)
