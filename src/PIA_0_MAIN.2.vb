@@ -43,11 +43,13 @@ Partial Public NotInheritable Class PIA_0_MAIN
 
         LbMain.Text = "Per iniziare ad operare premere un tasto o cliccare su BENVENUTO."
 
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler Application.Idle, AddressOf RiabilitaFinestraInCima
-        ' Under Mono a date box throws when a date outside its MinDate-MaxDate is typed or stepped,
-        ' where Windows refuses the date; unhandled, the exception ends the main window. Handled here it
-        ' is still written to standard error, and the box keeps its last valid date as on Windows.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler Application.ThreadException, Sub(s, ev) Console.Error.WriteLine(ev.Exception)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            AddHandler Application.Idle, AddressOf RiabilitaFinestraInCima
+            ' Under Mono a date box throws when a date outside its MinDate-MaxDate is typed or stepped,
+            ' where Windows refuses the date; unhandled, the exception ends the main window. Handled here
+            ' it is still written to standard error, and the box keeps its last valid date as on Windows.
+            AddHandler Application.ThreadException, Sub(s, ev) Console.Error.WriteLine(ev.Exception)
+        End If
 
         ' Apre la FORM della PRESENTAZIONE
         Presentazione.QuadroIniziale = True
