@@ -8,6 +8,11 @@ Public Module Finestre
     Private WithEvents Orologio As Timer
     Private InAzione As Boolean
     Public ReadOnly Messaggi As New List(Of String)
+    ''' <summary>
+    ''' The first exception an action threw since Azzera. Its window, and every modal window opened
+    ''' after it, is closed, so that the test goes on and fails instead of waiting for ever.
+    ''' </summary>
+    Public Errore As Exception
 
     ''' <summary>Queues an action for the next open window of type T.</summary>
     Public Sub Prevedi(Of T As Form)(ByVal Azione As Action(Of T))
@@ -54,6 +59,7 @@ Public Module Finestre
             Attese.Clear()
         End SyncLock
         Messaggi.Clear()
+        Errore = Nothing
         If Orologio Is Nothing Then
             Orologio = New Timer With {.Interval = 50}
             Orologio.Start()
@@ -63,7 +69,7 @@ Public Module Finestre
     ''' <summary>True when every queued action has run.</summary>
     Public ReadOnly Property TutteEseguite() As Boolean
         Get
-            Return Attese.Count = 0
+            Return Attese.Count = 0 AndAlso Errore Is Nothing
         End Get
     End Property
 
@@ -98,6 +104,7 @@ Public Module Finestre
                 f.Close()
                 Exit Sub
             End If
+            If Errore IsNot Nothing AndAlso f.Modal Then f.Close() : Exit Sub
             Dim Azione As Action(Of Form) = Nothing
             SyncLock Attese
                 If Not InAzione AndAlso Attese.Count > 0 AndAlso f.Modal AndAlso
@@ -115,7 +122,12 @@ Public Module Finestre
                 ' this one opens can be answered too.
                 f.BeginInvoke(New MethodInvoker(Sub()
                                                     InAzione = False
-                                                    Azione(f)
+                                                    Try
+                                                        Azione(f)
+                                                    Catch ex As Exception
+                                                        If Errore Is Nothing Then Errore = ex
+                                                        f.Close()
+                                                    End Try
                                                 End Sub))
                 Exit Sub
             End If

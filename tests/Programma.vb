@@ -56,6 +56,7 @@ Public Module Programma
         Directory.SetCurrentDirectory(CartellaCorrente)
         Environment.SetEnvironmentVariable("PIA_STUB_LOG", Nothing)
         Directory.Delete(Cartella, True)
+        If Finestre.Errore IsNot Nothing Then Throw New Exception("una finestra attesa non ha eseguito la sua azione", Finestre.Errore)
     End Sub
 
     ''' <summary>Answers the header window: a new parcel gets its client; Letti gets the first line shown.</summary>
