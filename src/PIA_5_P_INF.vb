@@ -349,8 +349,8 @@ Public NotInheritable Class PIA_5_P_INF
                     ' When the class differs from the previous lot's, that selection is adapted at
                     ' positions 7 and 12 through Rimpiazza. The fixed defaults below differ
                     ' between classes at the 7th character for types 1 to 3 and at the 12th for
-                    ' type 4.
-                    If cboClasse.Text <> mDati(mLotto - 1).Classe Then
+                    ' type 4. An empty selection (no services for that amount) is handed on as it is.
+                    If cboClasse.Text <> mDati(mLotto - 1).Classe AndAlso testo2 <> "" Then
                         If cboClasse.Text = "1" Then
                             testo2 = Rimpiazza(testo2, "0", 7)
                             testo2 = Rimpiazza(testo2, "0", 12)

@@ -142,4 +142,38 @@ Public Class ParcellePES_SIC_INFTest
         Assert.Contains("TOTALI              30.000,00         326,81", Testo)
         Assert.False(File.Exists(Programma.Cartella & "Contabilita.tmp"))
     End Sub
+
+    <Fact>
+    Public Sub INF_LottoDiAltraClasseSenzaPrestazioniNelLottoPrecedente()
+        Dim Letto As New List(Of String)
+        ' Lot 1, class 1, has design works only: its variant works box has no services ("").
+        ' Lot 2, class 2, has variant works: its PRESTAZIONI starts from lot 1's empty selection
+        ' (and design works, without services: the first lot of a class needs them).
+        Dim Salvato As String = Programma.Nuova("INF", Sub()
+                                                           Programma.Intestazione()
+                                                           Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_P_INF)(Sub(f)
+                                                                                                f.N1.Valore = 300000
+                                                                                                f.PrestazioniLP.PerformClick()
+                                                                                                f.SUCCESSIVO.PerformClick()
+                                                                                                f.cboClasse.SelectedIndex = 1
+                                                                                                f.N1.Valore = 100000
+                                                                                                f.N3.Valore = 40000
+                                                                                                f.PrestazioniLV.PerformClick()
+                                                                                                f.SUCCESSIVO.PerformClick()
+                                                                                                Letto.Add(f(2).Classe & " " & f(2).S3)
+                                                                                                f.cmdPROCEDI.PerformClick()
+                                                                                            End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f)
+                                                                                                        Letto.Add(String.Join("", Enumerable.Range(1, 12).Select(Function(i) If(CType(f.Controls.Find("Prestazione_INF_" & i, True)(0), CheckBox).Checked, "1", "0"))))
+                                                                                                        f.Prestazione_INF_3.Checked = True
+                                                                                                        f.cmdOK.PerformClick()
+                                                                                                    End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_C_ScelteVarie)(Sub(f) f.cmdOK.PerformClick())
+                                                       End Sub)
+        Assert.True(Finestre.TutteEseguite, "finestre attese non aperte")
+        Assert.Equal({"000000000000", "2 001000000000"}, Letto.ToArray())
+        Assert.Contains("""001000000000""", File.ReadAllText(Salvato))
+    End Sub
 End Class
