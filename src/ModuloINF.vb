@@ -723,7 +723,8 @@ Module ModuloINF
                         'ciclo per ciascun lotto della corrente classe - classi(classe_indice)
                         For I = 1 To Contalotti_dellaclasse(Classe_indice)
                             ' Reset for each lot so that a lot yielding no direction fee adds
-                            ' nothing for these two values.
+                            ' nothing for these three values.
+                            OnorarioLotto_DIR = 0
                             BaseDifficoltaLotto = 0
                             OnorarioLotto_DIRPRO = 0
 
@@ -754,7 +755,7 @@ Module ModuloINF
 
                     'onorario totale lavori
                     OnorarioTotale_direzione += ONORARIO_COMBASE_DIR
-                    OnorarioLavoriNonProgettati = ONORARIO_COMBASE_DIR_PRO
+                    OnorarioLavoriNonProgettati += ONORARIO_COMBASE_DIR_PRO
                     If DesideriIncaricoParziale = True Then
                         If IncaricoInfoNonProgettato = False Then
                             PiaRutine_Riutilizzabili.Stampa_Paragrafo(giFileOutput, 9, "- MAGGIORAZIONE PER INCARICO PARZIALE ( art. 18 )", True)
@@ -766,7 +767,7 @@ Module ModuloINF
                                     PiaRutine_Riutilizzabili.Stampa_Paragrafo(giFileOutput, 11, "Onorario su Lavori non progettati : " & ONORARIO_COMBASE_DIR_PRO.ToString("N"), False)
                                 End If
                             End If
-                            OnorarioCA_direzione += PiaModuloRutine.ScriveONORARIO(11, "", 25, 102, OnorarioLavoriNonProgettati, -2, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
+                            OnorarioCA_direzione += PiaModuloRutine.ScriveONORARIO(11, "", 25, 102, ONORARIO_COMBASE_DIR_PRO, -2, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
                         End If
                     End If
                 Next Classe_indice
@@ -871,9 +872,9 @@ Module ModuloINF
 
 
             'settaggi
-            OnorarioParcella = OnorarioFaseProgetto + OnorarioFasePerizia + OnorarioFaseDirezione + OnorarioContabilita + OnorarioCertificato
+            OnorarioParcella = OnorarioFaseProgetto + OnorarioFasePerizia + OnorarioFaseDirezione + OnorarioContabilita + OnorarioCertificato - (CompensiAccessoriProgetto + CompensiAccessoriPerizia + CompensiAccessoriDirezione)
 
-            ' The total fee is the sum of the phase fees. A zero total closes the RTF output
+            ' The total fee is the sum of the phase fees without their accessory fees. A zero total closes the RTF output
             ' and reports the calculation as not done.
             If OnorarioParcella = 0 Then
                 PIAModuloRutineRTF.Finalizza_FileRTF(giFileOutput)
