@@ -688,6 +688,7 @@ Errore:
                 FormMaggiorazione = New PIA_5_P_PDL_2
                 FormMaggiorazione.ShowDialog()
                 Variante0 = FormMaggiorazione.PercentualeMaggiorazione.Valore
+                FormMaggiorazione.Dispose()
                 If Variante0 <> 0 Then
                     VARIANTE1 = PiaModuloRutine.OnorarioPerSpecialeUrgenza(ClasseIciclo, OnRelVar + OnorIncParV, True, False, False, Variante0)
                 End If
@@ -697,9 +698,9 @@ Errore:
                 CA_Perizie = PiaModuloRutine.StampaCompensiAccessori(ClasseIciclo, 5, PerTOT, OnRelVar + VARIANTE1, OnorIncParV, 0, False, False, 0)
             Else
                 If gccIncaricoParzialeConCA = "SI" Then
-                    TotNetto = OnRelVar + VARIANTE1 + OnorIncParV
+                    TotNetto += OnRelVar + VARIANTE1 + OnorIncParV
                 Else
-                    TotNetto = OnRelVar + VARIANTE1
+                    TotNetto += OnRelVar + VARIANTE1
                 End If
             End If
             OnorarioTOTAL_Perizie = OnRelVar + OnorIncParV + VARIANTE1
@@ -750,7 +751,7 @@ Errore:
                 End If
                 'SUBTOTALE CLASSE CATEGORIA
                 OnRelEsec = OnRelEsec + TotaleIciclo
-                ComplementariDEL_Ciclo = TotaleEsecutivaIciclo
+                ComplementariDEL_Ciclo += TotaleEsecutivaIciclo
 
                 If PerizieNec Then
                     If Not PerTuttoIciclo Then
@@ -760,7 +761,7 @@ Errore:
                         If TotaleEsecutivaIciclo <> 0 AndAlso Math.Abs(TotaleIciclo - TotaleEsecutivaIciclo) > 0.1 Then
                             Stampa_Paragrafo(giFileOutput, 11, "Onorario su Lavori non progettati : " & TotaleEsecutivaIciclo.ToString("N"), False)
                         End If
-                        OnorIncParE = OnorIncParE + ScriveONORARIO(11, "", 25, 102, ComplementariDEL_Ciclo, -2, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
+                        OnorIncParE = OnorIncParE + ScriveONORARIO(11, "", 25, 102, TotaleEsecutivaIciclo, -2, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
                     End If
                 End If
             Next iLotti
@@ -808,6 +809,7 @@ Errore:
         ' handle is closed before the accounting fee is computed.
         If IO.File.Exists(gsCartellaPia & "Contabilita.tmp") Then
             FileClose(bFileDiContabilita)
+            bFileDiContabilita = 0
             NumeroParagrafo = NumeroParagrafo + 1
             Stampa_RigheVuote(giFileOutput, 1)
             Stampa_Paragrafo(giFileOutput, 0, Format(NumeroParagrafo, "# - ") & "ONORARIO PER MISURE E CONTABILITÀ LAVORI (Tabella E Legge 143/49)", True)
@@ -915,6 +917,10 @@ Errore:
 ' Any runtime error after the trap, including errors raised inside called routines, reports error
 ' 2 and marks the calculation as not done.
 Fine:
+        If bFileDiContabilita <> 0 Then
+            FileClose(bFileDiContabilita)
+            bFileDiContabilita = 0
+        End If
         ErroreCALCOLO(2, "", "")
         CalcoloEseguito = False
         Exit Sub
