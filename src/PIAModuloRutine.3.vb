@@ -250,7 +250,7 @@ Partial Module PiaModuloRutine
         ' Se c'è il simbolo, tronca la stringa che si deve fermare alla posizione del simbolo
         If Simbolo <> " "c Then
             If Stringa.Length + ColonnaIniziale > ColonnaSimbolo Then
-                Stringa = Stringa.Substring(0, ColonnaSimbolo - ColonnaIniziale + 1)
+                Stringa = Stringa.Substring(0, ColonnaSimbolo - ColonnaIniziale)
             End If
         End If
         ' Se non c'è il simbolo, tronca la stringa che si deve fermare prima della colonna della ,
