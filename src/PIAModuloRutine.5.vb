@@ -456,6 +456,7 @@ Partial Module PiaModuloRutine
             Return True
 
         Catch ex As Exception
+            Call Finalizza_FileRTF(giFileOutput)
             Return False
         End Try
 
