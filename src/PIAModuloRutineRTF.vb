@@ -493,10 +493,10 @@ Module PIAModuloRutineRTF
         'chiudiamo eventualmente il paragrafo
         If FineParagrafo = True Then
             Chiudi_Paragrafo(nFile)
-        End If
 
-        'dovremmo resettare il margine sinistro (al solito "0") e il margine destro
-        Print(nFile, "\li0\ri0\fi0\ql")
+            'dovremmo resettare il margine sinistro (al solito "0") e il margine destro
+            Print(nFile, "\li0\ri0\fi0\ql")
+        End If
     End Sub
 
     'Mini modulo da utilizzare per la/le intestazione/i
