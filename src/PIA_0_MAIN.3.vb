@@ -112,6 +112,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
                     Case "CFCAC.PIA", "CFCOA.PIA", "CFCOS.PIA", "CFINC.PIA", "CFGEO.PIA", "CFINF.PIA", "CFIND.PIA", _
                          "CFTUS.PIA", "CFATU.PIA", "PMImpianti.PIA"
                         AltroAttivo = True
+                        Exit For
                 End Select
             Next
             If AltroAttivo = True Then
@@ -209,6 +210,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
                     Case "CFCAC.PIA", "CFCOA.PIA", "CFCOS.PIA", "CFINC.PIA", "CFGEO.PIA", "CFINF.PIA", _
                         "CFIND.PIA", "CFTUS.PIA", "CFATU.PIA", "PMImpianti.PIA"
                         AltroAttivo = True
+                        Exit For
                 End Select
             Next
             If AltroAttivo = True Then
@@ -302,6 +304,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
         Dim DatiUtente As New PIA_3_3_DatiUtente
         LbMain.Text = "Occorre fornire i dati i dati relativi all'Utilizzatore della Procedura."
         DatiUtente.ShowDialog()
+        DatiUtente.Dispose()
     End Sub
 
     Private Sub Menu3_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu3_4.Click
@@ -321,6 +324,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
                     Case "CFCAC.PIA", "CFCOA.PIA", "CFCOS.PIA", "CFINC.PIA", "CFGEO.PIA", "CFINF.PIA", _
                             "CFIND.PIA", "CFTUS.PIA", "CFATU.PIA", "PMImpianti.PIA"
                         AltroAttivo = True
+                        Exit For
                 End Select
             Next
             If AltroAttivo = True Then
@@ -357,6 +361,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
         ' Pia0Main_Activated writes this empty value to the status bar.
         gsParcella = ""
         CriterioCalcolo.ShowDialog()
+        CriterioCalcolo.Dispose()
     End Sub
 
 End Class
