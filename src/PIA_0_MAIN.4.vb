@@ -10,6 +10,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
         ' ShowDialog blocks until the input-criteria dialog is closed.
         Dim pX As New PIA_3_6_CriteriInput
         pX.ShowDialog()
+        pX.Dispose()
 
     End Sub
 
@@ -771,6 +772,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
         Dim pX As New PIA_7_4_INFORMAZIONI
 
         pX.ShowDialog()
+        pX.Dispose()
 
 
     End Sub
