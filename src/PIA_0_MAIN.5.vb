@@ -42,6 +42,7 @@ Partial Public NotInheritable Class PIA_0_MAIN
         LbMain.Text = "È possibile variare i criteri di calcolo e stampa della parcella " +
                         "(tipologia : " + gsParcella + ")"
         objSCP.ShowDialog()
+        objSCP.Dispose()
 
 
         LbMain.Text = "Calcolo della parcella (tipologia : " + gsParcella + ")"
@@ -412,13 +413,16 @@ Partial Public NotInheritable Class PIA_0_MAIN
 
             If SfogliaDatiParcella.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                Return SfogliaDatiParcella.FileName
+                NomeFiledaScrivere = SfogliaDatiParcella.FileName
+                Exit Do
             Else
                 If Domanda(5) = Windows.Forms.DialogResult.Yes Then
-                    Return ""
+                    NomeFiledaScrivere = ""
+                    Exit Do
                 End If
             End If
         Loop
+        SfogliaDatiParcella.Dispose()
     End Function
 
     ''' <summary>
@@ -435,11 +439,12 @@ Partial Public NotInheritable Class PIA_0_MAIN
         SfogliaDatiParcella.Filter = Filtro
         If SfogliaDatiParcella.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            Return SfogliaDatiParcella.FileName
+            NomeFiledaLeggere = SfogliaDatiParcella.FileName
         Else
 
-            Return ""
+            NomeFiledaLeggere = ""
         End If
+        SfogliaDatiParcella.Dispose()
     End Function
     ''' <summary>
     ''' carica dati complementari tramite la form di input.
