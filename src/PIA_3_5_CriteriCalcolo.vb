@@ -253,7 +253,7 @@ Public NotInheritable Class PIA_3_5_CriteriCalcolo
                 Prestazione = "PARCELLA STATI DI CONSISTENZA               :"
                 TabPageGenerale.Enabled = False
                 TabPageCA.Enabled = False
-                TabControl1.SelectedTab = TabPageCA
+                TabControl1.SelectedTab = TabPageSTAMPA
             Case "SUP"
                 Prestazione = "PARCELLA SUPPORTO RESPONSABILE PROCEDIMENTO :"
                 gbApplicazioneCA.Visible = False
@@ -542,6 +542,8 @@ Public NotInheritable Class PIA_3_5_CriteriCalcolo
 
         Catch ex As Exception
             ' Exit Sub leaves the form open, so the user can press PROCEDI again.
+            ' A close after a failed write fails once more (the data not written), then closes the file.
+            Try : FileClose(Sic) : Catch : FileClose(Sic) : End Try
             ErroreIO(5, "CRITERI.PER", ex.Message)
             Exit Sub
         End Try
