@@ -502,15 +502,15 @@ Partial Public NotInheritable Class PIA_5_C_FasiPrestazionali
                 End If
             End If
         Next i
-        ' The count is kept whenever QcI_05 is enabled, and 0 is stored only when it is disabled.
+        ' The count is kept whenever QcI_05 is ticked, and 0 is stored only when it is unticked.
         ' While QcI_05 is unticked, Prestazione1_Click has already reset the spinner to 1.
-        If QcI_05.Enabled = True Then
+        If QcI_05.CheckState = CheckState.Checked Then
             m_AddettiDO = NumericUpDown1.Value
         Else
             m_AddettiDO = 0
         End If
         ' Same rule as above for QcI_06 and NumericUpDown2.
-        If QcI_06.Enabled = True Then
+        If QcI_06.CheckState = CheckState.Checked Then
             m_AddettiIC = NumericUpDown2.Value
         Else
             m_AddettiIC = 0
