@@ -569,20 +569,20 @@ Partial Public Class PIA_5_C_FasiPrestazionali_143
 			End If
 		Next
 
-		If QcI_05.Enabled Then
+		If QcI_05.CheckState = CheckState.Checked Then
 			' NumericUpDown.Value is Decimal and is widened to Double here.
 			m_AddettiDO = NumericUpDown1.Value
 		Else
 			m_AddettiDO = 0
 		End If
-		If QcI_06.Enabled Then
+		If QcI_06.CheckState = CheckState.Checked Then
 			m_AddettiIC = NumericUpDown2.Value
 		Else
 			m_AddettiIC = 0
 		End If
 
 
-		If QcI_05_01.Enabled Then
+		If QcI_05_01.Visible AndAlso QcI_05_01.CheckState = CheckState.Checked Then
 			m_AddettiGEO = NumericUpDown3.Value
 		Else
 			m_AddettiGEO = 0
