@@ -37,6 +37,11 @@ Public NotInheritable Class PIA_5_P_373
         End Try
         ' Conta1 counts year blocks after 1976 and Conta2 the months read in the last block. For
         ' example, 28 blocks with 4 months in the last gives April 2004.
+        ' A last block with no months yet means the previous year ended in December.
+        If Conta2 = 0 Then
+            Conta1 = Conta1 - 1
+            Conta2 = 12
+        End If
         DateTimePicker1.MaxDate = New Date(1976 + Conta1, Conta2, 1)
         ToolTip1.SetToolTip(DateTimePicker1, "La data massima è quella del Numero Indice ISTAT" & vbCrLf & _
                                                 "più recente inserito nel relativo file di configurazione")
