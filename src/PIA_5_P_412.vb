@@ -38,6 +38,10 @@ Public NotInheritable Class PIA_5_P_412
             ErroreIO(2, "CFIND.PIA", ex.Message)
             Exit Sub
         End Try
+        If GiornoFine = 0 Then
+            Giorno = Giorno - 1
+            GiornoFine = 12
+        End If
         ' With 30 years read and 5 months in the last one, the latest selectable month is May
         ' 2006.
         DateTimePicker1.MaxDate = New Date(1976 + Giorno, GiornoFine, 1)
