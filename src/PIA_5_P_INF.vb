@@ -509,6 +509,7 @@ Public NotInheritable Class PIA_5_P_INF
         Riuscito = True
 
         ' On rejection nothing is stored and the caller stays on the same lot.
+        If cboTariffa.Text = "" Then Riuscito = False : Exit Sub
         If DatiSchermataAccettabili() = False Then Riuscito = False : Exit Sub
 
         mDati(mLotto).Classe = cboClasse.Text
@@ -611,8 +612,8 @@ Public NotInheritable Class PIA_5_P_INF
                 Attenzione(1, 2) : DatiSchermataAccettabili = False : Exit Function
             End If
         Else
-            ' Clears only when both S4 and B1 are set.
-            If Val(mDati(mLotto).S4) <> 0 And mDati(mLotto).B1 = True Then Attenzione(2, 2) : mDati(mLotto).S4 = "" : mDati(mLotto).B1 = False
+            ' Clears when either S4 or B1 is set.
+            If Val(mDati(mLotto).S4) <> 0 Or mDati(mLotto).B1 = True Then Attenzione(2, 2) : mDati(mLotto).S4 = "" : mDati(mLotto).B1 = False
         End If
     End Function
     Private Function LottoEliminabile() As Boolean
