@@ -525,6 +525,12 @@ Public NotInheritable Class PIA_5_P_PDL_1
 
         Riuscito = True
 
+        ' No period is selected when the class's list starts above the one shown.
+        If cboTariffa.Text = "" Then
+            Riuscito = False
+            Return
+        End If
+
         If DatiSchermataAccettabili() = False Then
             Riuscito = False
             Return
@@ -685,13 +691,11 @@ Controllo1:
                     End If
                 End If
             Else
-                ' Services on a zero N4 are cleared, together with B1, only when B1 is set.
-                If Val(mDati(mLotto).S4) <> 0 Then
-                    If mDati(mLotto).B1 = True Then
-                        Attenzione(2, 2)
-                        mDati(mLotto).S4 = ""
-                        mDati(mLotto).B1 = False
-                    End If
+                ' Services or B1 left on a zero N4 are cleared.
+                If Val(mDati(mLotto).S4) <> 0 Or mDati(mLotto).B1 Then
+                    Attenzione(2, 2)
+                    mDati(mLotto).S4 = ""
+                    mDati(mLotto).B1 = False
                 End If
             End If
         End If
