@@ -131,6 +131,11 @@ Public NotInheritable Class PIA_6_3_Mora
                 Me.Close()
                 Exit Sub
             End Try
+            ' A last record with no months yet means the previous year ended in December.
+            If CounterC = 0 Then
+                I = I - 1
+                CounterC = 12
+            End If
 
 
             DMinO = New Date(ArrayAnagrafe(1), 1, 1)
@@ -231,8 +236,8 @@ Public NotInheritable Class PIA_6_3_Mora
 
 
                 ' Steps forward to the first interval starting after the start date, then back
-                ' one. If the start is on or after the last interval start, the loop ends on the
-                ' last interval without stepping back. A start before DataIniziale(1) would reach
+                ' one. A loop ending on the last interval steps back too when the start is before
+                ' that interval's start. A start before DataIniziale(1) would reach
                 ' index 0, which the picker's MinDate prevents.
                 Indice = 1
                 While Indice <> NumeroIntervalli
@@ -243,6 +248,9 @@ Public NotInheritable Class PIA_6_3_Mora
                         Exit While
                     End If
                 End While
+                If Indice = NumeroIntervalli Then
+                    If DateTimePicker1.Value.Date.Ticks < DataIniziale(Indice).Ticks Then Indice = Indice - 1
+                End If
 
                 Dim PrimoIndice As Integer
                 PrimoIndice = Indice
