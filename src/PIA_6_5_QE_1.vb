@@ -65,7 +65,7 @@ Partial Public NotInheritable Class PIA_6_5_QE_1  'DIALOG SCELTA CONFIGURAZIONE 
         If Opzione2.Checked = True Then SceltaRGE = "2"
         If Opzione3.Checked = True Then SceltaRGE = "3"
 
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Valvirex\Pia\QE_Contabilità")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Valvirex\Pia\QE_Contabilità").Close()
 
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Valvirex\Pia\QE_Contabilità", "QE_Contabilità", SceltaRGE)
 
