@@ -223,9 +223,9 @@ Module PIA_AGP
                 Exit Sub
             End If
 
-            nClassi = nLotti
-            ' ReDim takes an upper bound, so these arrays hold indices 0 to nLotti; index 0 stays
-            ' unused, and slots beyond the last group stay zero.
+            nClassi = PiaModuloRutine.ContaLeClassi(nLotti, Dati)
+            ' ReDim takes an upper bound, so these arrays hold indices 0 to the number of class
+            ' groups; index 0 stays unused.
             ReDim sClasse(nClassi)
             ReDim ClTotalMisura1(nClassi)
             ReDim ClTotalMisura2(nClassi)
@@ -282,12 +282,16 @@ Module PIA_AGP
             PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 1, Format(iCount3, "# - ") & "ONORARIO BASE A PERCENTUALE (art. 23-b Legge 143/49)", True)
             PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 5, "Percentuali da Tabella A del " & sDatoTesto(CShort(Tariffa)), True)
             'Primitivi e Variazioni Primitivi --> Determinazione percentuale da applicare
+            iCount2 = 0
             For iCount = 1 To nLotti
+                If Dati(iCount).Classe <> Dati(iCount - 1).Classe Then
+                    iCount2 += 1
+                End If
                 'PARAGRAFO/I
                 PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 5, Chr(96 + iCount) & " - CLASSE/CATEGORIA : " & Dati(iCount).Classe, True)
                 'In ClPercentuale(iCount) la percentuale corretta della classe/categoria specifica di tabella A
-                ParPercentuale = PiaModuloRutine.PercentualeDoppia(Dati(iCount).Classe, Tariffa, ClTotalMisura1(iCount), Importo2, Percentuale, PercentualeParametrica)
-                PiaModuloRutine.StampaPercentuali(ParPercentuale, Percentuale, PercentualeParametrica, Importo2, ClTotalMisura1(iCount), 9, " di Tabella A")
+                ParPercentuale = PiaModuloRutine.PercentualeDoppia(Dati(iCount).Classe, Tariffa, ClTotalMisura1(iCount2), Importo2, Percentuale, PercentualeParametrica)
+                PiaModuloRutine.StampaPercentuali(ParPercentuale, Percentuale, PercentualeParametrica, Importo2, ClTotalMisura1(iCount2), 9, " di Tabella A")
                 'Calcolo dell'onorario
                 If Not ParPercentuale Then
                     'In 1 Percentuale :
