@@ -463,6 +463,8 @@ Module PIA_COA
             FileClose(NomeFileUsato)
 
         Catch ey As Exception
+            ' A close after a failed write fails once more (the data not written), then closes the file.
+            Try : FileClose(NomeFileUsato) : Catch : FileClose(NomeFileUsato) : End Try
             PiaRutine_Segnalazioni.ErroreIO(6, "", ey.Message)
             Interrotto = True : Exit Sub
         End Try
@@ -774,7 +776,7 @@ Module PIA_COA
                     MaggiorazioneMO = 0#
                 End If
 
-                If (Maggiorazione1(1) + Maggiorazione1(2)) > 0 Then
+                If Maggiorazione1(nC) > 0 Then
                     Call ScriveONORARIO(-1, "Sommano : ", ImportoOnorario + MaggiorazioneCO + MaggiorazioneMO, -2, 0, 0, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
                 End If
 
@@ -896,6 +898,7 @@ Module PIA_COA
 
                             Stampa_Paragrafo(giFileOutput, 1, Format(S, "# -") & " ONORARIO PER REVISIONE TECNICO-CONTABILE", True)
 
+                            ImportoRevisione = 0#
                             If nPagineLM(nC) <> 0 Then
                                 Stampa_Paragrafo(giFileOutput, 5, "a) libretti delle misure e allegati", False)
                                 ImportoRevisione = ScriveONORARIO(9, "pagine n° ", nPagineLM(nC), 0, IM_V1, 7, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
