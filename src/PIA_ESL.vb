@@ -867,8 +867,8 @@ Module PIA_ESL
                 TracciaLinea(-1, -1)
                 ScriveONORARIO(-1, "Onorario Totale Fase Ideazione e Coord.", Onorario + CompensiAccessoriIdeazione, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, False, Nothing, True)
 
-                ' Each phase that computes the urgency surcharge reassigns OnorarioSpecialeUrgenza
-                ' rather than adding to it.
+                ' The ideation phase sets OnorarioSpecialeUrgenza and the design phase adds its
+                ' own share to it.
                 OnorarioSpecialeUrgenza = OnorarioPerSpecialeUrgenza(PercentualeDL, Onorario + CompensiAccessoriIdeazione, True, False, True, 0) ' maggiorazioni percentuale per urgenza
             End If
 
@@ -888,6 +888,7 @@ Module PIA_ESL
                         PercentualeDL += 1
                         Stampa_Paragrafo(giFileOutput, 5, Format(PercentualeDL, "# -") & " CLASSE/CATEGORIA : " & Dati(iLotto).Classe, True)
 
+                        Classe = iLotto
                         proge = PercentualeDoppia(Dati(iLotto).Classe, "", importo_lav_lav(iLotto), PercCollaudoTA_1_Classe, perc, rapp)
                         StampaPercentuali(proge, perc, rapp, 0, importo_lav_lav(iLotto), 9, "")
 
@@ -916,7 +917,7 @@ PassaAvantiPr:
 
                 TracciaLinea(-1, -1)
                 ScriveONORARIO(-1, "Onorario Totale Fase Progettuale", OnorarioProgettazione + CompensiAccessoriProgettazione, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, False, Nothing, True)
-                OnorarioSpecialeUrgenza = OnorarioPerSpecialeUrgenza(PercentualeDL, OnorarioProgettazione + CompensiAccessoriProgettazione, True, False, True, 0) ' maggiorazioni percentuale per urgenza
+                OnorarioSpecialeUrgenza += OnorarioPerSpecialeUrgenza(PercentualeDL, OnorarioProgettazione + CompensiAccessoriProgettazione, True, False, True, 0) ' maggiorazioni percentuale per urgenza
             End If
 
             'STAMPA Perizie di Variante ("PERIZIA")
@@ -933,6 +934,7 @@ PassaAvantiPr:
                         PercentualeDL += 1
                         Stampa_Paragrafo(giFileOutput, 5, Format(PercentualeDL, "# -") & " CLASSE/CATEGORIA : " & Dati(iLotto).Classe, True)
 
+                        Classe = iLotto
                         Select Case Perizia
                             Case "A"c
                                 If Dati(iLotto).N2 <> 0 Then ScriveIMPORTO(9, "Lavori suppletivi", Dati(iLotto).N2, 40, False, True)
@@ -1037,6 +1039,7 @@ PassaAvantiPr:
 
             If dlcoll Then
                 proge = False
+                PercentualeDL = 0
                 NumeroPrestazione += 1
                 Stampa_RigheVuote(giFileOutput, 1)
                 Stampa_Paragrafo(giFileOutput, 0, Format(NumeroPrestazione, "# - ") & "ONORARIO FASE DIREZIONE LAVORI", True)
@@ -1053,6 +1056,7 @@ PassaAvantiPr:
                         ' only the classes they print.
                         Stampa_Paragrafo(giFileOutput, 5, Format(iLotto, "# -") & " CLASSE/CATEGORIA : " & Dati(iLotto).Classe, True)
 
+                        Classe = iLotto
                         proge = PercentualeDoppia(Dati(iLotto).Classe, "", Importo_Pr_x_DL(iLotto), PercCollaudoTA_1_Classe, perc, rapp)
                         StampaPercentuali(proge, perc, rapp, 0, Importo_Pr_x_DL(iLotto), 9, "")
                         ' PercentualeDL goes in ByRef as Numero and advances once per priced part.
@@ -1094,6 +1098,7 @@ PassaAvantiDL:
                 iLotto += 1
                 'IMMETTI IMPORTO IN CONTABILITA'
                 If Dati(iLotto).B1 Then
+                    Classe = iLotto
                     ScriviSuFileDatiContabilita()
                 End If
             Next
@@ -1102,6 +1107,7 @@ PassaAvantiDL:
                 ' The handle opened in ScriviSuFileDatiContabilita must be closed, flushing its
                 ' records, before CalcolaEStampaOnorarioContabilità reads the file.
                 FileClose(bFileDiContabilita)
+                bFileDiContabilita = 0
 
                 NumeroPrestazione += 1
                 Stampa_RigheVuote(giFileOutput, 1)
@@ -1158,6 +1164,7 @@ PassaAvantiDL:
             End If
 
         Catch errGeneric As Exception
+            If bFileDiContabilita <> 0 Then FileClose(bFileDiContabilita) : bFileDiContabilita = 0
             ErroreCALCOLO(2, "", "")
             CalcoloEseguito = False
             Exit Sub
@@ -1173,8 +1180,8 @@ PassaAvantiDL:
             bFileDiContabilita = FreeFile()
             FileOpen(bFileDiContabilita, gsCartellaPia & "Contabilita.tmp", OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
         End If
-        ' Writes the record of Dati(Classe), where Classe is the module counter from the grouping
-        ' loop. The first field is the first character of the class, so an empty class throws
+        ' Writes the record of Dati(Classe), where Classe is the lot index set by the caller. The
+        ' first field is the first character of the class, so an empty class throws
         ' here.
         WriteLine(bFileDiContabilita, Dati(Classe).Classe.Substring(0, 1), "5", Dati(Classe).S9, Dati(Classe).N4)
 
@@ -1191,8 +1198,8 @@ PassaAvantiDL:
         ' Prices the preliminary phase with rows a and b of VAB and m, n, o1 to o5 of VAA, applied
         ' through ScriveONORARIO to Percentuale and Importo, and returns the sum. Columns come
         ' from Ideazione_Classe for the ideation phase, otherwise from Dati(Classe).Classe, where
-        ' Classe is the module counter left by the grouping loop in ESL_ONORARIO. That loop and
-        ' AssegnaValoriAliquote must have run first. Numero is shared by the caller across phases
+        ' Classe is the lot index set by the caller in ESL_ONORARIO. AssegnaValoriAliquote must
+        ' have run first. Numero is shared by the caller across phases
         ' and classes to letter the headings.
         Dim Aliquota As Double = 0
         Dim CalcoloBase As Boolean
@@ -1446,7 +1453,7 @@ PassaAvantiDL:
         Dim varaliq As Double
 
         ' With no DL amount or no DL letters nothing is priced and Numero is unchanged. The lot is
-        ' Dati(Classe), taken from the module counter, not from an index passed by the caller.
+        ' Dati(Classe), where the caller sets Classe to the lot being priced.
         If Dati(Classe).N4 = 0 OrElse
            (Dati(Classe).S7 = "" And Dati(Classe).S8 = "") Then Return 0
 
