@@ -613,8 +613,8 @@ Module PIA_GEO
                         iLotto += QuantiLotti(i)
                     End If
                     TotOnorarioDir += OnorarioDirClasse
-                    ' Holds only the current class's value, not a running total.
-                    ImportoDirClasseProgetto = OnorarioDirClasseProgetto
+                    ' Running total over all classes.
+                    ImportoDirClasseProgetto += OnorarioDirClasseProgetto
                     If (IncaricoParziale AndAlso Not PrestitoPar) Then
                         Stampa_Paragrafo(giFileOutput, 9, "- MAGGIORAZIONE PER INCARICO PARZIALE ( art. 18 )", True)
                         ' The 0.1 tolerance keeps rounding differences from printing the "works
@@ -623,7 +623,7 @@ Module PIA_GEO
                             Stampa_Paragrafo(giFileOutput, 11, "Onorario su Lavori non progettati : " & OnorarioDirClasseProgetto.ToString("N"), False)
                         End If
 
-                        ImportoMaggiorazDirParziale += ScriveONORARIO(11, "", 25, 102, ImportoDirClasseProgetto, -2, 0, 0, 0, 0, 0, 0,
+                        ImportoMaggiorazDirParziale += ScriveONORARIO(11, "", 25, 102, OnorarioDirClasseProgetto, -2, 0, 0, 0, 0, 0, 0,
                             False, False, Nothing, True)
                     End If
                 Next i
@@ -721,7 +721,7 @@ Module PIA_GEO
 
             '-----------------------------------
             ' Riporta in OnorarioParcella l'importo appena calcolato
-            OnorarioParcella = OnorarioProParziale + OnorarioPerParziale + OnorarioDirProParziale + ImportoTotProve
+            OnorarioParcella = OnorarioProParziale + OnorarioPerParziale + OnorarioDirProParziale + ImportoTotProve - (CAPro + CAPer + CADir)
 
             '-----------------------------------
             ' Senza onorario chiude regolarmente il file RTF e torna alla routine che ha invocato
