@@ -391,7 +391,7 @@ Module PIA_INC
             Commento = Commento & DescrizioneIC(i) & " "
         Next
 
-        StringaPrestazioni = Nothing
+        StringaPrestazioni = ""
         For i = 1 To NumPrestazIC
             If (Divisori(i) <> 0) Then
                 If Divisori(i) = 1 Then
@@ -403,7 +403,7 @@ Module PIA_INC
         Next i
 
         ' Drops the leading separator, so "+a+(1/2)c" becomes "a+(1/2)c".
-        If StringaPrestazioni.Substring(0, 1) = "+" Then StringaPrestazioni = StringaPrestazioni.Remove(0, 1)
+        If StringaPrestazioni.StartsWith("+") Then StringaPrestazioni = StringaPrestazioni.Remove(0, 1)
 
         ' Only the first NumPrestazIC slots are cleared here.
         For i = 1 To NumPrestazIC
