@@ -453,6 +453,17 @@ Module PIA_SIC
 
     End Function
 
+    Private Function GruppoLotto(ByVal Lotto As Integer) As Integer
+    ' Class group index of a lot, counted as in SIC_ONORARIO.
+    Dim i As Integer
+
+        GruppoLotto = 0
+        For i = 1 To Lotto
+            If Dati(i).Classe <> Dati(i - 1).Classe Then GruppoLotto += 1
+        Next i
+
+    End Function
+
     Private Function OnorarioFasiProgettuali(ByVal fase As Short) As Double
     Dim Doppia As Boolean
     Dim Prime As Double
@@ -489,7 +500,7 @@ Module PIA_SIC
                     PercLavoriFase2 = 0
                     ' Doppia True means the amount is split into two bands. The first Prime is
                     ' charged at PercLavoriFase3, and the rest at PercLavoriFase4.
-                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(Terzo).Classe, Dati(Terzo).Tariffa, tLavoriPercP(Terzo), Prime, PercLavoriFase3, PercLavoriFase4)
+                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(Terzo).Classe, Dati(Terzo).Tariffa, tLavoriPercP(GruppoLotto(Terzo)), Prime, PercLavoriFase3, PercLavoriFase4)
                     ' S3 holds 10 surcharge flags per phase. Phase f reads characters (f-1)*10+1
                     ' to f*10, so phase 4 reads characters 31-40. Each "1" adds 5%, and
                     ' "1100000000" gives 1.10.
@@ -511,7 +522,7 @@ Module PIA_SIC
                         If rc = 2 Then
                             Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 9, "- CLASSE/CATEGORIA : " & Dati(Terzo).Classe, True)
                             Call PiaModuloRutine.ScriveIMPORTO(11, "Lavori Progettati ", Dati(Terzo).N1, 30, False, True)
-                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, Prime, tLavoriPercP(Terzo), 11, " di Tabella A")
+                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, Prime, tLavoriPercP(GruppoLotto(Terzo)), 11, " di Tabella A")
                             Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 11, "Aliquota di base = " & sTronca(Aliquota, 4), False)
                             If Maggiorazioni <> 1 Then strTariffa = "Maggiorazioni = " & sTronca((Maggiorazioni - 1) * 100, 2) & "%" Else strTariffa = ""
                             If fase > 3 AndAlso Incrementi <> 1 Then strTariffa += "     Incrementi = " & sTronca((Incrementi - 1) * 100, 2) & "%" Else strTariffa += ""
@@ -520,7 +531,7 @@ Module PIA_SIC
 
                         'considero le maggiorazioni
                         If Maggiorazioni = 1 AndAlso Incrementi = 1 Then
-                            If Doppia Then
+                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
                                 PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
                                 PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
                             Else
@@ -528,7 +539,7 @@ Module PIA_SIC
                             End If
                         End If
                         If Maggiorazioni <> 1 AndAlso Incrementi = 1 Then
-                            If Doppia Then
+                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
                                 PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
                                 PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
                             Else
@@ -536,7 +547,7 @@ Module PIA_SIC
                             End If
                         End If
                         If Maggiorazioni = 1 AndAlso Incrementi <> 1 Then
-                            If Doppia Then
+                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
                                 PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
                                 PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
                             Else
@@ -544,7 +555,7 @@ Module PIA_SIC
                             End If
                         End If
                         If Maggiorazioni <> 1 AndAlso Incrementi <> 1 Then
-                            If Doppia Then
+                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
                                 PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
                                 PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
                             Else
@@ -601,10 +612,12 @@ Module PIA_SIC
             MinimaTariffa = Choose(fase, 206.58, 258.23, 258.23, 774.69, 1291.14)
 
             ' Here LavoriPercD collects the designed amounts (N1) and LavoriPercP the executed
-            ' ones (N4), as the names stand.
+            ' ones (N4) of the lots flagged for this phase, as the names stand.
             For Terzo = 1 To nLotti
-                LavoriPercD += Dati(Terzo).N1
-                LavoriPercP += Dati(Terzo).N4
+                If Mid$(Dati(Terzo).S1, fase, 1) = "1" Then
+                    LavoriPercD += Dati(Terzo).N1
+                    LavoriPercP += Dati(Terzo).N4
+                End If
             Next Terzo
 
             ' Same two-pass scheme as the design phases. The first pass totals the fee on executed
@@ -620,7 +633,7 @@ Module PIA_SIC
                 For Terzo = 1 To nLotti
                     PercLavoriFase2 = 0
 
-                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(Terzo).Classe, Dati(Terzo).Tariffa, tLavoriPercD(Terzo), Prime, PercLavoriFase3, PercLavoriFase4)
+                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(Terzo).Classe, Dati(Terzo).Tariffa, tLavoriPercD(GruppoLotto(Terzo)), Prime, PercLavoriFase3, PercLavoriFase4)
                     Maggiorazioni = 1 + PercentualePerMaggiorazioni(Mid$(Dati(Terzo).S3, 1 + (fase - 1) * 10, 10)) / 100
                     If fase = 5 Then
                         ' Increments apply here only to phase 5, which reads S5 characters 4-6.
@@ -633,7 +646,7 @@ Module PIA_SIC
                         If rc = 2 Then
                             Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 9, "- CLASSE/CATEGORIA : " & Dati(Terzo).Classe, True)
                             Call PiaModuloRutine.ScriveIMPORTO(11, "Lavori Eseguiti ", Dati(Terzo).N4, 30, False, True)
-                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, Prime, tLavoriPercD(Terzo), 11, " di Tabella A")
+                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, Prime, tLavoriPercD(GruppoLotto(Terzo)), 11, " di Tabella A")
                             Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 11, "Aliquota di base = " & sTronca(Aliquota, 4), False)
                             If Maggiorazioni <> 1 Then strTariffa = "Maggiorazioni = " & sTronca((Maggiorazioni - 1) * 100, 2) & "%" Else strTariffa = ""
                             If fase > 3 AndAlso Incrementi <> 1 Then strTariffa += "     Incrementi = " & sTronca((Incrementi - 1) * 100, 2) & "%" Else strTariffa += ""
@@ -776,7 +789,7 @@ Module PIA_SIC
             Else
                 Incrementi = 1
             End If
-            Doppia = PiaModuloRutine.PercentualeDoppia(Dati(i).Classe, Dati(i).Tariffa, tLavoriPercD(i), Prime, PercLavoriFase3, PercLavoriFase4)
+            Doppia = PiaModuloRutine.PercentualeDoppia(Dati(i).Classe, Dati(i).Tariffa, tLavoriPercD(GruppoLotto(i)), Prime, PercLavoriFase3, PercLavoriFase4)
             If Doppia AndAlso Dati(i).N1 > Prime Then
                 ' Same banded formula as the printed calculation. Example with factors 1: N1 =
                 ' 50,000, PercLavoriFase3 = 2, Aliquota = 0.25 gives 50,000 x 2 x 0.25 / 100 =
@@ -786,6 +799,7 @@ Module PIA_SIC
             Else
                 cnt = Dati(i).N1 * PercLavoriFase3 * Aliquota / 100 * Maggiorazioni * Incrementi
             End If
+            If Mid$(Dati(i).S1, Fase, 1) <> "1" Then cnt = 0
             ' The function name is the accumulator. It starts at 0, so with no lots the result is
             ' 0.
             OnorarioStimato += cnt
