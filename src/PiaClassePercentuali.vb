@@ -832,6 +832,7 @@ Public NotInheritable Class PiaClassePercentuali
                                 Input(Com, mP(i))
                                 Input(Com, vbNullString)
                             Next
+                            Exit For
                         Else
                             Input(Com, vbNullString)
                             Input(Com, vbNullString)
