@@ -136,6 +136,8 @@ Module PiaModulo412
                 mIncaricoParziale, mStratografico, Discrezione, AnnoF, MeseF)
             FileClose(gofFileOutput)
         Catch myEx As Exception
+            ' A close after a failed write fails once more (the data not written), then closes the file.
+            Try : FileClose(gofFileOutput) : Catch : FileClose(gofFileOutput) : End Try
             ErroreIO(6, "", myEx.Message)
             Interrotto = True : Exit Sub
         End Try
@@ -184,7 +186,6 @@ Module PiaModulo412
                         Scrivi_StringaeNumero(giFileOutput, 5, "Numero Impianti    n° ", nImpianti, 0, 50, 40)
                 Case 2
                     Stampa_Paragrafo(giFileOutput, 5, "Prestazione di mera sostituzione del generatore.", True)
-                    Stampa_Paragrafo(giFileOutput, 0, "Potenzialità al focolare watt " & sTronca(Focolare, -2).PadLeft(12))
                     Scrivi_StringaeNumero(giFileOutput, 5, "Potenzialità al focolare watt ", Focolare, -2, 50, 40)
             End Select
 
