@@ -205,7 +205,7 @@ Partial Module PiaModuloRutine
         ' The handle is kept in the module field. StampaIntestazione writes to the same field
         ' without opening it, so its caller must have opened the file first.
         giFileOutput = FreeFile()
-        If sDgnAreaLavoro.Substring(0, 1) = "A" Then
+        If sDgnAreaLavoro.StartsWith("A", StringComparison.Ordinal) Then
             sTitoloProfessionale = "dott. arch. "
         Else
             sTitoloProfessionale = "dott. ing. "
@@ -303,6 +303,8 @@ Partial Module PiaModuloRutine
             Call Finalizza_FileRTF(giFileOutput)
             FileClose(giFileOutput)
         Catch ex As Exception
+            ' A close after a failed write fails once more (the data not written), then closes the file.
+            Try : FileClose(giFileOutput) : Catch : FileClose(giFileOutput) : End Try
             Call Errore(1, "", "")
             Exit Sub
         End Try
