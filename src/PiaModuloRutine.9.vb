@@ -145,12 +145,12 @@ Partial Module PiaModuloRutine
             For i = 1 To UBound(VettoreDati)
                 With VettoreDati(i)
                     If .Classe = Classe Then
-                        If Assegna Then
+                        If Assegna AndAlso .N1 <> 0 Then
                             Tariffa = .Tariffa
                             Assegna = False
                         End If
-                        ' Tariffe compare as strings, so "10" sorts before "9". The first matching
-                        ' lot sets the starting tariff even if its N1 is 0. Later lots replace it
+                        ' Tariffe compare as strings, so "10" sorts before "9". Only lots with a
+                        ' nonzero N1 set the starting tariff. Later lots replace it
                         ' only when their N1 is nonzero.
                         If .N1 <> 0 AndAlso .Tariffa < Tariffa Then Tariffa = .Tariffa
                     End If
@@ -732,8 +732,8 @@ Partial Module PiaModuloRutine
         Dim strMod As String
 
         ' Spaces are removed from StringaEsplicativa one at a time, first occurrence first, until
-        ' text plus starting column is below 59.
-        Do While StrOrig.Length + ColonnaIniziale >= 59
+        ' text plus starting column is below 59 or no space is left.
+        Do While StrOrig.Length + ColonnaIniziale >= 59 AndAlso StringaEsplicativa.Contains(" ")
             StringaEsplicativa = Replace(StringaEsplicativa, " ", "", 1, 1, CompareMethod.Text)
             StrOrig = Striscia & StringaEsplicativa
         Loop
