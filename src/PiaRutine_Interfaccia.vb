@@ -203,21 +203,26 @@ Public NotInheritable Class PiaRutine_Interfaccia
         If Path = "" Then
             Result = ""
 
-            If SearchDir.GetFiles(searchFileName).Length > 0 Then
-                'file trovato
-                Path = SearchDir.FullName & "\" & searchFileName
-                Return Path
-            Else
-                Subdirs = SearchDir.GetDirectories("*")
-                For Each subDIr In Subdirs
-                    If Result = "" Then
-                        ' Recursive calls do not clear Path, so once any branch finds the file,
-                        ' the remaining siblings return that path without searching.
-                        Result = SearchFile(subDIr, searchFileName)
-                    End If
-                Next
-                Return Result
-            End If
+            Try
+                If SearchDir.GetFiles(searchFileName).Length > 0 Then
+                    'file trovato
+                    Path = SearchDir.FullName & "\" & searchFileName
+                    Return Path
+                Else
+                    Subdirs = SearchDir.GetDirectories("*")
+                    For Each subDIr In Subdirs
+                        If Result = "" Then
+                            ' Recursive calls do not clear Path, so once any branch finds the file,
+                            ' the remaining siblings return that path without searching.
+                            Result = SearchFile(subDIr, searchFileName)
+                        End If
+                    Next
+                    Return Result
+                End If
+            Catch ex As UnauthorizedAccessException
+                ' Cartella non leggibile dall'utente: la salto
+                Return ""
+            End Try
         Else
             Return Path
         End If
