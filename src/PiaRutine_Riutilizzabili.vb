@@ -50,7 +50,7 @@ Module PiaRutine_Riutilizzabili
         Dim BordoDelleFinestre As Single
         Dim NumeroSpaziIniziali As Integer
         Dim DimensioneDelSegnaposto As Integer = 12
-        Dim TipoCaratterePerStrumenti As String = "SegoeUI"
+        Dim TipoCaratterePerStrumenti As String = "Segoe UI"
         Dim AltezzaCaratterePerStrumenti As Single = 9
 
         LunghezzaTesto = LunghezzaStringa(pForm.Text, TipoCaratterePerStrumenti, AltezzaCaratterePerStrumenti)
@@ -291,7 +291,7 @@ Module PiaRutine_Riutilizzabili
         End Select
         If Simbolo <> " "c Then
             If Stringa.Length + ColonnaIniziale > ColonnaSimbolo Then
-                Stringa = Stringa.Substring(0, (ColonnaSimbolo - ColonnaIniziale) + 1)
+                Stringa = Stringa.Substring(0, ColonnaSimbolo - ColonnaIniziale)
             End If
         Else
             'Standard. Ma se capita un Conto di 91 caratteri ?? Prevedo un Controllo.
@@ -360,6 +360,7 @@ Module PiaRutine_Riutilizzabili
         ' column 35 and Stringa2 at column 44.
         Stringa3 = Numero.ToString("N" & NumeroDecimali.ToString("N0"))
         NumeroTotaleCarOCol = Stringa3.IndexOf(",")
+        If NumeroTotaleCarOCol = -1 Then NumeroTotaleCarOCol = CShort(Stringa3.Length)
         PosizioneNumero = PosizioneVirgola - NumeroTotaleCarOCol
         PrintLine(nFile, TAB(ColonnaIniziale), Stringa1, TAB(PosizioneNumero), Stringa3, TAB(PosizioneVirgola + NumeroDecimali + 2), Stringa2 & "\par")
 
@@ -367,21 +368,20 @@ Module PiaRutine_Riutilizzabili
 
     Public Function LunghezzaStringa(ByVal TestoDellaStringa As String, ByVal NomeDelFont As String, ByVal AltezzaDelFont As Single) As Single
 
-        Dim TalFontUsatoInStampa As Font
-        TalFontUsatoInStampa = New Font(NomeDelFont, AltezzaDelFont)
-        Dim Immagine As Bitmap
-        Immagine = New Bitmap(1, 1, Imaging.PixelFormat.Format32bppArgb)
+        Using TalFontUsatoInStampa As New Font(NomeDelFont, AltezzaDelFont)
+            'Dispose viene ereditato da IDisposable come parte della vostra bitmap oggetto. Protegge la 
+            ' memoria liberando la memoria che la bitmap usa
+            Using Immagine As New Bitmap(1, 1, Imaging.PixelFormat.Format32bppArgb)
 
-        'Creazione di un'oggetto Graphics
-        Dim graphics1 As Graphics = Graphics.FromImage(Immagine)
+                'Creazione di un'oggetto Graphics
+                Using graphics1 As Graphics = Graphics.FromImage(Immagine)
 
-        Dim str As SizeF = graphics1.MeasureString(TestoDellaStringa, TalFontUsatoInStampa)
+                    Dim str As SizeF = graphics1.MeasureString(TestoDellaStringa, TalFontUsatoInStampa)
 
-        'Dispose viene ereditato da IDisposable come parte della vostra bitmap oggetto. Protegge la 
-        ' memoria liberando la memoria che la bitmap usa
-        Immagine.Dispose()
-        graphics1.Dispose()
-        Return str.Width
+                    Return str.Width
+                End Using
+            End Using
+        End Using
 
     End Function
 
