@@ -705,6 +705,7 @@ Module PiaRutine_Segnalazioni
             ContenutoDiManuale = Process.Start(NomeVolumeHELP)
             ContenutoDiManuale.WaitForInputIdle()
             ContenutoDiManuale.WaitForExit()
+            ContenutoDiManuale.Dispose()
 
         Else
             ' Non-blocking path: the call returns at once and opens the volume at
