@@ -44,15 +44,15 @@ Public NotInheritable Class PIA_5_P_COA_1
 	End Sub
 
     Private Sub chkATERP_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkATERP.CheckStateChanged
-        If chk554.CheckState = System.Windows.Forms.CheckState.Checked Then
+        If chkATERP.CheckState = System.Windows.Forms.CheckState.Checked Then
             ' False converts to 0, which is CheckState.Unchecked.
-            chkATERP.CheckState = False
-            chkATERP.Enabled = False
-            chkCollaudatore.CheckState = False
-            chkCollaudatore.Enabled = False
-        Else
-            chkATERP.Enabled = True
+            chk554.CheckState = False
+            chk554.Enabled = False
             chkCollaudatore.Enabled = True
+        ElseIf chkCollaudatore.CheckState = System.Windows.Forms.CheckState.Checked Then
+            chk554.Enabled = False
+        Else
+            chk554.Enabled = True
         End If
     End Sub
 
