@@ -595,9 +595,9 @@ Segue:
                 Exit Function
             End If
         Else
-            ' D services are cleared only when both strings are set and B1 is true. When cleared,
+            ' D services are cleared when either string is set or B1 is true. When cleared,
             ' N7, S9 and B1 go back to the dialog defaults (0, "1", False).
-            If (mDati(mLotto).S7 + mDati(mLotto).S8 <> "") And mDati(mLotto).B1 Then
+            If (mDati(mLotto).S7 + mDati(mLotto).S8 <> "") Or mDati(mLotto).B1 Then
                 Attenzione(2, 2)
                 mDati(mLotto).S7 = ""
                 mDati(mLotto).S8 = ""
