@@ -513,7 +513,7 @@ Public NotInheritable Class PIA_5_P_GEO
         ' earlier values, apart from the services cleared during the checks.
         Riuscito = True
 
-        If Not DatiSchermataAccettabili() Then
+        If cboTariffa.Text = "" OrElse Not DatiSchermataAccettabili() Then
             Riuscito = False
             Exit Sub
         End If
@@ -658,12 +658,10 @@ Public NotInheritable Class PIA_5_P_GEO
                         End If
                     End If
                 Else
-                    If Val(mDati(mLotto).S4) <> 0 Then
-                        If mDati(mLotto).B1 = True Then
-                            Attenzione(2, 2)
-                            mDati(mLotto).S4 = ""
-                            mDati(mLotto).B1 = False
-                        End If
+                    If Val(mDati(mLotto).S4) <> 0 OrElse mDati(mLotto).B1 = True Then
+                        Attenzione(2, 2)
+                        mDati(mLotto).S4 = ""
+                        mDati(mLotto).B1 = False
                     End If
                 End If
             End If

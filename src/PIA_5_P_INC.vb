@@ -256,7 +256,7 @@ Public NotInheritable Class PIA_5_P_INC
 
     Private Sub INPUTDATILOTTO(ByRef Riuscito As Boolean)
         Riuscito = True
-        If DatiSchermataAccettabili() = False Then
+        If cboTariffa.Text = "" OrElse DatiSchermataAccettabili() = False Then
             Riuscito = False
             Exit Sub
         End If
