@@ -272,6 +272,12 @@ Public Class FinestraPrincipaleTest
     End Sub
 
     <Fact>
+    Public Sub Gadget_InteressiDiMora_DalPenultimoIntervallo()
+        ' 1-10 June 2025 at 2,40% (the last but one interval of CFTUS) and 11-20 June at 2,15%.
+        Assert.Equal({20, 2.27, Math.Floor(10000 * 0.02275 * 20 / 365 * 100) / 100}, Mora("MORA", #6/1/2025#, #6/20/2025#))
+    End Sub
+
+    <Fact>
     Public Sub Gadget_RivalutazioneMonetaria_SugliIndiciDiCFIND()
         ' June 1996 103,7 and January 2003 119,5 (CFIND).
         Dim Percentuale As Double = (119.5 / 103.7 - 1) * 100
