@@ -131,6 +131,89 @@ Public Class ParcellePDL_ESLTest
     End Sub
 
     <Fact>
+    Public Sub PDL_CompensiAccessoriUniciSuTutteLeFasi()
+        ' Varied works alone leave the variant amount equal to the design amount, so the accessory
+        ' fees are worked out once, at the end, on the fees of all phases.
+        Dim Dati As String = Programma.Nuova("PDL", Sub()
+                                                        Intestazione(Nothing)
+                                                        Finestre.Prevedi(Of PIA_5_P_PDL_1)(Sub(f)
+                                                                                               f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                                               f.N1.Valore = 200000
+                                                                                               f.PrestazioniLP.PerformClick()
+                                                                                               f.N3.Valore = 50000
+                                                                                               f.PrestazioniLV.PerformClick()
+                                                                                               f.N4.Valore = 180000
+                                                                                               f.PrestazioniLD.PerformClick()
+                                                                                               f.SUCCESSIVO.PerformClick()
+                                                                                               f.cmdPROCEDI.PerformClick()
+                                                                                           End Sub)
+                                                        For Volta As Integer = 1 To 3
+                                                            Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                        Next
+                                                        Certificato(False, New List(Of String))
+                                                    End Sub)
+        Assert.True(Finestre.TutteEseguite)
+        ' Design 9.544,70, variant 0,75 x 0,65 x 12,3620367% x 50.000,00 = 3.013,24, supervision 4.625,50.
+        Dim Rtf As String = Programma.Calcola("PDL", Dati)
+        Assert.Contains("17.183,44 x 29,94938659% =", Rtf)
+    End Sub
+
+    <Fact>
+    Public Sub PDL_LavoriDirettiAzzerati()
+        Dim Letto As New List(Of String)
+        ' The direct works amount goes back to zero after its services were chosen: they are dropped.
+        Programma.Nuova("PDL", Sub()
+                                   Intestazione(Nothing)
+                                   Finestre.Prevedi(Of PIA_5_P_PDL_1)(Sub(f)
+                                                                          f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                          f.N1.Valore = 200000
+                                                                          f.PrestazioniLP.PerformClick()
+                                                                          f.N4.Valore = 180000
+                                                                          f.PrestazioniLD.PerformClick()
+                                                                          f.N4.Valore = 0
+                                                                          f.SUCCESSIVO.PerformClick()
+                                                                          Letto.Add(f.NumeroLotti & " " & f(1).S4)
+                                                                          f.cmdABBANDONA.PerformClick()
+                                                                      End Sub)
+                                   Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                   Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                               End Sub, Salva:=False)
+        Assert.True(Finestre.TutteEseguite)
+        Assert.Equal({"1 "}, Letto.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub PDL_PeriodoSottoQuelliDellaClasse()
+        Dim Letto As New List(Of String)
+        ' Lot 1: class I/c designed under tariff 1987. Lot 2 goes to III/a, tariff 1976, and back to
+        ' I/c, whose list starts at 1987: no period is selected, and the lot is not accepted.
+        Programma.Nuova("PDL", Sub()
+                                   Intestazione(Nothing)
+                                   Finestre.Prevedi(Of PIA_5_P_PDL_1)(Sub(f)
+                                                                          f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                          f.N1.Valore = 200000
+                                                                          f.PrestazioniLP.PerformClick()
+                                                                          f.SUCCESSIVO.PerformClick()
+                                                                          f.ClasseCategoria1.ClasseCategoria = "3/a"
+                                                                          f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("3")
+                                                                          f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                          f.N4.Valore = 100000
+                                                                          f.PrestazioniLD.PerformClick()
+                                                                          f.SUCCESSIVO.PerformClick()
+                                                                          Letto.Add(f.cboTariffa.Text & "|" & f.lblLOTTO.Text & " " & f.NumeroLotti)
+                                                                          f.cmdABBANDONA.PerformClick()
+                                                                      End Sub)
+                                   Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                   Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f)
+                                                                                f.Prestazione_PDL_g.Checked = True
+                                                                                f.cmdOK.PerformClick()
+                                                                            End Sub)
+                               End Sub, Salva:=False)
+        Assert.True(Finestre.TutteEseguite)
+        Assert.Equal({"|LOTTO n° 2 1"}, Letto.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ESL_NuovaSalvataRiapertaECalcolata()
         Dim Letto As New List(Of String)
         Dim Servizi As Action(Of PIA_5_C_Prestazioni) = Sub(f)
@@ -161,7 +244,7 @@ Public Class ParcellePDL_ESLTest
                                                                                            End Sub)
                                                         Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Servizi)
                                                         Certificato(False, Letto)
-                                                    End Sub)
+                                                    End Sub, Complementari:=Sub(f) f.BoxUrgenza.Valore = 10)
         Assert.True(Finestre.TutteEseguite)
         Assert.Equal("LOTTO n° 2 False", Letto(1))
 
@@ -187,9 +270,92 @@ Public Class ParcellePDL_ESLTest
         Dim Rtf As String = Programma.Calcola("ESL", Dati)
         ' Class I/c: 0,09 (a) x 9,25782497% x 300.000,00 = 2.499,61 and 0,23 (c) x ... = 6.387,89; the
         ' ideation phase on 300.000,00 of class 1/a gives 1.752,99 + 4.479,86; accessory fees of the
-        ' D.M. 2001 at 29,92032801% on each phase, 1.864,88 and 2.659,16.
+        ' D.M. 2001 at 29,92032801% on each phase, 1.864,88 and 2.659,16; the 10% urgency surcharge of
+        ' each phase, 809,77 and 1.154,66, both in the total.
         Assert.Contains("0,09 x 9,25782497% x 300.000,00 =              €      2.499,61", Rtf)
         Assert.Contains("Onorario Totale per PROGETTAZIONE €      8.887,50", Rtf)
-        Assert.Equal(1752.99 + 4479.86 + 2499.61 + 6387.89 + 1864.88 + 2659.16, Programma.Importo(Rtf, "TOTALE (Onorari e Compensi)"), 2)
+        Assert.Equal(1752.99 + 4479.86 + 2499.61 + 6387.89 + 1864.88 + 2659.16 + 809.77 + 1154.66, Programma.Importo(Rtf, "TOTALE (Onorari e Compensi)"), 2)
+    End Sub
+
+    <Fact>
+    Public Sub ESL_LavoriDirettiAzzerati()
+        Dim Letto As New List(Of String)
+        ' The direct works amount goes back to zero after its services were chosen: they are dropped.
+        Programma.Nuova("ESL", Sub()
+                                   Intestazione(Nothing)
+                                   Finestre.Prevedi(Of PIA_5_P_ESL_2)(Sub(f) f.cmdOK.PerformClick())
+                                   Finestre.Prevedi(Of PIA_5_P_ESL_1)(Sub(f)
+                                                                          f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                          f.N1.Valore = 300000
+                                                                          f.PrestazioniLP.PerformClick()
+                                                                          f.N4.Valore = 100000
+                                                                          f.PrestazioniLD.PerformClick()
+                                                                          f.N4.Valore = 0
+                                                                          f.SUCCESSIVO.PerformClick()
+                                                                          Letto.Add(f.NumeroLotti & " " & f(1).S7)
+                                                                          f.cmdABBANDONA.PerformClick()
+                                                                      End Sub)
+                                   Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f)
+                                                                                f.Prestazione_ESL_a.Checked = True
+                                                                                f.cmdOK.PerformClick()
+                                                                            End Sub)
+                                   Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f)
+                                                                                f.Prestazione_ESL_l.Checked = True
+                                                                                f.cmdOK.PerformClick()
+                                                                            End Sub)
+                               End Sub, Salva:=False)
+        Assert.True(Finestre.TutteEseguite)
+        Assert.Equal({"1 "}, Letto.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ESL_LottiDiClassiDiverse()
+        Dim Progetto As Action(Of PIA_5_C_Prestazioni) = Sub(f)
+                                                             f.Prestazione_ESL_a.Checked = True
+                                                             f.Prestazione_ESL_c.Checked = True
+                                                             f.cmdOK.PerformClick()
+                                                         End Sub
+        Dim Direzione As Action(Of PIA_5_C_Prestazioni) = Sub(f)
+                                                              f.Prestazione_ESL_l.Checked = True
+                                                              f.PrestazioneContabilità.Checked = True
+                                                              f.cmdOK.PerformClick()
+                                                          End Sub
+        ' Lot 1 class I/c (rate column 1), lot 2 class III/a (column 6): design, works supervision
+        ' and accounting on both, a variant on lot 1.
+        Dim Dati As String = Programma.Nuova("ESL", Sub()
+                                                        Intestazione(Nothing)
+                                                        Finestre.Prevedi(Of PIA_5_P_ESL_2)(Sub(f) f.cmdOK.PerformClick())
+                                                        Finestre.Prevedi(Of PIA_5_P_ESL_1)(Sub(f)
+                                                                                               f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                                               f.N1.Valore = 300000
+                                                                                               f.PrestazioniLP.PerformClick()
+                                                                                               f.N2.Valore = 50000
+                                                                                               f.PrestazioniLS.PerformClick()
+                                                                                               f.N4.Valore = 200000
+                                                                                               f.PrestazioniLD.PerformClick()
+                                                                                               f.SUCCESSIVO.PerformClick()
+                                                                                               f.ClasseCategoria1.ClasseCategoria = "3/a"
+                                                                                               f.N1.Valore = 100000
+                                                                                               f.PrestazioniLP.PerformClick()
+                                                                                               f.N4.Valore = 100000
+                                                                                               f.PrestazioniLD.PerformClick()
+                                                                                               f.SUCCESSIVO.PerformClick()
+                                                                                               f.cmdPROCEDI.PerformClick()
+                                                                                           End Sub)
+                                                        For Each Azione In {Progetto, Progetto, Direzione, Progetto, Direzione}
+                                                            Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Azione)
+                                                        Next
+                                                        Certificato(False, New List(Of String))
+                                                    End Sub)
+        Assert.True(Finestre.TutteEseguite)
+
+        ' Each lot is priced with its own class's rates and amounts (column 1 for I/c; supervision
+        ' 0,32 x 8,89992766% x 200.000,00 = 5.695,95 and 0,32 x 10,4463573% x 100.000,00 = 3.342,83),
+        ' and each accounting record is its own lot's: 200.000,00 of class I, 100.000,00 of class III.
+        Dim Rtf As String = Programma.Calcola("ESL", Dati)
+        Assert.Contains("0,23 x 9,25782497% x 300.000,00 =              €      6.387,89", Rtf)
+        Assert.Contains("0,75 x 0,23 x 15,3954787% x 50.000,00 =        €      1.327,86", Rtf)
+        Assert.Contains("Onorario Totale per DIREZIONE LAVORI €      9.038,78", Rtf)
+        Assert.Contains("TOTALI             300.000,00       3.075,53", Rtf)
     End Sub
 End Class
