@@ -144,6 +144,67 @@ Public Class ParcellePES_SIC_INFTest
     End Sub
 
     <Fact>
+    Public Sub INF_CompensiAccessoriDiFaseContatiUnaVolta()
+        ' class 1: 100.000,00 designed, 200.000,00 directed, the services the form proposes; the
+        ' two totals differ, so each phase prints its accessory fees inside its own total
+        Dim Salvato As String = Programma.Nuova("INF", Sub()
+                                                           Programma.Intestazione()
+                                                           Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_P_INF)(Sub(f)
+                                                                                                f.N1.Valore = 100000
+                                                                                                f.PrestazioniLP.PerformClick()
+                                                                                                f.N4.Valore = 200000
+                                                                                                f.PrestazioniLD.PerformClick()
+                                                                                                f.SUCCESSIVO.PerformClick()
+                                                                                                f.cmdPROCEDI.PerformClick()
+                                                                                            End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_C_ScelteVarie)(Sub(f) f.cmdOK.PerformClick())
+                                                       End Sub)
+        Dim Testo As String = Programma.Calcola("INF", Salvato)
+        ' 3.591,00 + 1.076,52 accessory fees, 4.074,85 + 1.220,39: the closing total counts the
+        ' accessory fees once.
+        Assert.Equal(4667.52, Programma.Importo(Testo, "Onorario Fase Progettuale"), 2)
+        Assert.Equal(5295.24, Programma.Importo(Testo, "Onorario Fase Direzione Lavori"), 2)
+        Assert.Equal(4667.52 + 5295.24, Programma.Importo(Testo, "TOTALE (Onorari e Compensi)"), 2)
+    End Sub
+
+    <Fact>
+    Public Sub INF_LottoSenzaLavoriProgettatiNonRipeteLaDirezioneDelPrecedente()
+        ' A second period in CFINF.PIA, with the same rows. Class 1: lot 1 in period 1 designs
+        ' and directs 100.000,00; lot 2 in period 2 directs 50.000,00 without designed works,
+        ' so it has no direction fee of its own.
+        Dim Righe As List(Of String) = File.ReadAllLines(Programma.Cartella & "CFINF.PIA").ToList()
+        Righe(1) = """2001 dal 01/01/2001"",""periodo di esempio"""
+        Righe.AddRange(Righe.Skip(5).Take(4).ToList())
+        File.WriteAllLines(Programma.Cartella & "CFINF.PIA", Righe)
+        Dim Salvato As String = Programma.Nuova("INF", Sub()
+                                                           Programma.Intestazione()
+                                                           Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_P_INF)(Sub(f)
+                                                                                                f.N1.Valore = 100000
+                                                                                                f.PrestazioniLP.PerformClick()
+                                                                                                f.N4.Valore = 100000
+                                                                                                f.PrestazioniLD.PerformClick()
+                                                                                                f.SUCCESSIVO.PerformClick()
+                                                                                                f.cboTariffa.SelectedIndex = 1
+                                                                                                f.N4.Valore = 50000
+                                                                                                f.PrestazioniLD.PerformClick()
+                                                                                                f.SUCCESSIVO.PerformClick()
+                                                                                                f.cmdPROCEDI.PerformClick()
+                                                                                            End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_C_ScelteVarie)(Sub(f) f.cmdOK.PerformClick())
+                                                       End Sub)
+        Dim Testo As String = Programma.Calcola("INF", Salvato)
+        ' Lot 1 only: 0,38 x 5,57679889% (at 150.000,00) x 100.000,00, and its accessory fees.
+        Assert.Equal(2119.18 + 634.98, Programma.Importo(Testo, "Onorario Fase Direzione Lavori"), 2)
+    End Sub
+
+    <Fact>
     Public Sub INF_LottoDiAltraClasseSenzaPrestazioniNelLottoPrecedente()
         Dim Letto As New List(Of String)
         ' Lot 1, class 1, has design works only: its variant works box has no services ("").
