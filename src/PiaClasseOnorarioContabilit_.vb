@@ -8,7 +8,7 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
     Private mNumeroLotti As Integer
     ''' <summary>
     ''' Only slots 1 to NumeroLotti are read, and slot 0 is never used. NumeroLotti must not exceed
-    ''' 20, because Ftarili and Colibi are also sized 20.
+    ''' 20, because CorrettivoTipologia and CorrettivoClasse are also sized 20.
     ''' </summary>
     Private mLotti(20) As LottoContabile
     Private mCalcolo_su_ImportoTotale As Boolean
@@ -67,22 +67,22 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
         '-------------------------------------------------------------------------------------
         ' ELENCO DELLE VARIABILI
         '
-        ' Colibi = Correttivo Classe Contabile
+        ' CorrettivoClasse = Correttivo Classe Contabile
         ' Fasce = Array della Fasce di onorario
-        ' Fosculti = Tabella delle Fasce percentuali
+        ' PercentualiFasce = Tabella delle Fasce percentuali
         ' Tariffa = Fattore Moltiplicativo di Tariffa
         ' IndScaglio = Indice di Scaglione
 
-        Dim Colibi(), Fasce() As Double
-        Dim Fosculti() As Double
-        Dim Diferenza, Errore As Double
+        Dim CorrettivoClasse(), Fasce() As Double
+        Dim PercentualiFasce() As Double
+        Dim Diferenza, GiàPagato As Double
         Dim Indici_scaglione() As Double
-        Dim Ftarili() As Double
-        Dim Errore_Lotto1, Errore_Lotto2 As Double
-        Dim IndScaglio, Indscagl_1, Indscagl_2, Indscagl_x, Indscagl_y As Integer
+        Dim CorrettivoTipologia() As Double
+        Dim GiàPagatoClasse1, GiàPagatoAltreClassi As Double
+        Dim IndScaglio, Indscagl_1, Indscagl_2, ScaglioneClasse1, ScaglioneAltreClassi As Integer
         Dim Indlot As Integer
-        Dim Imporoli As Double
-        Dim Tparii, Tparis As Double
+        Dim ImportoProgressivo As Double
+        Dim ImportoClasse1, ImportoAltreClassi As Double
         Dim Onorario_Parziale, Onorario_Totale As Double
         Dim Tariffa As Double
         Dim Testo, Stringa As String
@@ -94,19 +94,19 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
 
         'Valori di Tabella delle Fasce percentuali (Cfr. Pag. 64) decreto 127/00
         '
-        Fosculti = New Double() {0.0#, 0.966, 0.8855, 0.805, 0.644, 0.5635, 0.5635}
+        PercentualiFasce = New Double() {0.0#, 0.966, 0.8855, 0.805, 0.644, 0.5635, 0.5635}
 
         '
         'Variabili di controllo
         Tariffa = 0.0#
         ReDim Indici_scaglione(6)
         Diferenza = 0.0#
-        Imporoli = 0.0#
-        Errore = 0.0#
-        Tparii = 0.0# : Tparis = 0.0#
-        Errore_Lotto1 = 0.0# : Errore_Lotto2 = 0.0#
-        ReDim Ftarili(20)
-        ReDim Colibi(20)
+        ImportoProgressivo = 0.0#
+        GiàPagato = 0.0#
+        ImportoClasse1 = 0.0# : ImportoAltreClassi = 0.0#
+        GiàPagatoClasse1 = 0.0# : GiàPagatoAltreClassi = 0.0#
+        ReDim CorrettivoTipologia(20)
+        ReDim CorrettivoClasse(20)
         Onorario_Parziale = 0.0# : Onorario_Totale = 0.0#
         Testo = ""
 
@@ -116,15 +116,15 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                 ' parts and reached bands. Each group climbs the bands independently.
                 For Indlot = 1 To mNumeroLotti
                     If mLotti(Indlot).ClasseContabile = "1" Then
-                        Tparii += mLotti(Indlot).Importo
-                        Imporoli = Tparii
-                        Errore = Errore_Lotto1
-                        Indscagl_2 = Indscagl_x
+                        ImportoClasse1 += mLotti(Indlot).Importo
+                        ImportoProgressivo = ImportoClasse1
+                        GiàPagato = GiàPagatoClasse1
+                        Indscagl_2 = ScaglioneClasse1
                     Else
-                        Tparis += mLotti(Indlot).Importo
-                        Imporoli = Tparis
-                        Errore = Errore_Lotto2
-                        Indscagl_2 = Indscagl_y
+                        ImportoAltreClassi += mLotti(Indlot).Importo
+                        ImportoProgressivo = ImportoAltreClassi
+                        GiàPagato = GiàPagatoAltreClassi
+                        Indscagl_2 = ScaglioneAltreClassi
                     End If
 
                     ' Only tariff "5" can reach band 5. Other tariffs stop at band 4, so
@@ -132,7 +132,7 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                     ' for each lot, since the other class's lots climb their own bands.
                     IndScaglio = 0
                     If mLotti(Indlot).Tariffa = "5" Then
-                        Select Case Imporoli
+                        Select Case ImportoProgressivo
                             Case Is >= Fasce(5)
                                 IndScaglio = 5
                             Case Is >= Fasce(4)
@@ -145,7 +145,7 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                                 IndScaglio = 1
                         End Select
                     Else
-                        Select Case Imporoli
+                        Select Case ImportoProgressivo
                             Case Is >= Fasce(4)
                                 IndScaglio = 4
                             Case Is >= Fasce(3)
@@ -176,44 +176,44 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                     ' zero.
                     Select Case mLotti(Indlot).TipologiaLavori
                         Case "1"
-                            Ftarili(Indlot) = 1.0#
+                            CorrettivoTipologia(Indlot) = 1.0#
                         Case "2"
-                            Ftarili(Indlot) = 1.2
+                            CorrettivoTipologia(Indlot) = 1.2
                         Case "3"
-                            Ftarili(Indlot) = 1.1
+                            CorrettivoTipologia(Indlot) = 1.1
                         Case "4"
-                            Ftarili(Indlot) = 1.4
+                            CorrettivoTipologia(Indlot) = 1.4
                     End Select
 
                     ' Any class other than "1" or "2" gets a coefficient of 0 and pays nothing.
                     Select Case mLotti(Indlot).ClasseContabile
                         Case "1"
-                            Colibi(Indlot) = 1.0#
+                            CorrettivoClasse(Indlot) = 1.0#
                         Case "2"
-                            Colibi(Indlot) = 0.7
+                            CorrettivoClasse(Indlot) = 0.7
                     End Select
 
                     For Indscagl_1 = 1 To 5
-                        Indici_scaglione(Indscagl_1) = Tronca(Fosculti(Indscagl_1) * Tariffa, 5, "")
+                        Indici_scaglione(Indscagl_1) = Tronca(PercentualiFasce(Indscagl_1) * Tariffa, 5, "")
                     Next Indscagl_1
                     ' Above the top band the rate always uses factor 1.587, whatever the tariff:
                     ' 0.5635 × 1.587 = 0.8942745 before Tronca.
-                    Indici_scaglione(6) = Tronca(Fosculti(6) * 1.587, 5, "")
+                    Indici_scaglione(6) = Tronca(PercentualiFasce(6) * 1.587, 5, "")
 
-                    ' Charges each band newly completed by this lot. Errore is the part of the
+                    ' Charges each band newly completed by this lot. GiàPagato is the part of the
                     ' first such band that earlier lots already paid.
                     For Indscagl_1 = Indscagl_2 + 1 To IndScaglio
-                        Diferenza = Fasce(Indscagl_1) - Fasce(Indscagl_1 - 1) - Errore
-                        If Fasce(Indscagl_1) - Fasce(Indscagl_1 - 1) - Errore > 0 Then
-                            Onorario_Parziale = Colibi(Indlot) * Ftarili(Indlot) * Indici_scaglione(Indscagl_1) * Diferenza / 100
+                        Diferenza = Fasce(Indscagl_1) - Fasce(Indscagl_1 - 1) - GiàPagato
+                        If Fasce(Indscagl_1) - Fasce(Indscagl_1 - 1) - GiàPagato > 0 Then
+                            Onorario_Parziale = CorrettivoClasse(Indlot) * CorrettivoTipologia(Indlot) * Indici_scaglione(Indscagl_1) * Diferenza / 100
                             Testo = Testo & "  " & mLotti(Indlot).ClasseContabile & "        " & CStr(Indscagl_1) & "   " & _
-                                sTronca(Indici_scaglione(Indscagl_1), -5) & "% x    " & sTronca(Colibi(Indlot), -2) & "    x    " & _
-                                sTronca(Ftarili(Indlot), -2) & "    x" & Space(15 - sTronca(Diferenza, -2).Length) & _
+                                sTronca(Indici_scaglione(Indscagl_1), -5) & "% x    " & sTronca(CorrettivoClasse(Indlot), -2) & "    x    " & _
+                                sTronca(CorrettivoTipologia(Indlot), -2) & "    x" & Space(15 - sTronca(Diferenza, -2).Length) & _
                                 sTronca(Diferenza, -2) & " = " & Space(12 - sTronca(Onorario_Parziale, -2).Length) & _
                                 sTronca(Onorario_Parziale, -2) & vbLf
                             ' The amount already paid reduces only the first completed band, so it
                             ' is cleared after use.
-                            Errore = 0.0#
+                            GiàPagato = 0.0#
                             Onorario_Totale += Onorario_Parziale
                         End If
                     Next Indscagl_1
@@ -221,34 +221,34 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                     Indscagl_2 = IndScaglio
                     ' The part above the highest completed band is charged at the next band's
                     ' rate. It is recorded as already paid so the next lot does not bill it again.
-                    If Imporoli - Fasce(IndScaglio) - Errore > 0 Then
-                        Onorario_Parziale = Colibi(Indlot) * Ftarili(Indlot) * Indici_scaglione(IndScaglio + 1) * (Imporoli - Fasce(IndScaglio) - Errore) / 100
+                    If ImportoProgressivo - Fasce(IndScaglio) - GiàPagato > 0 Then
+                        Onorario_Parziale = CorrettivoClasse(Indlot) * CorrettivoTipologia(Indlot) * Indici_scaglione(IndScaglio + 1) * (ImportoProgressivo - Fasce(IndScaglio) - GiàPagato) / 100
                         Testo = Testo & "  " & mLotti(Indlot).ClasseContabile & "        " & CStr(Indscagl_1) & "   " & _
-                            sTronca(Indici_scaglione(IndScaglio + 1), -5) & "% x    " & sTronca(Colibi(Indlot), -2) & "    x    " & _
-                            sTronca(Ftarili(Indlot), -2) & "    x" & Space(15 - sTronca(Imporoli - Fasce(IndScaglio) - Errore, -2).Length) & _
-                            sTronca(Imporoli - Fasce(IndScaglio) - Errore, -2) & " = " & Space(12 - sTronca(Onorario_Parziale, -2).Length) & _
+                            sTronca(Indici_scaglione(IndScaglio + 1), -5) & "% x    " & sTronca(CorrettivoClasse(Indlot), -2) & "    x    " & _
+                            sTronca(CorrettivoTipologia(Indlot), -2) & "    x" & Space(15 - sTronca(ImportoProgressivo - Fasce(IndScaglio) - GiàPagato, -2).Length) & _
+                            sTronca(ImportoProgressivo - Fasce(IndScaglio) - GiàPagato, -2) & " = " & Space(12 - sTronca(Onorario_Parziale, -2).Length) & _
                             sTronca(Onorario_Parziale, -2) & vbLf
                         Onorario_Totale += Onorario_Parziale
                     End If
                     ' The class keeps its reached band and the part of the next band already
                     ' paid, which is 0 when the lot ends exactly on a band limit.
                     If mLotti(Indlot).ClasseContabile = "1" Then
-                        Errore_Lotto1 = Imporoli - Fasce(IndScaglio)
-                        Indscagl_x = Indscagl_2
+                        GiàPagatoClasse1 = ImportoProgressivo - Fasce(IndScaglio)
+                        ScaglioneClasse1 = Indscagl_2
                     Else
-                        Errore_Lotto2 = Imporoli - Fasce(IndScaglio)
-                        Indscagl_y = Indscagl_2
+                        GiàPagatoAltreClassi = ImportoProgressivo - Fasce(IndScaglio)
+                        ScaglioneAltreClassi = Indscagl_2
                     End If
                 Next Indlot
                 ' The TOTALI row shows the sum of both classes.
-                Imporoli = Tparii + Tparis
+                ImportoProgressivo = ImportoClasse1 + ImportoAltreClassi
 
             Case True
                 For Indlot = 1 To mNumeroLotti
-                    Imporoli += mLotti(Indlot).Importo
+                    ImportoProgressivo += mLotti(Indlot).Importo
 
                     If mLotti(Indlot).Tariffa = "5" Then
-                        Select Case Imporoli
+                        Select Case ImportoProgressivo
                             Case Is >= Fasce(5)
                                 IndScaglio = 5
                             Case Is >= Fasce(4)
@@ -261,7 +261,7 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
                                 IndScaglio = 1
                         End Select
                     Else
-                        Select Case Imporoli
+                        Select Case ImportoProgressivo
                             Case Is >= Fasce(4)
                                 IndScaglio = 4
                             Case Is >= Fasce(3)
@@ -288,55 +288,55 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
 
                     Select Case mLotti(Indlot).TipologiaLavori
                         Case "1"
-                            Ftarili(Indlot) = 1.0#
+                            CorrettivoTipologia(Indlot) = 1.0#
                         Case "2"
-                            Ftarili(Indlot) = 1.2
+                            CorrettivoTipologia(Indlot) = 1.2
                         Case "3"
-                            Ftarili(Indlot) = 1.1
+                            CorrettivoTipologia(Indlot) = 1.1
                         Case "4"
-                            Ftarili(Indlot) = 1.4
+                            CorrettivoTipologia(Indlot) = 1.4
                     End Select
 
                     Select Case mLotti(Indlot).ClasseContabile
                         Case "1"
-                            Colibi(Indlot) = 1.0#
+                            CorrettivoClasse(Indlot) = 1.0#
                         Case "2"
-                            Colibi(Indlot) = 0.7
+                            CorrettivoClasse(Indlot) = 0.7
                     End Select
 
                     For Indscagl_1 = 1 To 5
-                        Indici_scaglione(Indscagl_1) = Tronca(Fosculti(Indscagl_1) * Tariffa, 5, "")
+                        Indici_scaglione(Indscagl_1) = Tronca(PercentualiFasce(Indscagl_1) * Tariffa, 5, "")
                     Next Indscagl_1
-                    Indici_scaglione(6) = Tronca(Fosculti(6) * 1.587, 5, "")
+                    Indici_scaglione(6) = Tronca(PercentualiFasce(6) * 1.587, 5, "")
 
                     ' Example with lots of 1000 and 3000. Lot 1 pays 1000 at rate 1 and leaves
-                    ' Errore = 1000. Lot 2 completes band 1 with 2582.28 - 1000 = 1582.28 at rate
+                    ' GiàPagato = 1000. Lot 2 completes band 1 with 2582.28 - 1000 = 1582.28 at rate
                     ' 1, then pays 4000 - 2582.28 = 1417.72 at rate 2.
                     For Indscagl_1 = Indscagl_2 + 1 To IndScaglio
-                        Diferenza = Fasce(Indscagl_1) - Fasce(Indscagl_1 - 1) - Errore
+                        Diferenza = Fasce(Indscagl_1) - Fasce(Indscagl_1 - 1) - GiàPagato
                         If Diferenza > 0 Then
-                            Onorario_Parziale = Colibi(Indlot) * Ftarili(Indlot) * Indici_scaglione(Indscagl_1) * Diferenza / 100
+                            Onorario_Parziale = CorrettivoClasse(Indlot) * CorrettivoTipologia(Indlot) * Indici_scaglione(Indscagl_1) * Diferenza / 100
                             Testo = Testo & "  " & mLotti(Indlot).ClasseContabile & "        " & CStr(Indscagl_1) & "   " & _
-                                sTronca(Indici_scaglione(Indscagl_1), -5) & "% x    " & sTronca(Colibi(Indlot), -2) & "    x    " & _
-                                sTronca(Ftarili(Indlot), -2) & "    x" & Space(15 - sTronca(Diferenza, -2).Length) & _
+                                sTronca(Indici_scaglione(Indscagl_1), -5) & "% x    " & sTronca(CorrettivoClasse(Indlot), -2) & "    x    " & _
+                                sTronca(CorrettivoTipologia(Indlot), -2) & "    x" & Space(15 - sTronca(Diferenza, -2).Length) & _
                                 sTronca(Diferenza, -2) & " = " & Space(12 - sTronca(Onorario_Parziale, -2).Length) & _
                                 sTronca(Onorario_Parziale, -2) & vbLf
-                            Errore = 0.0#
+                            GiàPagato = 0.0#
                             Onorario_Totale += Onorario_Parziale
                         End If
                     Next Indscagl_1
 
                     Indscagl_2 = IndScaglio
-                    If Imporoli - Fasce(IndScaglio) - Errore > 0 Then
-                        Onorario_Parziale = Colibi(Indlot) * Ftarili(Indlot) * Indici_scaglione(IndScaglio + 1) * (Imporoli - Fasce(IndScaglio) - Errore) / 100
+                    If ImportoProgressivo - Fasce(IndScaglio) - GiàPagato > 0 Then
+                        Onorario_Parziale = CorrettivoClasse(Indlot) * CorrettivoTipologia(Indlot) * Indici_scaglione(IndScaglio + 1) * (ImportoProgressivo - Fasce(IndScaglio) - GiàPagato) / 100
                         Testo = Testo & "  " & mLotti(Indlot).ClasseContabile & "        " & CStr(Indscagl_1) & "   " & _
-                            sTronca(Indici_scaglione(IndScaglio + 1), -5) & "% x    " & sTronca(Colibi(Indlot), -2) & "    x    " & _
-                            sTronca(Ftarili(Indlot), -2) & "    x" & Space(15 - sTronca(Imporoli - Fasce(IndScaglio) - Errore, -2).Length) & _
-                            sTronca(Imporoli - Fasce(IndScaglio) - Errore, -2) & " = " & Space(12 - sTronca(Onorario_Parziale, -2).Length) & _
+                            sTronca(Indici_scaglione(IndScaglio + 1), -5) & "% x    " & sTronca(CorrettivoClasse(Indlot), -2) & "    x    " & _
+                            sTronca(CorrettivoTipologia(Indlot), -2) & "    x" & Space(15 - sTronca(ImportoProgressivo - Fasce(IndScaglio) - GiàPagato, -2).Length) & _
+                            sTronca(ImportoProgressivo - Fasce(IndScaglio) - GiàPagato, -2) & " = " & Space(12 - sTronca(Onorario_Parziale, -2).Length) & _
                             sTronca(Onorario_Parziale, -2) & vbLf
                         ' This is stored only when there is a positive remainder. A lot that ends
-                        ' exactly on a band limit leaves Errore at 0.
-                        Errore = Imporoli - Fasce(IndScaglio)
+                        ' exactly on a band limit leaves GiàPagato at 0.
+                        GiàPagato = ImportoProgressivo - Fasce(IndScaglio)
                         Onorario_Totale += Onorario_Parziale
                     End If
                 Next Indlot
@@ -348,7 +348,7 @@ Public NotInheritable Class PiaClasseOnorarioContabilità
         mTestoContabilità &= Testo
         mTestoContabilità &= "---------------------------------------------------------------------------------" & vbLf
         mTestoContabilità = mTestoContabilità & Space(37) & "TOTALI  " & Space(6)
-        ImportoForm = sTronca(Imporoli, -2)
+        ImportoForm = sTronca(ImportoProgressivo, -2)
         Stringa = sTronca(Onorario_Totale, -2)
         ' Space throws on a negative count, so a formatted amount longer than 15 characters, or a
         ' fee longer than 12, raises an error here.

@@ -4,7 +4,7 @@ Imports LORLANO
 ''' Onorario per misure e contabilità (Tabella E): the form CALCOLI a VIDEO > ONORARIO CONTABILITÀ
 ''' LAVORI and the engine it shares with the fee note routine CalcolaEStampaOnorarioContabilità
 ''' (whose fee note is checked through an INF parcel, ParcellePES_SIC_INFTest).
-''' Band rates are the class's Fosculti times the tariff factor (1.9044 for tariff 5), cut to five
+''' Band rates are the class's PercentualiFasce times the tariff factor (1.9044 for tariff 5), cut to five
 ''' decimals: band 1 1.83965%, band 2 1.68634%, band 3 1.53304%, band 4 1.22643%; class 2 x 0.7.
 ''' Each line's fee is cut to cents.
 ''' </summary>
