@@ -260,7 +260,7 @@ Errore:
     ''' pass True.
     ''' </summary>
     Public Sub PDL_ONORARIO(Optional ByRef OnorarioParcella As Double = 0, Optional ByRef CompensiAccessoriParcella As Double = 0, Optional ByRef CalcoloEseguito As Boolean = True)
-        Dim VaciCateg() As String
+        Dim NomiDM() As String
         Dim Lotto As Integer
         Dim Classi As Integer
         Dim NumeroParagrafo As Integer
@@ -352,7 +352,7 @@ Errore:
         Dim Massimale As Double
 
 
-        ReDim VaciCateg(5)
+        ReDim NomiDM(5)
         ' The temp file is removed before the error trap is set, so a failed delete is not handled
         ' by Fine. Because it is removed first, finding it later shows that a lot of this run has
         ' the accounting flag.
@@ -362,11 +362,11 @@ Errore:
         On Error GoTo Fine
 
         ' Indexed 1 to 5 by the lot tariff. Index 0 is unused.
-        VaciCateg(1) = "D.M. 25-febbraio-1965"
-        VaciCateg(2) = "D.M. 18-novembre-1971"
-        VaciCateg(3) = "D.M. 13-aprile-1976"
-        VaciCateg(4) = "D.M. 29-giugno-1981"
-        VaciCateg(5) = "D.M. 11-giugno-1987"
+        NomiDM(1) = "D.M. 25-febbraio-1965"
+        NomiDM(2) = "D.M. 18-novembre-1971"
+        NomiDM(3) = "D.M. 13-aprile-1976"
+        NomiDM(4) = "D.M. 29-giugno-1981"
+        NomiDM(5) = "D.M. 11-giugno-1987"
         'Leggere i Dati della Parcella
         If Not LeggeDatiParcella() Then
             CalcoloEseguito = False
@@ -520,7 +520,7 @@ Errore:
         For iLotti = 1 To Classi
             EsecTOT += CampoIncaricoDiDA(iLotti)
         Next iLotti
-        ' Tariffs index VaciCateg, so they must lie between 1 and 5. A larger value raises into
+        ' Tariffs index NomiDM, so they must lie between 1 and 5. A larger value raises into
         ' the Fine handler.
         TariffaMax = 1
         For Lotto = 1 To nLotti
@@ -574,7 +574,7 @@ Errore:
                         ' nothing.
                         If Dati(Lotto).N1 Then
                             If AliquotaDellePrestazioniSvolte(ClasseCategoria(iLotti), "PROGETTAZIONE", Dati(Lotto).S1, Nothing, 0) Then
-                                Stampa_Paragrafo(giFileOutput, 9, "TARIFFA : " & Trim(VaciCateg(CShort(Dati(Lotto).Tariffa))), True)
+                                Stampa_Paragrafo(giFileOutput, 9, "TARIFFA : " & Trim(NomiDM(CShort(Dati(Lotto).Tariffa))), True)
                                 Importo = Importo + OnorarioDelLotto_PRO(ClasseCategoria(iLotti), Dati(Lotto).Tariffa, SommaComplementariPRO(iLotti), Dati(Lotto).S1, Dati(Lotto).N1, 1)
                             End If
                         End If
@@ -635,7 +635,7 @@ Errore:
                         Lotto = Lotto + 1
                         ' The sum of N2 and N3 converts to True when non-zero.
                         If Dati(Lotto).N2 + Dati(Lotto).N3 Then
-                            Stampa_Paragrafo(giFileOutput, 9, "Tariffa " & Trim(VaciCateg(CShort(Dati(Lotto).Tariffa))), True)
+                            Stampa_Paragrafo(giFileOutput, 9, "Tariffa " & Trim(NomiDM(CShort(Dati(Lotto).Tariffa))), True)
                             Select Case Perizia
                                 Case "A"c
                                     If Dati(Lotto).N2 Then ScriveIMPORTO(9, "Lavori suppletivi", Dati(Lotto).N2, 40, False, True)
@@ -734,7 +734,7 @@ Errore:
                         Lotto = Lotto + 1
                         If Dati(Lotto).N1 Then
                             If AliquotaDellePrestazioniSvolte(ClasseCategoria(iLotti), "ESECUZIONE", Dati(Lotto).S4, Nothing, 0) Then
-                                Stampa_Paragrafo(giFileOutput, 9, "TARIFFA : " & Trim(VaciCateg(CShort(Dati(Lotto).Tariffa))), True)
+                                Stampa_Paragrafo(giFileOutput, 9, "TARIFFA : " & Trim(NomiDM(CShort(Dati(Lotto).Tariffa))), True)
                                 Importo = OnorarioDelLotto_DIR(ClasseCategoria(iLotti), Dati(Lotto).Tariffa, OnorarioProgettuale(iLotti), Dati(Lotto).S4, Dati(Lotto).N4, TotaleVarIciclo, TotRimborsoTotale)
                                 Massimale = OnorarioDelLotto_DIRPRO(ClasseCategoria(iLotti), Dati(Lotto).Tariffa, OnorarioProgettuale(iLotti), Dati(Lotto).S4, Dati(Lotto).N4, TotaleVarIciclo - Dati(Lotto).N4, SommaComplementariPRO(iLotti))
                             End If
@@ -858,7 +858,7 @@ Errore:
                 ImportoCertificatoRE = "Tabella C (senza riparto)"
                 ' One table covers the whole job: the highest tariff of any lot and the total
                 ' works to execute, without splitting by class.
-                ImportoCertificatoRE = ImportoCertificatoRE & " del " & VaciCateg(TariffaMax)
+                ImportoCertificatoRE = ImportoCertificatoRE & " del " & NomiDM(TariffaMax)
                 Stampa_Paragrafo(giFileOutput, 5, ImportoCertificatoRE, False)
                 PiaModuloRutine.CollaudoAmministrativo(TariffaMax, EsecTOT, ImportoOnorario, 1)
                 ' A non-zero gacRidTabC cuts the fee by that percentage, e.g. 1,000 with 20

@@ -380,39 +380,39 @@ Module PIAModuloRutineRTF
     ''' </summary>
     Public Sub Scrivi_RigaTabulata(ByVal nFile As Integer, ByVal Stringa1 As String, ByVal Stringa2 As String, ByVal Stringa3 As String, ByVal Stringa4 As String, ByVal Stringa5 As String, ByVal Tab1 As Single, ByVal Tab2 As Single, ByVal Tab3 As Single, ByVal Tab4 As Single, ByVal Tab5 As Single)
         Dim stringa As String
-        Dim narghetto As Integer
+        Dim PosizioneTab As Integer
 
         stringa = "{"
         'allineamento a sinistra
         stringa = stringa & "\tql"
 
         If Stringa1 <> "" Then
-            narghetto = Tab1 * 567
-            stringa = stringa & "\tx" & narghetto
+            PosizioneTab = Tab1 * 567
+            stringa = stringa & "\tx" & PosizioneTab
             stringa = stringa & "\tab " & Stringa1
         End If
 
         If Stringa2 <> "" Then
-            narghetto = Tab2 * 567
-            stringa = stringa & "\tx" & narghetto
+            PosizioneTab = Tab2 * 567
+            stringa = stringa & "\tx" & PosizioneTab
             stringa = stringa & "\tab " & Stringa2
         End If
 
         If Stringa3 <> "" Then
-            narghetto = Tab3 * 567
-            stringa = stringa & "\tx" & narghetto
+            PosizioneTab = Tab3 * 567
+            stringa = stringa & "\tx" & PosizioneTab
             stringa = stringa & "\tab " & Stringa3
         End If
 
         If Stringa4 <> "" Then
-            narghetto = Tab4 * 567
-            stringa = stringa & "\tx" & narghetto
+            PosizioneTab = Tab4 * 567
+            stringa = stringa & "\tx" & PosizioneTab
             stringa = stringa & "\tab " & Stringa4
         End If
 
         If Stringa5 <> "" Then
-            narghetto = Tab5 * 567
-            stringa = stringa & "\tx" & narghetto
+            PosizioneTab = Tab5 * 567
+            stringa = stringa & "\tx" & PosizioneTab
             stringa = stringa & "\tab " & Stringa5
         End If
 

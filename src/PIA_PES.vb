@@ -178,12 +178,12 @@ Module PIA_PES
         Dim Cont1 As Integer, Cont2 As Integer
         Dim OnorarioPrestazioniProfessionali As Double
         Dim ContATT As Integer, IdClasse As Integer
-        Dim Nut As Double, NumeroRighe As Integer
+        Dim OnorarioLotto As Double, NumeroRighe As Integer
         Dim CorrispettivoProgetto As Double
         Dim SommaImporti As Double, ImportoI As Double, ImportoF As Double
         Dim Percentuale1 As Double, Percentuale2 As Double, ImportoSeparatore As Double
         Dim ImportoBase As Double
-        Dim VuoraClasse() As String
+        Dim ClassiDistinte() As String
         Dim GruppoArray() As Integer, CorrispettivoArray() As Double
         Dim TotaleGruppoArray() As Double, Totale As Double
         Dim CorrispettivoClasseArray() As Double
@@ -206,19 +206,19 @@ Module PIA_PES
 
             ' SSGEPSN/RFPSN individua le classi e crea un array contente le classi senza duplicazione e  
             ' NumeroRighe = numero di classi differenti
-            'VuoraClasse() = array che contiene le varie classi senza duplicazione
+            'ClassiDistinte() = array che contiene le varie classi senza duplicazione
             'GruppoArray() = array che contiene il numero di variabili di ogni classe 
-            ' GruppoArray(1)=2, vuol dire 2 variabili per la classe VuoraClasse(1) ('E.20')
+            ' GruppoArray(1)=2, vuol dire 2 variabili per la classe ClassiDistinte(1) ('E.20')
             'CorrispettivoArray() = array che contiene la somma dei corrispettivi delle prestazioni di ogni classe
             ' la somma delle prime tre colonne (non la 4°)
             NumeroRighe = ContaLeClassi(nLotti, Dati)
-            ReDim VuoraClasse(NumeroRighe)
+            ReDim ClassiDistinte(NumeroRighe)
             ReDim GruppoArray(NumeroRighe)
             ReDim CorrispettivoArray(NumeroRighe)
             ReDim TotaleGruppoArray(NumeroRighe)
             ReDim CorrispettivoClasseArray(NumeroRighe)
             Contatore = 0
-            'mi prendo le prime VuoraClasse() e contemporaneamente mi vado 
+            'mi prendo le prime ClassiDistinte() e contemporaneamente mi vado 
             'a contare il numero di variabili di ogni classe
             For IdClasse = 1 To nLotti
                 ' A new group starts only when the class differs from the previous lot's class.
@@ -234,7 +234,7 @@ Module PIA_PES
                 ' percentages.
                 CorrispettivoArray(Contatore) += Dati(IdClasse).N1 + Dati(IdClasse).N2 + Dati(IdClasse).N3
                 TotaleGruppoArray(Contatore) = 0
-                VuoraClasse(Contatore) = Dati(IdClasse).Classe
+                ClassiDistinte(Contatore) = Dati(IdClasse).Classe
             Next IdClasse
 
             'Compone titolo della parcella e intestazioni della tabella riepilogativa --------------
@@ -257,7 +257,7 @@ Module PIA_PES
             End If
             '--********************************************
             'tracciamento delle colonne
-            StampaDatiClassi(VuoraClasse, CorrispettivoArray, Nothing, Nothing, TotaleGruppoArray, Nothing, "C"c, Nothing, "NORMALE", Nothing, Nothing, False, Nothing)
+            StampaDatiClassi(ClassiDistinte, CorrispettivoArray, Nothing, Nothing, TotaleGruppoArray, Nothing, "C"c, Nothing, "NORMALE", Nothing, Nothing, False, Nothing)
 
             'Inserimento nel paragrafo parcella dei compensi del DM Interno
             StampaIntestazioneOnorari("", "")
@@ -278,7 +278,7 @@ Module PIA_PES
                 SommaImporti = 0
                 For Cont2 = 1 To GruppoArray(IdClasse)
                     Cont1 = Cont1 + 1
-                    Nut = 0 : OnorarioSotto = 0 : OnorarioSopra = 0
+                    OnorarioLotto = 0 : OnorarioSotto = 0 : OnorarioSopra = 0
 
                     ' The lot heading is printed only when the lot has at least one non-zero
                     ' amount.
@@ -309,7 +309,7 @@ Module PIA_PES
                     ' A True result means the class has a threshold: Percentuale1 applies below
                     ' ImportoBase and Percentuale2 above it. With False, only Percentuale1 is
                     ' used.
-                    ImportoHaPercentuale1 = PercentualeDoppiaTabellaF(VuoraClasse(IdClasse), Dati(Cont1).Tariffa, CorrispettivoClasseArray(IdClasse), ImportoBase, Percentuale1, Percentuale2)
+                    ImportoHaPercentuale1 = PercentualeDoppiaTabellaF(ClassiDistinte(IdClasse), Dati(Cont1).Tariffa, CorrispettivoClasseArray(IdClasse), ImportoBase, Percentuale1, Percentuale2)
                     If Not ImportoHaPercentuale1 Then Call StampaPercentuali(ImportoHaPercentuale1, Percentuale1, Percentuale2, ImportoBase, CorrispettivoClasseArray(IdClasse), 9, "di Tab. F")
 
                     '---------------------------------------------------------------------------
@@ -322,17 +322,17 @@ Module PIA_PES
                             SommaImporti = SommaImporti + Dati(Cont1).N3
                             ' Surcharges enter as multipliers 1 + percent/100. For example, N6 =
                             ' 10 gives 1.10.
-                            Nut = Nut + ScriveONORARIO(9, "", 2, 0, Percentuale1, 30, Dati(Cont1).N3, -2, 1 + Dati(Cont1).N6 / 100, -2, 1 + Dati(Cont1).N9 / 100, -2, False, False, Nothing, True)
+                            OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", 2, 0, Percentuale1, 30, Dati(Cont1).N3, -2, 1 + Dati(Cont1).N6 / 100, -2, 1 + Dati(Cont1).N9 / 100, -2, False, False, Nothing, True)
                         End If
                         If Dati(Cont1).N2 <> 0 Then
                             ContATT = ContATT + 1
                             SommaImporti = SommaImporti + Dati(Cont1).N2
-                            Nut = Nut + ScriveONORARIO(9, "", Percentuale1, 30, Dati(Cont1).N2, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
+                            OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", Percentuale1, 30, Dati(Cont1).N2, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
                         End If
                         If Dati(Cont1).N1 <> 0 Then
                             ContATT = ContATT + 1
                             SommaImporti = SommaImporti + Dati(Cont1).N1
-                            Nut = Nut + ScriveONORARIO(9, "", 0.5, -2, Percentuale1, 30, Dati(Cont1).N1, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
+                            OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", 0.5, -2, Percentuale1, 30, Dati(Cont1).N1, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
                         End If
                     ElseIf ImportoHaPercentuale1 = True Then
 
@@ -345,7 +345,7 @@ Module PIA_PES
                             ' the threshold stays entirely at Percentuale1.
                             If ImportoI >= ImportoBase Then
                                 ContATT = ContATT + 1
-                                Nut = Nut + ScriveONORARIO(9, "", 2, 0, Percentuale2, 30, Dati(Cont1).N3, -2, 1 + Dati(Cont1).N6 / 100, -2, 1 + Dati(Cont1).N9 / 100, -2, False, False, Nothing, True)
+                                OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", 2, 0, Percentuale2, 30, Dati(Cont1).N3, -2, 1 + Dati(Cont1).N6 / 100, -2, 1 + Dati(Cont1).N9 / 100, -2, False, False, Nothing, True)
                             ElseIf SommaImporti + Dati(Cont1).N3 > ImportoBase Then
                                 ContATT = ContATT + 1
                                 ' Worked example of the split: ImportoBase 100000, SommaImporti
@@ -358,11 +358,11 @@ Module PIA_PES
                                 ' Within a class, at most one amount can straddle the threshold,
                                 ' because afterwards SommaImporti is at or above ImportoBase. So
                                 ' OnorarioSotto and OnorarioSopra, which are reset per lot, are
-                                ' added to Nut only once.
-                                Nut = Nut + OnorarioSotto + OnorarioSopra
+                                ' added to OnorarioLotto only once.
+                                OnorarioLotto = OnorarioLotto + OnorarioSotto + OnorarioSopra
                             Else
                                 ContATT = ContATT + 1
-                                Nut = Nut + ScriveONORARIO(9, "", 2, 0, Percentuale1, 30, Dati(Cont1).N3, -2, 1 + Dati(Cont1).N6 / 100, -2, 1 + Dati(Cont1).N9 / 100, -2, False, False, Nothing, True)
+                                OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", 2, 0, Percentuale1, 30, Dati(Cont1).N3, -2, 1 + Dati(Cont1).N6 / 100, -2, 1 + Dati(Cont1).N9 / 100, -2, False, False, Nothing, True)
                             End If
                             ' The running sum must be updated after pricing, so that the next
                             ' amount is compared against what precedes it.
@@ -372,17 +372,17 @@ Module PIA_PES
                             ImportoI = SommaImporti
                             If ImportoI >= ImportoBase Then
                                 ContATT = ContATT + 1
-                                Nut = Nut + ScriveONORARIO(9, "", Percentuale2, 30, Dati(Cont1).N2, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
+                                OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", Percentuale2, 30, Dati(Cont1).N2, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
                             ElseIf SommaImporti + Dati(Cont1).N2 > ImportoBase Then
                                 ImportoSeparatore = ImportoBase - SommaImporti
                                 ImportoF = SommaImporti + Dati(Cont1).N2 - ImportoBase
                                 ContATT = ContATT + 1
                                 OnorarioSotto = OnorarioSotto + ScriveONORARIO(9, "", Percentuale1, 30, ImportoSeparatore, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
                                 OnorarioSopra = OnorarioSopra + ScriveONORARIO(9, "", Percentuale2, 30, ImportoF, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
-                                Nut = Nut + OnorarioSotto + OnorarioSopra
+                                OnorarioLotto = OnorarioLotto + OnorarioSotto + OnorarioSopra
                             Else
                                 ContATT = ContATT + 1
-                                Nut = Nut + ScriveONORARIO(9, "", Percentuale1, 30, Dati(Cont1).N2, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
+                                OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", Percentuale1, 30, Dati(Cont1).N2, -2, 1 + Dati(Cont1).N5 / 100, -2, 1 + Dati(Cont1).N8 / 100, -2, 0, 0, False, False, Nothing, True)
                             End If
                             SommaImporti = SommaImporti + Dati(Cont1).N2
                         End If
@@ -390,22 +390,22 @@ Module PIA_PES
                             ImportoI = SommaImporti
                             If ImportoI >= ImportoBase Then
                                 ContATT = ContATT + 1
-                                Nut = Nut + ScriveONORARIO(9, "", 0.5, -2, Percentuale2, 30, Dati(Cont1).N1, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
+                                OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", 0.5, -2, Percentuale2, 30, Dati(Cont1).N1, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
                             ElseIf SommaImporti + Dati(Cont1).N1 > ImportoBase Then
                                 ContATT = ContATT + 1
                                 ImportoSeparatore = ImportoBase - SommaImporti
                                 ImportoF = SommaImporti + Dati(Cont1).N1 - ImportoBase
                                 OnorarioSotto = OnorarioSotto + ScriveONORARIO(9, "", 0.5, -2, Percentuale1, 30, ImportoSeparatore, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
                                 OnorarioSopra = OnorarioSopra + ScriveONORARIO(9, "", 0.5, -2, Percentuale2, 30, ImportoF, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
-                                Nut = Nut + OnorarioSotto + OnorarioSopra
+                                OnorarioLotto = OnorarioLotto + OnorarioSotto + OnorarioSopra
                             Else
                                 ContATT = ContATT + 1
-                                Nut = Nut + ScriveONORARIO(9, "", 0.5, -2, Percentuale1, 30, Dati(Cont1).N1, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
+                                OnorarioLotto = OnorarioLotto + ScriveONORARIO(9, "", 0.5, -2, Percentuale1, 30, Dati(Cont1).N1, -2, 1 + Dati(Cont1).N4 / 100, -2, 1 + Dati(Cont1).N7 / 100, -2, False, False, Nothing, True)
                             End If
                             SommaImporti = SommaImporti + Dati(Cont1).N1
                         End If
                     End If
-                    OnorarioPrestazioniProfessionali = OnorarioPrestazioniProfessionali + Nut
+                    OnorarioPrestazioniProfessionali = OnorarioPrestazioniProfessionali + OnorarioLotto
                 Next Cont2
             Next IdClasse
 
