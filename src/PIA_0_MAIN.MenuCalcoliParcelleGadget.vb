@@ -531,23 +531,23 @@ Partial Public NotInheritable Class PIA_0_MAIN
     Private Sub Menu6_1_vs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu6_1_vs.Click
         Dim NomeFirFile As String = ""
         Dim NomeFilePDF As String = ""
-        Dim lanciaDittaComp As Boolean
+        Dim LetteraGenerata As Boolean
 
 
-        Dim xEntePub As Integer
+        Dim NumeroFile As Integer
 
         Dim nomeUtente As String = ""
         ' FreeFile gives the next unused file number. The Catch closes the same number before
         ' leaving, so an error after opening does not keep UTENTE.PER held.
-        xEntePub = FreeFile()
+        NumeroFile = FreeFile()
         Try
-            FileOpen(xEntePub, gsCartellaPia & "UTENTE.PER", OpenMode.Input)
+            FileOpen(NumeroFile, gsCartellaPia & "UTENTE.PER", OpenMode.Input)
             ' Input reads only the first field of UTENTE.PER. The check below ignores case, so
             ' "ente", "Ente" and "ENTE" all block the letter.
-            Input(xEntePub, nomeUtente)
-            FileClose(xEntePub)
+            Input(NumeroFile, nomeUtente)
+            FileClose(NumeroFile)
         Catch ex As Exception
-            FileClose(xEntePub)
+            FileClose(NumeroFile)
             ErroreIO(1, "UTENTE.PER", ex.Message)
             Exit Sub
         End Try
@@ -567,13 +567,13 @@ Partial Public NotInheritable Class PIA_0_MAIN
         ' An empty name is taken as no file chosen. The flag stays False, no letter is generated
         ' and the editor is not started.
         If NomeFirFile = "" Then
-            lanciaDittaComp = False
+            LetteraGenerata = False
         Else
             ' GeneraLetteraTrasmissione receives the chosen LTO file, the PDF name and the flag.
             ' The editor below is started only if the flag is True after this call.
-            GeneraLetteraTrasmissione(NomeFirFile, NomeFilePDF, lanciaDittaComp)
+            GeneraLetteraTrasmissione(NomeFirFile, NomeFilePDF, LetteraGenerata)
         End If
-        If lanciaDittaComp = True Then
+        If LetteraGenerata = True Then
             ' The PDF path is wrapped in Chr(34) quotes so a path with spaces reaches the editor
             ' as one argument. Shell returns without waiting for the editor to close.
             Shell(gsEDITOR & " " & Chr(34) & NomeFilePDF & Chr(34), AppWinStyle.NormalFocus)

@@ -480,7 +480,7 @@ Public NotInheritable Class PIA_3_5_CriteriCalcolo
             g_cont_ImportoCongiunto = False
         End If
 
-        Dim Sic As Integer
+        Dim NumeroFile As Integer
         ' The default of No lets the save go ahead unless the question below is asked and answered
         ' Yes.
         Dim risposta As DialogResult = DialogResult.No
@@ -517,33 +517,33 @@ Public NotInheritable Class PIA_3_5_CriteriCalcolo
 
         ' The line order and field count below define the CRITERI.PER layout. Whatever reads it
         ' back must read the same fields in the same order.
-        Sic = FreeFile()
+        NumeroFile = FreeFile()
         Try
             ' Output mode replaces any existing file. gsCartellaPia is concatenated directly, so
             ' it must already end with a path separator.
-            FileOpen(Sic, gsCartellaPia & "CRITERI.PER", OpenMode.Output)
-            WriteLine(Sic, gcaTipoDiPercentuale, gcaResidenzaCollaudatore, gcaPercentualeAssegnata)
-            WriteLine(Sic, gccNDecimaliPercentuali, gcaNDecimali, gccIncaricoParzialeConCA, gccSorveglianzaConCA, gccProveGEOConCA)
-            WriteLine(Sic, gcsParereOrdine, gcsTassaParerePF, gcsTassaParerePP, gcsPresidenteOrdine)
-            WriteLine(Sic, gcsAggiunte, gcsINARCASSA, gcsINPS, gcsIVA, gcsTassaOrdine, gcsPercentualeINARCASSA, gcsPercentualeINPS, gcsPercentualeIVA)
+            FileOpen(NumeroFile, gsCartellaPia & "CRITERI.PER", OpenMode.Output)
+            WriteLine(NumeroFile, gcaTipoDiPercentuale, gcaResidenzaCollaudatore, gcaPercentualeAssegnata)
+            WriteLine(NumeroFile, gccNDecimaliPercentuali, gcaNDecimali, gccIncaricoParzialeConCA, gccSorveglianzaConCA, gccProveGEOConCA)
+            WriteLine(NumeroFile, gcsParereOrdine, gcsTassaParerePF, gcsTassaParerePP, gcsPresidenteOrdine)
+            WriteLine(NumeroFile, gcsAggiunte, gcsINARCASSA, gcsINPS, gcsIVA, gcsTassaOrdine, gcsPercentualeINARCASSA, gcsPercentualeINPS, gcsPercentualeIVA)
             ' gcpPerizie is not edited in this dialog. It is written back with its current value
             ' to keep the record complete.
-            WriteLine(Sic, gcpPerizie, gcaImportoCalcoloCA)
-            WriteLine(Sic, gacRidTabC)
-            WriteLine(Sic, gcsPrestazioniParziali)
-            WriteLine(Sic, gacAdeguamentoSuOnorarioTotale)
+            WriteLine(NumeroFile, gcpPerizie, gcaImportoCalcoloCA)
+            WriteLine(NumeroFile, gacRidTabC)
+            WriteLine(NumeroFile, gcsPrestazioniParziali)
+            WriteLine(NumeroFile, gacAdeguamentoSuOnorarioTotale)
             ' g_cont_MaggsuTutto is not edited in this dialog either. It is written so the
             ' following lines keep their positions.
-            WriteLine(Sic, g_cont_MaggsuTutto)
-            WriteLine(Sic, g_cont_ImportoCongiunto)
-            WriteLine(Sic, gcc143_Rilievo_su_esistente)
-            WriteLine(Sic, gcc143_Piano_manutenzione)
-            FileClose(Sic)
+            WriteLine(NumeroFile, g_cont_MaggsuTutto)
+            WriteLine(NumeroFile, g_cont_ImportoCongiunto)
+            WriteLine(NumeroFile, gcc143_Rilievo_su_esistente)
+            WriteLine(NumeroFile, gcc143_Piano_manutenzione)
+            FileClose(NumeroFile)
 
         Catch ex As Exception
             ' Exit Sub leaves the form open, so the user can press PROCEDI again.
             ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(Sic) : Catch : FileClose(Sic) : End Try
+            Try : FileClose(NumeroFile) : Catch : FileClose(NumeroFile) : End Try
             ErroreIO(5, "CRITERI.PER", ex.Message)
             Exit Sub
         End Try

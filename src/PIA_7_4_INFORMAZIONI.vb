@@ -14,7 +14,7 @@ Public Class PIA_7_4_INFORMAZIONI
     ''' <summary>
     ''' Wired by Handles; renaming Sito_Valvirex requires updating this clause.
     ''' </summary>
-    Private Sub LinkAlSitp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Sito_Valvirex.LinkClicked
+    Private Sub LinkAlSito(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Sito_Valvirex.LinkClicked
         VisitaSito(Sito_Valvirex)
     End Sub
 End Class

@@ -156,8 +156,8 @@ Module PiaModulo412
             Optional ByRef CalcoloEseguito As Boolean = True)
 
         Dim Inc As Double
-        Dim mmm As Double
-        Dim mmS As Double
+        Dim ImportoPerSpese As Double
+        Dim MaggiorazioneStratigrafica As Double
         Dim Curr1 As Double
         Dim CU1 As Double
         Dim CU2 As Double
@@ -272,24 +272,24 @@ Module PiaModulo412
                 Finalizza_FileRTF(giFileOutput)
                 CalcoloEseguito = False : Exit Sub
             End If
-            Dim Curr As Double
+            Dim MaggiorazioneDifficoltà As Double
             If TipoDiPrestazione = 1 Then
                 ' Difficulty raises the fee only above 1. For example, 1.2 passes (1.2 - 1) × 100
                 ' = 20.
                 If Difficolta > 1 Then
                     nVoci = nVoci + 1
                     Stampa_Paragrafo(giFileOutput, 0, Format(nVoci, "# - ") & "INCREMENTO PER DIFFICOLTÀ", True)
-                    Curr = ScriveONORARIO(5, "", Imp, -2, (Difficolta - 1) * 100, 102)
+                    MaggiorazioneDifficoltà = ScriveONORARIO(5, "", Imp, -2, (Difficolta - 1) * 100, 102)
                     TracciaLinea()
-                    ScriveONORARIO(45, "Sommano : ", Imp + Curr, -2)
+                    ScriveONORARIO(45, "Sommano : ", Imp + MaggiorazioneDifficoltà, -2)
                 Else
-                    Curr = 0
+                    MaggiorazioneDifficoltà = 0
                 End If
             Else
-                Curr = 0
+                MaggiorazioneDifficoltà = 0
             End If
 
-            OnorarioParcella = Imp + Curr
+            OnorarioParcella = Imp + MaggiorazioneDifficoltà
 
             If mIncaricoParziale <> 0 Then
                 nVoci = nVoci + 1
@@ -302,12 +302,12 @@ Module PiaModulo412
             OnorarioParcella = OnorarioParcella + Inc
             ' When gccIncaricoParzialeConCA is "NO", the expenses are computed on the fee without
             ' the partial-assignment surcharge.
-            If Inc <> 0 AndAlso gccIncaricoParzialeConCA = "NO" Then mmm = Imp + Curr Else mmm = Imp + Curr + Inc
+            If Inc <> 0 AndAlso gccIncaricoParzialeConCA = "NO" Then ImportoPerSpese = Imp + MaggiorazioneDifficoltà Else ImportoPerSpese = Imp + MaggiorazioneDifficoltà + Inc
 
             If mSpese <> 0 Then
                 nVoci = nVoci + 1
                 Stampa_Paragrafo(giFileOutput, 0, Format(nVoci, "# -") & " SPESE ED ONERI CONGLOBATI", True)
-                CompensiAccessoriParcella = ScriveONORARIO(5, "", mmm, -2, mSpese, 102)
+                CompensiAccessoriParcella = ScriveONORARIO(5, "", ImportoPerSpese, -2, mSpese, 102)
                 ScriveONORARIO(-1, "Sommano : ", OnorarioParcella + CompensiAccessoriParcella, -2)
             End If
 
@@ -316,11 +316,11 @@ Module PiaModulo412
                 Stampa_Paragrafo(giFileOutput, 0, Format(nVoci, "# - ") & "MAGGIORAZIONE PER STUDIO SOLUZIONI STRATOGRAFICHE", True)
                 ' The stratigraphic surcharge is computed on fee plus expenses, and only for the
                 ' full-report service.
-                mmS = ScriveONORARIO(5, "", OnorarioParcella + CompensiAccessoriParcella, -2, mStratografico, 102)
+                MaggiorazioneStratigrafica = ScriveONORARIO(5, "", OnorarioParcella + CompensiAccessoriParcella, -2, mStratografico, 102)
             Else
-                mmS = 0
+                MaggiorazioneStratigrafica = 0
             End If
-            OnorarioParcella = OnorarioParcella + mmS
+            OnorarioParcella = OnorarioParcella + MaggiorazioneStratigrafica
 
             TracciaLinea()
             ScriveONORARIO(-1, "\b Totale compenso riferito a Giugno/1996 : \b0 ", OnorarioParcella + CompensiAccessoriParcella, -2, , , , , , , , , True)
