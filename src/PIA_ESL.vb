@@ -621,7 +621,7 @@ Module PIA_ESL
         Dim CompensiAccessoriDL As Double
         Dim CompensiAccessoriContabilita As Double
         Dim CompensiAccessoriCertificato As Double
-        Dim proge As Boolean         'booleano di progetto
+        Dim Doppia As Boolean         'booleano di percentuale doppia
         Dim OnorarioLordoCollaudoTA As Double
         Dim svil As Boolean          'booleano di progettazione
         Dim perizie As Boolean       'booleano di perizie
@@ -629,7 +629,7 @@ Module PIA_ESL
         Dim LB As Boolean            'booleano di ideazione
         Dim importo As Double
         Dim ImportoPO As Double
-        Dim PercCollaudoTA_1_Classe As Double
+        Dim ImportoSeparatore As Double
         Dim iLotto As Integer
         Dim OnorarioParticolareDifficolta As Double
         Dim OnorarioSpecialeUrgenza As Double
@@ -638,13 +638,13 @@ Module PIA_ESL
         Dim PercentualeDL As Integer
         Dim Onorario As Double
         Dim OnorarioProgettazione As Double
-        Dim TotoneClasse As Double
+        Dim OnorarioCertificato As Double
         Dim Onorario_Misure_Contabilita As Double
         Dim OnorarioTotaleDL As Double
         Dim OnorarioClasse As Double
         Dim onorario_ps As Double
-        Dim perc As Double
-        Dim rapp As Double
+        Dim Percentuale1 As Double
+        Dim Percentuale2 As Double
         Dim tot As Double
         Dim totpr As Double = 0
         Dim varpl As Double
@@ -660,7 +660,7 @@ Module PIA_ESL
         Dim bCalcoloContabilita As Boolean
 
         tot = 0
-        proge = False
+        Doppia = False
         svil = False
         perizie = False
         dlcoll = False
@@ -850,15 +850,15 @@ Module PIA_ESL
 
                 ' Ideation prices on Ideazione_Importo, and the Ideazione flag makes the phase
                 ' functions take their columns from Ideazione_Classe.
-                proge = PercentualeDoppia(Ideazione_Classe, "", Ideazione_Importo, PercCollaudoTA_1_Classe, perc, rapp)
-                StampaPercentuali(proge, perc, rapp, 0, Ideazione_Importo, 7, "")
+                Doppia = PercentualeDoppia(Ideazione_Classe, "", Ideazione_Importo, ImportoSeparatore, Percentuale1, Percentuale2)
+                StampaPercentuali(Doppia, Percentuale1, Percentuale2, 0, Ideazione_Importo, 7, "")
 
                 'calcolo Progetto Preliminare
-                Onorario += OnorarioProgettoPreliminare(perc, Ideazione_Importo, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative, False, NumeroIdeazione, True)
+                Onorario += OnorarioProgettoPreliminare(Percentuale1, Ideazione_Importo, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative, False, NumeroIdeazione, True)
                 'calcolo Progetto Definitivo
-                Onorario += OnorarioProgettoDefinitivo(perc, Ideazione_Importo, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative, False, NumeroIdeazione, True)
+                Onorario += OnorarioProgettoDefinitivo(Percentuale1, Ideazione_Importo, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative, False, NumeroIdeazione, True)
                 'calcolo Progetto Esecutivo
-                Onorario += OnorarioProgettoEsecutivo(perc, Ideazione_Importo, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative, False, NumeroIdeazione, True)
+                Onorario += OnorarioProgettoEsecutivo(Percentuale1, Ideazione_Importo, Ideazione_AliquoteBase, Ideazione_AliquoteIntegrative, False, NumeroIdeazione, True)
 
                 ' Ideation accessory charges use totpr, the summed N1 amounts of the lots, not
                 ' Ideazione_Importo.
@@ -889,15 +889,15 @@ Module PIA_ESL
                         Stampa_Paragrafo(giFileOutput, 5, Format(PercentualeDL, "# -") & " CLASSE/CATEGORIA : " & Dati(iLotto).Classe, True)
 
                         Classe = iLotto
-                        proge = PercentualeDoppia(Dati(iLotto).Classe, "", importo_lav_lav(iLotto), PercCollaudoTA_1_Classe, perc, rapp)
-                        StampaPercentuali(proge, perc, rapp, 0, importo_lav_lav(iLotto), 9, "")
+                        Doppia = PercentualeDoppia(Dati(iLotto).Classe, "", importo_lav_lav(iLotto), ImportoSeparatore, Percentuale1, Percentuale2)
+                        StampaPercentuali(Doppia, Percentuale1, Percentuale2, 0, importo_lav_lav(iLotto), 9, "")
 
                         'calcolo Progetto Preliminare
-                        OnorarioClasse += OnorarioProgettoPreliminare(perc, Dati(iLotto).N1, Dati(iLotto).S1, Dati(iLotto).S2, False, iOrdine, False)
+                        OnorarioClasse += OnorarioProgettoPreliminare(Percentuale1, Dati(iLotto).N1, Dati(iLotto).S1, Dati(iLotto).S2, False, iOrdine, False)
                         'calcolo Progetto Definitivo
-                        OnorarioClasse += OnorarioProgettoDefinitivo(perc, Dati(iLotto).N1, Dati(iLotto).S1, Dati(iLotto).S2, False, iOrdine, False)
+                        OnorarioClasse += OnorarioProgettoDefinitivo(Percentuale1, Dati(iLotto).N1, Dati(iLotto).S1, Dati(iLotto).S2, False, iOrdine, False)
                         'calcolo Progetto Esecutivo
-                        OnorarioClasse += OnorarioProgettoEsecutivo(perc, Dati(iLotto).N1, Dati(iLotto).S1, Dati(iLotto).S2, False, iOrdine, False)
+                        OnorarioClasse += OnorarioProgettoEsecutivo(Percentuale1, Dati(iLotto).N1, Dati(iLotto).S1, Dati(iLotto).S2, False, iOrdine, False)
                         OnorarioProgettazione += OnorarioClasse
 
 PassaAvantiPr:
@@ -945,27 +945,27 @@ PassaAvantiPr:
                                 ' it for both the suppletive and the varied work. For example, N2
                                 ' = 20,000 and N3 = 30,000 are both priced at the percentage for
                                 ' 50,000.
-                                proge = PercentualeDoppia(Dati(iLotto).Classe, "", Dati(iLotto).N2 + Dati(iLotto).N3, PercCollaudoTA_1_Classe, perc, rapp)
-                                StampaPercentuali(proge, perc, rapp, 0, Dati(iLotto).N2 + Dati(iLotto).N3, 9, "")
+                                Doppia = PercentualeDoppia(Dati(iLotto).Classe, "", Dati(iLotto).N2 + Dati(iLotto).N3, ImportoSeparatore, Percentuale1, Percentuale2)
+                                StampaPercentuali(Doppia, Percentuale1, Percentuale2, 0, Dati(iLotto).N2 + Dati(iLotto).N3, 9, "")
 
                                 If Dati(iLotto).N2 > 0 Then
                                     Stampa_Paragrafo(giFileOutput, 9, "ONORARIO per LAVORI SUPPLETIVI :", True)
                                     'calcolo Progetto Preliminare
-                                    OnorarioClasse += OnorarioProgettoPreliminare(perc, Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, NumeroPerizia, False)
+                                    OnorarioClasse += OnorarioProgettoPreliminare(Percentuale1, Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, NumeroPerizia, False)
                                     'calcolo Progetto Definitivo
-                                    OnorarioClasse += OnorarioProgettoDefinitivo(perc, Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, NumeroPerizia, False)
+                                    OnorarioClasse += OnorarioProgettoDefinitivo(Percentuale1, Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, NumeroPerizia, False)
                                     'calcolo Progetto Esecutivo
-                                    OnorarioClasse += OnorarioProgettoEsecutivo(perc, Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, NumeroPerizia, False)
+                                    OnorarioClasse += OnorarioProgettoEsecutivo(Percentuale1, Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, NumeroPerizia, False)
                                 End If
 
                                 If Dati(iLotto).N3 > 0 Then
                                     Stampa_Paragrafo(giFileOutput, 9, "ONORARIO per LAVORI VARIATI :", True)
                                     'calcolo Progetto Preliminare
-                                    OnorarioClasse += OnorarioProgettoPreliminare(perc, Dati(iLotto).N3, Dati(iLotto).S5, Dati(iLotto).S6, True, NumeroPerizia, False)
+                                    OnorarioClasse += OnorarioProgettoPreliminare(Percentuale1, Dati(iLotto).N3, Dati(iLotto).S5, Dati(iLotto).S6, True, NumeroPerizia, False)
                                     'calcolo Progetto Definitivo
-                                    OnorarioClasse += OnorarioProgettoDefinitivo(perc, Dati(iLotto).N3, Dati(iLotto).S5, Dati(iLotto).S6, True, NumeroPerizia, False)
+                                    OnorarioClasse += OnorarioProgettoDefinitivo(Percentuale1, Dati(iLotto).N3, Dati(iLotto).S5, Dati(iLotto).S6, True, NumeroPerizia, False)
                                     'calcolo Progetto Esecutivo
-                                    OnorarioClasse += OnorarioProgettoEsecutivo(perc, Dati(iLotto).N3, Dati(iLotto).S5, Dati(iLotto).S6, True, NumeroPerizia, False)
+                                    OnorarioClasse += OnorarioProgettoEsecutivo(Percentuale1, Dati(iLotto).N3, Dati(iLotto).S5, Dati(iLotto).S6, True, NumeroPerizia, False)
                                 End If
 
                                 onorario_ps += OnorarioClasse
@@ -983,28 +983,28 @@ PassaAvantiPr:
                                 ImportoPO = Dati(iLotto).N3
                                 OnorarioClasse = 0
                                 Stampa_Paragrafo(giFileOutput, 9, "- ONORARIO sull'importo di progetto originario", False)
-                                proge = PercentualeDoppia(Dati(iLotto).Classe, "", ImportoPO, PercCollaudoTA_1_Classe, perc, rapp)
-                                StampaPercentuali(proge, perc, rapp, 0, ImportoPO, 11, "")
+                                Doppia = PercentualeDoppia(Dati(iLotto).Classe, "", ImportoPO, ImportoSeparatore, Percentuale1, Percentuale2)
+                                StampaPercentuali(Doppia, Percentuale1, Percentuale2, 0, ImportoPO, 11, "")
                                 'calcolo Progetto Preliminare
-                                OnorarioClasse += OnorarioProgettoPreliminare(perc, ImportoPO, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
+                                OnorarioClasse += OnorarioProgettoPreliminare(Percentuale1, ImportoPO, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
                                 'calcolo Progetto Definitivo
-                                OnorarioClasse += OnorarioProgettoDefinitivo(perc, ImportoPO, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
+                                OnorarioClasse += OnorarioProgettoDefinitivo(Percentuale1, ImportoPO, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
                                 'calcolo Progetto Esecutivo
-                                OnorarioClasse += OnorarioProgettoEsecutivo(perc, ImportoPO, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
+                                OnorarioClasse += OnorarioProgettoEsecutivo(Percentuale1, ImportoPO, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
                                 'stampa Totale
                                 OnorarioSoloPreliminare = OnorarioClasse
                                 ScriveONORARIO(11, "TOTALE : € ", OnorarioSoloPreliminare, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, True, Nothing, True)
                                 OnorarioClasse = 0
                                 Stampa_Paragrafo(giFileOutput, 9, "- ONORARIO su importo fittizio del progetto", False)
                                 Stampa_Paragrafo(giFileOutput, 9, "  originario e della colonna + quadro raffronto", False)
-                                proge = PercentualeDoppia(Dati(iLotto).Classe, "", ImportoPO + Dati(iLotto).N2, PercCollaudoTA_1_Classe, perc, rapp)
-                                StampaPercentuali(proge, perc, rapp, 0, ImportoPO + Dati(iLotto).N2, 11, "")
+                                Doppia = PercentualeDoppia(Dati(iLotto).Classe, "", ImportoPO + Dati(iLotto).N2, ImportoSeparatore, Percentuale1, Percentuale2)
+                                StampaPercentuali(Doppia, Percentuale1, Percentuale2, 0, ImportoPO + Dati(iLotto).N2, 11, "")
                                 'calcolo Progetto Preliminare
-                                OnorarioClasse += OnorarioProgettoPreliminare(perc, ImportoPO + Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
+                                OnorarioClasse += OnorarioProgettoPreliminare(Percentuale1, ImportoPO + Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
                                 'calcolo Progetto Definitivo
-                                OnorarioClasse += OnorarioProgettoDefinitivo(perc, ImportoPO + Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
+                                OnorarioClasse += OnorarioProgettoDefinitivo(Percentuale1, ImportoPO + Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
                                 'calcolo Progetto Esecutivo
-                                OnorarioClasse += OnorarioProgettoEsecutivo(perc, ImportoPO + Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
+                                OnorarioClasse += OnorarioProgettoEsecutivo(Percentuale1, ImportoPO + Dati(iLotto).N2, Dati(iLotto).S3, Dati(iLotto).S4, True, (-1), False)
                                 'stampa Totale
                                 OnorarioSoloDefinitivo = OnorarioClasse
                                 ScriveONORARIO(11, "TOTALE : € ", OnorarioSoloDefinitivo, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, True, Nothing, True)
@@ -1038,7 +1038,7 @@ PassaAvantiPr:
             End If
 
             If dlcoll Then
-                proge = False
+                Doppia = False
                 PercentualeDL = 0
                 NumeroPrestazione += 1
                 Stampa_RigheVuote(giFileOutput, 1)
@@ -1057,11 +1057,11 @@ PassaAvantiPr:
                         Stampa_Paragrafo(giFileOutput, 5, Format(iLotto, "# -") & " CLASSE/CATEGORIA : " & Dati(iLotto).Classe, True)
 
                         Classe = iLotto
-                        proge = PercentualeDoppia(Dati(iLotto).Classe, "", Importo_Pr_x_DL(iLotto), PercCollaudoTA_1_Classe, perc, rapp)
-                        StampaPercentuali(proge, perc, rapp, 0, Importo_Pr_x_DL(iLotto), 9, "")
+                        Doppia = PercentualeDoppia(Dati(iLotto).Classe, "", Importo_Pr_x_DL(iLotto), ImportoSeparatore, Percentuale1, Percentuale2)
+                        StampaPercentuali(Doppia, Percentuale1, Percentuale2, 0, Importo_Pr_x_DL(iLotto), 9, "")
                         ' PercentualeDL goes in ByRef as Numero and advances once per priced part.
                         ' Onorario_DL comes back with the l-only fee.
-                        OnorarioClasse += OnorarioDirezioneLavori(perc, PercentualeDL, Onorario_DL)
+                        OnorarioClasse += OnorarioDirezioneLavori(Percentuale1, PercentualeDL, Onorario_DL)
                         totdl += Onorario_DL
                         OnorarioTotaleDL += OnorarioClasse
 
@@ -1135,17 +1135,17 @@ PassaAvantiDL:
                         OnorarioLordoCollaudoTA *= (1 - (gacRidTabC / 100))
                         Stampa_Paragrafo(giFileOutput, 5, "Con riduzione delle Percentuali del " & sTronca(gacRidTabC, -2) & "%", False)
                     End If
-                    StampaPercentuali(proge, OnorarioLordoCollaudoTA, 0, PercCollaudoTA_1_Classe, importo, 5, "")
-                    TotoneClasse = ScriveONORARIO(5, "", OnorarioLordoCollaudoTA, CifreDecimali(importo) + 100, importo, -2, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
-                    CompensiAccessoriCertificato = StampaCompensiAccessori(0, 5, importo, TotoneClasse, 0, 0, False, False, 0)
+                    StampaPercentuali(Doppia, OnorarioLordoCollaudoTA, 0, ImportoSeparatore, importo, 5, "")
+                    OnorarioCertificato = ScriveONORARIO(5, "", OnorarioLordoCollaudoTA, CifreDecimali(importo) + 100, importo, -2, 0, 0, 0, 0, 0, 0, False, False, Nothing, True)
+                    CompensiAccessoriCertificato = StampaCompensiAccessori(0, 5, importo, OnorarioCertificato, 0, 0, False, False, 0)
                     TracciaLinea(-1, -1)
-                    ScriveONORARIO(-1, "Onorario Totale Certificato Regolare Esecuzione", TotoneClasse + CompensiAccessoriCertificato, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, False, Nothing, True)
+                    ScriveONORARIO(-1, "Onorario Totale Certificato Regolare Esecuzione", OnorarioCertificato + CompensiAccessoriCertificato, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, False, Nothing, True)
                 End If
             End If
 
             ' Accessory charges stay out of this sum and are returned separately in
             ' CompensiAccessoriParcella.
-            OnorarioParcella = Onorario + OnorarioProgettazione + OnorarioSpecialeUrgenza + onorario_ps + OnorarioTotaleDL + Onorario_Misure_Contabilita + TotoneClasse + OnorarioParticolareDifficolta
+            OnorarioParcella = Onorario + OnorarioProgettazione + OnorarioSpecialeUrgenza + onorario_ps + OnorarioTotaleDL + Onorario_Misure_Contabilita + OnorarioCertificato + OnorarioParticolareDifficolta
 
             ' A statement with no fee at all is closed off and reported with CalcoloEseguito =
             ' False rather than as a zero total.
