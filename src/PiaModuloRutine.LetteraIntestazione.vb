@@ -3,8 +3,8 @@ Imports System.IO
 Partial Module PiaModuloRutine
 
     Sub GeneraLetteraTrasmissione(ByVal FileDatiLettera As String, ByRef FileOutputLettera As String, ByRef LetteraGenerata As Boolean)
-        Const cgCostante As Integer = 40
-        Const cgCostante2 As Integer = 16
+        Const AggiuntaGiornoDonne As Integer = 40
+        Const LunghezzaCodiceFiscale As Integer = 16
         'LETTURA FILE CONTENENTE I DATI DELLA LETTERA
         Dim sProvinciaOrdine As String
         Dim sRateizzazione As String
@@ -155,11 +155,11 @@ Partial Module PiaModuloRutine
         sDgnCodFisc = sDgnCodFisc.Replace(" ", "") 'ELIMINA GLI SPAZI
         ' Only a 16-character code is inspected. Spaces are removed first, so a code typed in
         ' groups still counts as 16.
-        If sDgnCodFisc.Length = cgCostante2 Then
+        If sDgnCodFisc.Length = LunghezzaCodiceFiscale Then
             ' The Italian codice fiscale stores the birth day in the two characters from offset 9,
             ' and adds 40 to it for women. For example, "45" gives day 5 of a woman, so the
             ' feminine forms are used. Any other value keeps the masculine defaults.
-            If CInt(sDgnCodFisc.Substring(9, 2)) > cgCostante Then
+            If CInt(sDgnCodFisc.Substring(9, 2)) > AggiuntaGiornoDonne Then
                 sPronomeSottosc = "La sottoscritta"
                 sAbbreviaIscrzione = "iscritta"
                 sAbbreviaLo = "la"
