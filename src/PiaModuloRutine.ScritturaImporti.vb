@@ -155,7 +155,7 @@ Partial Module PiaModuloRutine
     ' ConPunti:     Vedi l'omonimo parametro delle altre rutine
     '                   
     '-----------------------------------------------------------------------------------
-    Public Sub ScriveIMPORTO(ByVal ColonnaIniziale As Short, Optional ByVal Stringa As String = Nothing, Optional ByVal Importo As Double = Nothing, Optional ByVal ColonnaImporto As Short = 52, Optional ByVal Grassetto As Boolean = False, Optional ByVal ConPunti As Boolean = True)
+    Public Sub ScriveIMPORTO(ByVal ColonnaIniziale As Short, Optional ByVal Stringa As String = Nothing, Optional ByVal Importo As Double = Nothing, Optional ByVal ColonnaImporto As Short = mColonnaImporti, Optional ByVal Grassetto As Boolean = False, Optional ByVal ConPunti As Boolean = True)
         ' Stringa is read for its length, so it must be passed even though it is optional.
         Dim nRipetizioni As Integer
 
@@ -185,7 +185,7 @@ Partial Module PiaModuloRutine
     ''' This parameter is not named Grassetto, because that name would hide the Grassetto function
     ''' called below.
     ''' </summary>
-    Public Sub ScriveIMPORTONew(ByVal nFile As Integer, ByVal ColonnaIniziale As Short, Optional ByVal Stringa As String = Nothing, Optional ByVal Importo As Double = Nothing, Optional ByVal ColonnaImporto As Short = 52, Optional ByVal Grassettofont As Boolean = False, Optional ByVal ConPunti As Boolean = True)
+    Public Sub ScriveIMPORTONew(ByVal nFile As Integer, ByVal ColonnaIniziale As Short, Optional ByVal Stringa As String = Nothing, Optional ByVal Importo As Double = Nothing, Optional ByVal ColonnaImporto As Short = mColonnaImporti, Optional ByVal Grassettofont As Boolean = False, Optional ByVal ConPunti As Boolean = True)
         Dim nRipetizioni As Integer
 
         If Stringa.Length + ColonnaIniziale >= ColonnaImporto - 1 Then

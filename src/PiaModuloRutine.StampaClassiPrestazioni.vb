@@ -130,14 +130,14 @@ Partial Module PiaModuloRutine
                     End If
                     Stampa_Paragrafo(giFileOutput, 5, Format(i, "# -") & Chk & NomeClasse(i), True)
                     If tLavoriD(i) <> 0 Then
-                        ScriveIMPORTO(9, "Importo Lavori Aggiornato tramite Analisi", tLavoriD(i), 52, Verificaanalisi, True)
+                        ScriveIMPORTO(9, "Importo Lavori Aggiornato tramite Analisi", tLavoriD(i), mColonnaImporti, Verificaanalisi, True)
                     End If
                     If tLavoriP(i) <> 0 Then
-                        ScriveIMPORTO(9, "Importo Lavori Aggiornato senza Analisi", tLavoriP(i), 52, Verificaanalisi, True)
+                        ScriveIMPORTO(9, "Importo Lavori Aggiornato senza Analisi", tLavoriP(i), mColonnaImporti, Verificaanalisi, True)
                     End If
                     If Verificaanalisi = False Then
                         TracciaLinea(55, 69)
-                        ScriveIMPORTO(20, "IMPORTO TOTALE nella CLASSE", tLavoriP(i) + tLavoriD(i), 52, True, True)
+                        ScriveIMPORTO(20, "IMPORTO TOTALE nella CLASSE", tLavoriP(i) + tLavoriD(i), mColonnaImporti, True, True)
                     End If
 
                 Next i
