@@ -62,6 +62,28 @@ Public Class ParcelleLottiAGP_INC_GEOTest
     End Sub
 
     <Fact>
+    Public Sub AGP_DueLottiDellaStessaClasse_PercentualeSulTotaleDellaClasse()
+        Dim Dati As String = Programma.Nuova("AGP", Sub()
+                                                        Programma.Intestazione()
+                                                        Finestre.Prevedi(Of PIA_5_P_AGP)(Sub(f)
+                                                                                             f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                                             f.N1.Valore = 103291.38
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             ' lot 2 starts as 1/c, like lot 1
+                                                                                             f.N1.Valore = 51645.69
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.cmdPROCEDI.PerformClick()
+                                                                                         End Sub)
+                                                    End Sub)
+        Assert.Empty(Finestre.Messaggi)
+        ' Both lots take the percentage of the class total, 154.937,07: 4,347% for 1/c (x 1,9044,
+        ' tariffa 1987); 0,2 x 0,1 for the variazioni percentuali (N1).
+        Dim Testo As String = Programma.Calcola("AGP", Dati)
+        Dim Atteso As Double = 0.2 * 0.1 * 4.347 * 1.9044 / 100 * (103291.38 + 51645.69)
+        Assert.InRange(Programma.Importo(Testo, "Onorario Base :"), Atteso - 0.03, Atteso + 0.03)
+    End Sub
+
+    <Fact>
     Public Sub INC_TipologiaEDueLotti_SalvatiRiapertiECalcolati()
         Dim Dati As String = Programma.Nuova("INC", Sub()
                                                         Programma.Intestazione()

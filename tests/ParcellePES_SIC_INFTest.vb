@@ -103,6 +103,82 @@ Public Class ParcellePES_SIC_INFTest
     End Sub
 
     <Fact>
+    Public Sub SIC_DueLottiDellaStessaClasse_PercentualiSulTotaleDellaClasse()
+        ' lots 1/a of 3.000.000 and 100.000, tariff 1987, phase 1 for both; lot 2's amount is
+        ' typed under 1/b, then its class is set back to 1/a
+        Dim Salvato As String = Programma.Nuova("SIC", Sub()
+                                                           Programma.Intestazione()
+                                                           Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_P_SIC_1)(Sub(f)
+                                                                                                  f.cboTARIFFA.SelectedIndex = 0
+                                                                                                  f.ClasseCategoria1.ClasseCategoria = "1/a"
+                                                                                                  f.N1.Valore = 3000000
+                                                                                                  f.btnFASI.PerformClick()
+                                                                                                  f.SUCCESSIVO.PerformClick()
+                                                                                                  f.ClasseCategoria1.ClasseCategoria = "1/b"
+                                                                                                  f.N1.Valore = 100000
+                                                                                                  f.ClasseCategoria1.ClasseCategoria = "1/a"
+                                                                                                  f.btnFASI.PerformClick()
+                                                                                                  f.SUCCESSIVO.PerformClick()
+                                                                                                  f.cmdPROCEDI.PerformClick()
+                                                                                              End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_P_SIC_2)(Sub(f)
+                                                                                                  f.chkPRESTAZIONI1.CheckState = CheckState.Checked
+                                                                                                  f.cmdOK.PerformClick()
+                                                                                              End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_P_SIC_2)(Sub(f) f.cmdOK.PerformClick())
+                                                       End Sub)
+        Assert.True(Finestre.TutteEseguite, "finestre attese non aperte")
+
+        ' Both lots take the rates of the class total, 3.100.000 (two bands from 2.582.284,50):
+        ' 1,6905% x 1,9044 = 3,2193882% and 1,6905% x 1,587 = 2,6828235%, aliquota 0,02. Lot 2,
+        ' below the band limit, is charged at the first rate alone.
+        Dim Testo As String = Programma.Calcola("SIC", Salvato)
+        Dim Atteso As Double = Math.Round(0.02 * 3.2193882 / 100 * 2582284.5, 2) + Math.Round(0.02 * 2.6828235 / 100 * (3000000 - 2582284.5), 2) + Math.Round(0.02 * 3.2193882 / 100 * 100000, 2)
+        Assert.InRange(Programma.Importo(Testo, "Onorario Totale"), Atteso - 0.02, Atteso + 0.02)
+    End Sub
+
+    <Fact>
+    Public Sub SIC_FaseEsecutivaDiUnSoloLotto_MinimoSuiLottiDellaFase()
+        ' lot 1: 1/a, 60.000 designed, 30.000 executed, phase 5 only; lot 2: 1/b, 1.000.000
+        ' designed, nothing executed, phase 1 only; tariff 1987, NORMALE
+        Dim Salvato As String = Programma.Nuova("SIC", Sub()
+                                                           Programma.Intestazione()
+                                                           Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                                           Finestre.Prevedi(Of PIA_5_P_SIC_1)(Sub(f)
+                                                                                                  f.cboTARIFFA.SelectedIndex = 0
+                                                                                                  f.ClasseCategoria1.ClasseCategoria = "1/a"
+                                                                                                  f.N1.Valore = 60000
+                                                                                                  f.N4.Valore = 30000
+                                                                                                  f.btnFASI.PerformClick()
+                                                                                                  f.SUCCESSIVO.PerformClick()
+                                                                                                  f.ClasseCategoria1.ClasseCategoria = "1/b"
+                                                                                                  f.N1.Valore = 1000000
+                                                                                                  f.btnFASI.PerformClick()
+                                                                                                  f.SUCCESSIVO.PerformClick()
+                                                                                                  f.cmdPROCEDI.PerformClick()
+                                                                                              End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_P_SIC_2)(Sub(f)
+                                                                                                  f.chkPRESTAZIONI5.CheckState = CheckState.Checked
+                                                                                                  f.cmdOK.PerformClick()
+                                                                                              End Sub)
+                                                           Finestre.Prevedi(Of PIA_5_P_SIC_2)(Sub(f)
+                                                                                                  f.chkPRESTAZIONI5.CheckState = CheckState.Unchecked
+                                                                                                  f.chkPRESTAZIONI1.CheckState = CheckState.Checked
+                                                                                                  f.cmdOK.PerformClick()
+                                                                                              End Sub)
+                                                       End Sub)
+        Assert.True(Finestre.TutteEseguite, "finestre attese non aperte")
+
+        ' Phase 5 concerns lot 1 alone: its fee, 0,25 x 7,3676...% x 30.000,00 = 552,57, is below
+        ' the minimum of 1.291,14, and so is the fee on its designed 60.000,00 (1.105,14): half of
+        ' lot 1 is executed, so half the minimum is due.
+        Dim Testo As String = Programma.Calcola("SIC", Salvato)
+        Dim Fase5 As String = Testo.Substring(Testo.IndexOf("COORDINATORE PER L'ESECUZIONE"))
+        Assert.Equal(645.57, Programma.Importo(Fase5, "Onorario Totale"), 2)
+    End Sub
+
+    <Fact>
     Public Sub INF_LottoConContabilitaSalvatoRiapertoECalcolato()
         Dim Lotti As String = Nothing
         ' class 2: design works with the services the form proposes, direct works with their
