@@ -180,7 +180,7 @@ Module PIA_AGP
         ' non-numeric one throws and is reported by the outer Catch.
         Dim sDatoTesto() As String = New String(5) {}
         Dim OnorarioBase, MaggiorazioniInc As Double
-        Dim Arro As Double
+        Dim OnorarioUrgenza As Double
 
         Dim CalcoloOK As Boolean
 
@@ -372,21 +372,21 @@ Module PIA_AGP
                 CalcoloOK = True
             End If
 
-            Arro = PiaModuloRutine.OnorarioPerSpecialeUrgenza(iCount3, (OnorarioBase + MaggiorazioniInc), False, CalcoloOK, True, MAGGIORAZIONE_SPECIALE_URGENZA)
+            OnorarioUrgenza = PiaModuloRutine.OnorarioPerSpecialeUrgenza(iCount3, (OnorarioBase + MaggiorazioniInc), False, CalcoloOK, True, MAGGIORAZIONE_SPECIALE_URGENZA)
 
             If CalcoloOK Then
                 PiaModuloRutine.TracciaLinea(-1, -1)
-                PiaModuloRutine.ScriveONORARIO(-1, "Onorario Totale :", OnorarioBase + MaggiorazioniInc + Arro, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, False, Nothing, True)
+                PiaModuloRutine.ScriveONORARIO(-1, "Onorario Totale :", OnorarioBase + MaggiorazioniInc + OnorarioUrgenza, -2, 0, 0, 0, 0, 0, 0, 0, 0, True, False, Nothing, True)
             End If
 
             ' The fee excludes accessory compensation and travel expenses; the caller adds those.
-            OnorarioParcella = OnorarioBase + MaggiorazioniInc + Arro
+            OnorarioParcella = OnorarioBase + MaggiorazioniInc + OnorarioUrgenza
 
             '------------------------------------------------------------------------------------------------------------
             'CALCOLO SPESE ACCESSORIE DELLA PARCELLA
             '------------------------------------------------------------------------------------------------------------
 
-            CompensiAccessoriParcella = PiaModuloRutine.StampaCompensiAccessori(iCount3, 0, TotaleMisura, OnorarioBase + Arro, MaggiorazioniInc, 0, True, False, 0)
+            CompensiAccessoriParcella = PiaModuloRutine.StampaCompensiAccessori(iCount3, 0, TotaleMisura, OnorarioBase + OnorarioUrgenza, MaggiorazioniInc, 0, True, False, 0)
 
             If Not PiaModuloRutine.gbMultiPrestazione Then
                 If Not PiaModuloRutine.StampaConclusione(OnorarioParcella, CompensiAccessoriParcella, 0) Then

@@ -466,8 +466,8 @@ Module PIA_SIC
 
     Private Function OnorarioFasiProgettuali(ByVal fase As Short) As Double
     Dim Doppia As Boolean
-    Dim Prime As Double
-    Dim Terzo As Integer
+    Dim ImportoSeparatore As Double
+    Dim IndiceLotto As Integer
     Dim Aliquota As Double
     Dim PercLavoriFase1 As Double = 0
     Dim PercLavoriFase2 As Double
@@ -495,21 +495,21 @@ Module PIA_SIC
                 End If
 
                 PercLavoriFase1 = 0
-                For Terzo = 1 To nLotti
+                For IndiceLotto = 1 To nLotti
 
                     PercLavoriFase2 = 0
-                    ' Doppia True means the amount is split into two bands. The first Prime is
+                    ' Doppia True means the amount is split into two bands. The first ImportoSeparatore is
                     ' charged at PercLavoriFase3, and the rest at PercLavoriFase4.
-                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(Terzo).Classe, Dati(Terzo).Tariffa, tLavoriPercP(GruppoLotto(Terzo)), Prime, PercLavoriFase3, PercLavoriFase4)
+                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(IndiceLotto).Classe, Dati(IndiceLotto).Tariffa, tLavoriPercP(GruppoLotto(IndiceLotto)), ImportoSeparatore, PercLavoriFase3, PercLavoriFase4)
                     ' S3 holds 10 surcharge flags per phase. Phase f reads characters (f-1)*10+1
                     ' to f*10, so phase 4 reads characters 31-40. Each "1" adds 5%, and
                     ' "1100000000" gives 1.10.
-                    Maggiorazioni = 1 + PercentualePerMaggiorazioni(Mid$(Dati(Terzo).S3, 1 + (fase - 1) * 10, 10)) / 100
+                    Maggiorazioni = 1 + PercentualePerMaggiorazioni(Mid$(Dati(IndiceLotto).S3, 1 + (fase - 1) * 10, 10)) / 100
                     If fase = 4 Then
                         ' S5 holds 3 increment flags per phase, starting with phase 4: characters
                         ' 1-3 for phase 4 and 4-6 for phase 5. In this routine only phase 4 gets
                         ' increments.
-                        Incrementi = 1 + PercentualePerIncrementi(Mid$(Dati(Terzo).S5, 1 + (fase - 4) * 3, 3)) / 100
+                        Incrementi = 1 + PercentualePerIncrementi(Mid$(Dati(IndiceLotto).S5, 1 + (fase - 4) * 3, 3)) / 100
                     Else
                         Incrementi = 1
                     End If
@@ -517,12 +517,12 @@ Module PIA_SIC
                     ' A lot adds nothing when its designed amount is zero or less, or when this
                     ' phase is not flagged in its S1. PercLavoriFase2 is reset for each lot, so no
                     ' value carries over.
-                    If Dati(Terzo).N1 > 0 AndAlso Mid$(Dati(Terzo).S1, fase, 1) = "1" Then
+                    If Dati(IndiceLotto).N1 > 0 AndAlso Mid$(Dati(IndiceLotto).S1, fase, 1) = "1" Then
                         'vedi di stampare la Categoria/classe
                         If rc = 2 Then
-                            Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 9, "- CLASSE/CATEGORIA : " & Dati(Terzo).Classe, True)
-                            Call PiaModuloRutine.ScriveIMPORTO(11, "Lavori Progettati ", Dati(Terzo).N1, 30, False, True)
-                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, Prime, tLavoriPercP(GruppoLotto(Terzo)), 11, " di Tabella A")
+                            Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 9, "- CLASSE/CATEGORIA : " & Dati(IndiceLotto).Classe, True)
+                            Call PiaModuloRutine.ScriveIMPORTO(11, "Lavori Progettati ", Dati(IndiceLotto).N1, 30, False, True)
+                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, ImportoSeparatore, tLavoriPercP(GruppoLotto(IndiceLotto)), 11, " di Tabella A")
                             Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 11, "Aliquota di base = " & sTronca(Aliquota, 4), False)
                             If Maggiorazioni <> 1 Then strTariffa = "Maggiorazioni = " & sTronca((Maggiorazioni - 1) * 100, 2) & "%" Else strTariffa = ""
                             If fase > 3 AndAlso Incrementi <> 1 Then strTariffa += "     Incrementi = " & sTronca((Incrementi - 1) * 100, 2) & "%" Else strTariffa += ""
@@ -531,42 +531,42 @@ Module PIA_SIC
 
                         'considero le maggiorazioni
                         If Maggiorazioni = 1 AndAlso Incrementi = 1 Then
-                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N1 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N1 - ImportoSeparatore, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N1, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N1, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
                             End If
                         End If
                         If Maggiorazioni <> 1 AndAlso Incrementi = 1 Then
-                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N1 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N1 - ImportoSeparatore, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N1, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N1, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
                             End If
                         End If
                         If Maggiorazioni = 1 AndAlso Incrementi <> 1 Then
-                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N1 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N1 - ImportoSeparatore, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N1, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N1, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
                             End If
                         End If
                         If Maggiorazioni <> 1 AndAlso Incrementi <> 1 Then
-                            If Doppia AndAlso Dati(Terzo).N1 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N1 - Prime, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N1 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N1 - ImportoSeparatore, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N1, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N1, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
                             End If
                         End If
 
                     End If
                     PercLavoriFase1 += PercLavoriFase2
 
-                Next Terzo
+                Next IndiceLotto
 
                 ' A zero total returns 0 without the detailed pass, so nothing is printed for the
                 ' classes.
@@ -591,8 +591,8 @@ Module PIA_SIC
 
     Private Function OnorarioFasiEsecutive(ByVal fase As Short) As Double
     Dim Doppia As Boolean
-    Dim Prime As Double
-    Dim Terzo As Integer
+    Dim ImportoSeparatore As Double
+    Dim IndiceLotto As Integer
     Dim Aliquota As Double
     Dim PercLavoriFase1 As Double = 0
     Dim PercLavoriFase2 As Double
@@ -613,12 +613,12 @@ Module PIA_SIC
 
             ' Here LavoriPercD collects the designed amounts (N1) and LavoriPercP the executed
             ' ones (N4) of the lots flagged for this phase, as the names stand.
-            For Terzo = 1 To nLotti
-                If Mid$(Dati(Terzo).S1, fase, 1) = "1" Then
-                    LavoriPercD += Dati(Terzo).N1
-                    LavoriPercP += Dati(Terzo).N4
+            For IndiceLotto = 1 To nLotti
+                If Mid$(Dati(IndiceLotto).S1, fase, 1) = "1" Then
+                    LavoriPercD += Dati(IndiceLotto).N1
+                    LavoriPercP += Dati(IndiceLotto).N4
                 End If
-            Next Terzo
+            Next IndiceLotto
 
             ' Same two-pass scheme as the design phases. The first pass totals the fee on executed
             ' amounts (N4), and the second prints the detail only if no minimum was applied.
@@ -630,23 +630,23 @@ Module PIA_SIC
                 End If
 
                 PercLavoriFase1 = 0
-                For Terzo = 1 To nLotti
+                For IndiceLotto = 1 To nLotti
                     PercLavoriFase2 = 0
 
-                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(Terzo).Classe, Dati(Terzo).Tariffa, tLavoriPercD(GruppoLotto(Terzo)), Prime, PercLavoriFase3, PercLavoriFase4)
-                    Maggiorazioni = 1 + PercentualePerMaggiorazioni(Mid$(Dati(Terzo).S3, 1 + (fase - 1) * 10, 10)) / 100
+                    Doppia = PiaModuloRutine.PercentualeDoppia(Dati(IndiceLotto).Classe, Dati(IndiceLotto).Tariffa, tLavoriPercD(GruppoLotto(IndiceLotto)), ImportoSeparatore, PercLavoriFase3, PercLavoriFase4)
+                    Maggiorazioni = 1 + PercentualePerMaggiorazioni(Mid$(Dati(IndiceLotto).S3, 1 + (fase - 1) * 10, 10)) / 100
                     If fase = 5 Then
                         ' Increments apply here only to phase 5, which reads S5 characters 4-6.
-                        Incrementi = 1 + PercentualePerIncrementi(Mid$(Dati(Terzo).S5, 1 + (fase - 4) * 3, 3)) / 100
+                        Incrementi = 1 + PercentualePerIncrementi(Mid$(Dati(IndiceLotto).S5, 1 + (fase - 4) * 3, 3)) / 100
                     Else
                         Incrementi = 1
                     End If
-                    If Dati(Terzo).N4 > 0 AndAlso Mid$(Dati(Terzo).S1, fase, 1) = "1" Then
+                    If Dati(IndiceLotto).N4 > 0 AndAlso Mid$(Dati(IndiceLotto).S1, fase, 1) = "1" Then
                         'vedi di stampare la Categoria/classe
                         If rc = 2 Then
-                            Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 9, "- CLASSE/CATEGORIA : " & Dati(Terzo).Classe, True)
-                            Call PiaModuloRutine.ScriveIMPORTO(11, "Lavori Eseguiti ", Dati(Terzo).N4, 30, False, True)
-                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, Prime, tLavoriPercD(GruppoLotto(Terzo)), 11, " di Tabella A")
+                            Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 9, "- CLASSE/CATEGORIA : " & Dati(IndiceLotto).Classe, True)
+                            Call PiaModuloRutine.ScriveIMPORTO(11, "Lavori Eseguiti ", Dati(IndiceLotto).N4, 30, False, True)
+                            Call PiaModuloRutine.StampaPercentuali(Doppia, PercLavoriFase3, PercLavoriFase4, ImportoSeparatore, tLavoriPercD(GruppoLotto(IndiceLotto)), 11, " di Tabella A")
                             Call PiaRutine_Riutilizzabili.Stampa_Paragrafo(PiaModuloRutine.giFileOutput, 11, "Aliquota di base = " & sTronca(Aliquota, 4), False)
                             If Maggiorazioni <> 1 Then strTariffa = "Maggiorazioni = " & sTronca((Maggiorazioni - 1) * 100, 2) & "%" Else strTariffa = ""
                             If fase > 3 AndAlso Incrementi <> 1 Then strTariffa += "     Incrementi = " & sTronca((Incrementi - 1) * 100, 2) & "%" Else strTariffa += ""
@@ -656,46 +656,46 @@ Module PIA_SIC
                         'considero le maggiorazioni
                         If Maggiorazioni = 1 AndAlso Incrementi = 1 Then
                             ' The split into two bands is used only when the executed amount
-                            ' exceeds Prime. Otherwise the whole N4 is charged at the first-band
+                            ' exceeds ImportoSeparatore. Otherwise the whole N4 is charged at the first-band
                             ' rate.
-                            If Doppia AndAlso Dati(Terzo).N4 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N4 - Prime, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N4 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N4 - ImportoSeparatore, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N4, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N4, -2, 0, 0, 0, 0, False, False, Nothing, DescPerc)
                             End If
                         End If
 
                         If Maggiorazioni <> 1 AndAlso Incrementi = 1 Then
-                            If Doppia AndAlso Dati(Terzo).N4 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N4 - Prime, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N4 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N4 - ImportoSeparatore, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N4, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N4, -2, Maggiorazioni, 2, 0, 0, False, False, Nothing, DescPerc)
                             End If
                         End If
 
                         If Maggiorazioni = 1 AndAlso Incrementi <> 1 Then
-                            If Doppia AndAlso Dati(Terzo).N4 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N4 - Prime, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N4 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N4 - ImportoSeparatore, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N4, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N4, -2, Incrementi, 2, 0, 0, False, False, Nothing, DescPerc)
                             End If
                         End If
 
                         If Maggiorazioni <> 1 AndAlso Incrementi <> 1 Then
-                            If Doppia AndAlso Dati(Terzo).N4 > Prime Then
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, Prime, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
-                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(Terzo).N4 - Prime, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
+                            If Doppia AndAlso Dati(IndiceLotto).N4 > ImportoSeparatore Then
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "a) ", Aliquota, 19, PercLavoriFase3, 30, ImportoSeparatore, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 += PiaModuloRutine.ScriveONORARIO(11, "b) ", Aliquota, 19, PercLavoriFase4, 30, Dati(IndiceLotto).N4 - ImportoSeparatore, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
                             Else
-                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(Terzo).N4, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
+                                PercLavoriFase2 = PiaModuloRutine.ScriveONORARIO(11, "", Aliquota, 19, PercLavoriFase3, 30, Dati(IndiceLotto).N4, -2, Maggiorazioni, 2, Incrementi, 2, False, False, Nothing, DescPerc)
                             End If
                         End If
                     End If
                     PercLavoriFase1 += PercLavoriFase2
 
-                Next Terzo
+                Next IndiceLotto
 
                 If PercLavoriFase1 = 0 Then Exit For
                 If rc = 2 Then Exit For
@@ -771,7 +771,7 @@ Module PIA_SIC
     ' minimum is applied. It overwrites the module-level Maggiorazioni and Incrementi, which every
     ' lot loop recomputes before use.
     Dim Doppia As Boolean
-    Dim Prime As Double
+    Dim ImportoSeparatore As Double
     Dim cnt As Double
     Dim PercLavoriFase3 As Double
     Dim PercLavoriFase4 As Double
@@ -789,13 +789,13 @@ Module PIA_SIC
             Else
                 Incrementi = 1
             End If
-            Doppia = PiaModuloRutine.PercentualeDoppia(Dati(i).Classe, Dati(i).Tariffa, tLavoriPercD(GruppoLotto(i)), Prime, PercLavoriFase3, PercLavoriFase4)
-            If Doppia AndAlso Dati(i).N1 > Prime Then
+            Doppia = PiaModuloRutine.PercentualeDoppia(Dati(i).Classe, Dati(i).Tariffa, tLavoriPercD(GruppoLotto(i)), ImportoSeparatore, PercLavoriFase3, PercLavoriFase4)
+            If Doppia AndAlso Dati(i).N1 > ImportoSeparatore Then
                 ' Same banded formula as the printed calculation. Example with factors 1: N1 =
                 ' 50,000, PercLavoriFase3 = 2, Aliquota = 0.25 gives 50,000 x 2 x 0.25 / 100 =
                 ' 250.
-                cnt = Prime * PercLavoriFase3 * Aliquota / 100 * Maggiorazioni * Incrementi
-                cnt += (Dati(i).N1 - Prime) * PercLavoriFase4 * Aliquota / 100 * Maggiorazioni * Incrementi
+                cnt = ImportoSeparatore * PercLavoriFase3 * Aliquota / 100 * Maggiorazioni * Incrementi
+                cnt += (Dati(i).N1 - ImportoSeparatore) * PercLavoriFase4 * Aliquota / 100 * Maggiorazioni * Incrementi
             Else
                 cnt = Dati(i).N1 * PercLavoriFase3 * Aliquota / 100 * Maggiorazioni * Incrementi
             End If
