@@ -251,11 +251,9 @@ Module PIA_SIC
 
             '  Uniformo Valori per Tipologia prestazione
             If Tipologia = "NORMALE" Then
-                Dim Maggio As Double
-                Maggio = TuttiLavoriPercP
                 ' The overall execution base under NORMALE is never below the total designed
                 ' amount.
-                TuttiLavoriPercD = Math.Max(TuttiLavoriPercD, Maggio)
+                TuttiLavoriPercD = Math.Max(TuttiLavoriPercD, TuttiLavoriPercP)
             End If
 
             '--- se stampa unica ----------
