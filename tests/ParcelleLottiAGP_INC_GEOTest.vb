@@ -81,6 +81,8 @@ Public Class ParcelleLottiAGP_INC_GEOTest
         Dim Testo As String = Programma.Calcola("AGP", Dati)
         Dim Atteso As Double = 0.2 * 0.1 * 4.347 * 1.9044 / 100 * (103291.38 + 51645.69)
         Assert.InRange(Programma.Importo(Testo, "Onorario Base :"), Atteso - 0.03, Atteso + 0.03)
+        ' One class, so one class heading.
+        Assert.DoesNotContain("2 - CLASSE/CATEGORIA", Testo)
     End Sub
 
     <Fact>
