@@ -96,8 +96,7 @@ Module PIA_373
             WriteLine(gofFileOutput, Volume, VolumeRipetute, Volte, Percentuale, AnnoF, MeseF)
             FileClose(gofFileOutput)
         Catch myEx As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(gofFileOutput) : Catch : FileClose(gofFileOutput) : End Try
+            ChiudiFileDopoErrore(gofFileOutput)
             ErroreIO(6, "", myEx.Message)
             Interrotto = True : Exit Sub
         End Try

@@ -542,8 +542,7 @@ Public NotInheritable Class PIA_3_5_CriteriCalcolo
 
         Catch ex As Exception
             ' Exit Sub leaves the form open, so the user can press PROCEDI again.
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(NumeroFile) : Catch : FileClose(NumeroFile) : End Try
+            ChiudiFileDopoErrore(NumeroFile)
             ErroreIO(5, "CRITERI.PER", ex.Message)
             Exit Sub
         End Try

@@ -55,8 +55,7 @@ Public NotInheritable Class PIA_3_6_CriteriInput
             WriteLine(nf, gcc143_Piano_manutenzione)
             FileClose(nf)
         Catch ex As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(nf) : Catch : FileClose(nf) : End Try
+            ChiudiFileDopoErrore(nf)
             ErroreIO(5, "CRITERI.PER", ex.Message)
             ' On a write error the form stays open, so the user can try again.
             Exit Sub

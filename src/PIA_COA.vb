@@ -463,8 +463,7 @@ Module PIA_COA
             FileClose(NomeFileUsato)
 
         Catch ey As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(NomeFileUsato) : Catch : FileClose(NomeFileUsato) : End Try
+            ChiudiFileDopoErrore(NomeFileUsato)
             PiaRutine_Segnalazioni.ErroreIO(6, "", ey.Message)
             Interrotto = True : Exit Sub
         End Try

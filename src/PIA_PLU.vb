@@ -169,8 +169,7 @@ Module PIA_PLU
             FileClose(iRetCod)
 
         Catch ex As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(iRetCod) : Catch : FileClose(iRetCod) : End Try
+            ChiudiFileDopoErrore(iRetCod)
             ErroreIO(6, "", ex.Message)
             Interrotto = True
             Exit Sub

@@ -276,8 +276,7 @@ Module PIA_RPA
 
             FileClose(FileDatiScritto)
         Catch exc As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(FileDatiScritto) : Catch : FileClose(FileDatiScritto) : End Try
+            ChiudiFileDopoErrore(FileDatiScritto)
             Call PiaRutine_Segnalazioni.ErroreIO(6, "", exc.Message)
             Interrotto = True : Exit Sub
         End Try

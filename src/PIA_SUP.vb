@@ -148,8 +148,7 @@ Module PIA_SUP
 
 
         Catch Errore As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(iFileInput) : Catch : FileClose(iFileInput) : End Try
+            ChiudiFileDopoErrore(iFileInput)
             PiaRutine_Segnalazioni.ErroreIO(6, "", Errore.Message)
             Interrotto = True
             Exit Sub

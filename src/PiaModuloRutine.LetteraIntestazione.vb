@@ -303,8 +303,7 @@ Partial Module PiaModuloRutine
             Call Finalizza_FileRTF(giFileOutput)
             FileClose(giFileOutput)
         Catch ex As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(giFileOutput) : Catch : FileClose(giFileOutput) : End Try
+            ChiudiFileDopoErrore(giFileOutput)
             Call Errore(1, "", "")
             Exit Sub
         End Try

@@ -198,8 +198,7 @@ Module PiaModuloURB
                     WriteLine(F, RimborsoSpese)
                     WriteLine(F, DataIncarico)
                 Catch Eccezione As Exception
-                    ' A close after a failed write fails once more (the data not written), then closes the file.
-                    Try : FileClose(F) : Catch : FileClose(F) : End Try
+                    ChiudiFileDopoErrore(F)
                     ErroreIO(6, "", Eccezione.Message) : Interrotto = True : Exit Sub ' errore scrittura file generale
                 End Try
             Case Is = 3, 4
@@ -226,8 +225,7 @@ Module PiaModuloURB
                     WriteLine(F, Riduzione)
                     WriteLine(F, DataIncarico)
                 Catch Eccezione As Exception
-                    ' A close after a failed write fails once more (the data not written), then closes the file.
-                    Try : FileClose(F) : Catch : FileClose(F) : End Try
+                    ChiudiFileDopoErrore(F)
                     ErroreIO(6, "", Eccezione.Message) : Interrotto = True : Exit Sub ' errore scrittura file generale
                 End Try
         End Select
@@ -255,8 +253,7 @@ Module PiaModuloURB
             WriteLine(F, OreP2, OreL2, OreC2, Disagio2)
             FileClose(F)
         Catch Eccezione As Exception
-            ' A close after a failed write fails once more (the data not written), then closes the file.
-            Try : FileClose(F) : Catch : FileClose(F) : End Try
+            ChiudiFileDopoErrore(F)
             ErroreIO(6, "", Eccezione.Message) : Interrotto = True : Exit Sub ' errore scrittura file dati parcella
         End Try
         ' FileTemporaneo is set only when every dialog and write succeeded. Every earlier exit

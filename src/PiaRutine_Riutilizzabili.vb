@@ -385,6 +385,18 @@ Module PiaRutine_Riutilizzabili
 
     End Function
 
+    ''' <summary>
+    ''' Closes a file number after a write to it failed: the first close fails once more on the data
+    ''' not written and leaves the number open, the second closes it.
+    ''' </summary>
+    Public Sub ChiudiFileDopoErrore(ByVal NumeroFile As Integer)
+        Try
+            FileClose(NumeroFile)
+        Catch
+            FileClose(NumeroFile)
+        End Try
+    End Sub
+
     Public NotInheritable Class CercaPath
 
         Private _Matches As New ArrayList
