@@ -107,7 +107,9 @@ Public Module Finestre
             If Errore IsNot Nothing AndAlso f.Modal Then f.Close() : Exit Sub
             Dim Azione As Action(Of Form) = Nothing
             SyncLock Attese
-                If Not InAzione AndAlso Attese.Count > 0 AndAlso f.Modal AndAlso
+                ' A window whose DialogResult is set is closing, though still shown until its
+                ' ShowDialog returns: the next action belongs to the window that comes after it.
+                If Not InAzione AndAlso Attese.Count > 0 AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None AndAlso
                    (Attese(0).Key Is f.GetType() OrElse (Attese(0).Key Is Nothing AndAlso f.GetType().Name = "DialogForm")) Then
                     Azione = Attese(0).Value
                     Attese.RemoveAt(0)
