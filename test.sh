@@ -5,7 +5,8 @@ cd "$(dirname "$0")"
 rm -rf tests/TestResults
 export LANG=it_IT.UTF-8 MONO_IOMAP=all DOTNET_CLI_UI_LANGUAGE=en DOTNET_NOLOGO=1 DOTNET_CLI_TELEMETRY_OPTOUT=1
 status=0
-xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/PIA.Tests.vbproj --logger "trx;LogFileName=risultati.trx" "$@" || status=$?
+# A test that waits longer than 5 minutes (a window left open) ends the run and is named.
+xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/PIA.Tests.vbproj --logger "trx;LogFileName=risultati.trx" --blame-hang-timeout 300s --blame-hang-dump-type none "$@" || status=$?
 python3 - <<'PY'
 import glob, re
 for f in glob.glob("tests/TestResults/*.trx"):
