@@ -7,6 +7,8 @@ Public Module Finestre
     Private ReadOnly Attese As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private WithEvents Orologio As Timer
     Private InAzione As Boolean
+    ''' <summary>The windows whose action is running; one that pumps messages lets the timer tick meanwhile.</summary>
+    Private ReadOnly InUso As New List(Of Form)
     Public ReadOnly Messaggi As New List(Of String)
     ''' <summary>
     ''' The first exception an action threw since Azzera. Its window, and every modal window opened
@@ -109,7 +111,7 @@ Public Module Finestre
             SyncLock Attese
                 ' A window whose DialogResult is set is closing, though still shown until its
                 ' ShowDialog returns: the next action belongs to the window that comes after it.
-                If Not InAzione AndAlso Attese.Count > 0 AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None AndAlso
+                If Not InAzione AndAlso Attese.Count > 0 AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None AndAlso Not InUso.Contains(f) AndAlso
                    (Attese(0).Key Is f.GetType() OrElse (Attese(0).Key Is Nothing AndAlso f.GetType().Name = "DialogForm")) Then
                     Azione = Attese(0).Value
                     Attese.RemoveAt(0)
@@ -124,11 +126,14 @@ Public Module Finestre
                 ' this one opens can be answered too.
                 f.BeginInvoke(New MethodInvoker(Sub()
                                                     InAzione = False
+                                                    InUso.Add(f)
                                                     Try
                                                         Azione(f)
                                                     Catch ex As Exception
                                                         If Errore Is Nothing Then Errore = ex
                                                         f.Close()
+                                                    Finally
+                                                        InUso.Remove(f)
                                                     End Try
                                                 End Sub))
                 Exit Sub

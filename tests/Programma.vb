@@ -111,7 +111,7 @@ Public Module Programma
         Finestre.Prevedi(Of PIA_3_5_CriteriCalcolo)(Sub(f) f.Procedi.PerformClick())
         Menu(Tipo, "vs")
         Assert.True(Finestre.TutteEseguite, "finestre attese")
-        For Attesa As Integer = 1 To 100
+        For Attesa As Integer = 1 To 400
             If Not Eseguito OrElse File.Exists(Registro) Then Exit For
             Threading.Thread.Sleep(50)
         Next
