@@ -46,10 +46,10 @@ Public Class FinestraPrincipaleTest
         Return f.Controls.Find(Nome, True)(0)
     End Function
 
-    ''' <summary>The files handed to the stand-ins, waiting up to 20 s for one started without waiting.</summary>
+    ''' <summary>The files handed to the stand-ins, waiting a little for one started without waiting.</summary>
     Private Function Aperti(ByVal Quanti As Integer) As String()
         Dim Righe As String() = {}
-        For i = 1 To 200
+        For i = 1 To 50
             If File.Exists(Registro) Then Righe = File.ReadAllLines(Registro)
             If Righe.Length >= Quanti Then Exit For
             Threading.Thread.Sleep(100)

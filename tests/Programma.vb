@@ -111,8 +111,9 @@ Public Module Programma
         Finestre.Prevedi(Of PIA_3_5_CriteriCalcolo)(Sub(f) f.Procedi.PerformClick())
         Menu(Tipo, "vs")
         Assert.True(Finestre.TutteEseguite, "finestre attese")
-        For Attesa As Integer = 1 To 400
-            If Not Eseguito OrElse File.Exists(Registro) Then Exit For
+        For Attesa As Integer = 1 To 100
+            ' The stand-in creates its log before it writes the line.
+            If Not Eseguito OrElse (File.Exists(Registro) AndAlso New FileInfo(Registro).Length > 0) Then Exit For
             Threading.Thread.Sleep(50)
         Next
         Assert.Equal(String.Join("|", If(Eseguito, {Rtf}, {})), String.Join("|", If(File.Exists(Registro), File.ReadAllLines(Registro), {})))
