@@ -247,22 +247,22 @@ Partial Module PiaModuloRutine
         If Variabile.txtIntestazione1.TextLength Then
             Committente = Variabile.txtIntestazione1.Lines
         Else
-            Committente(0) = ""
+            ReDim Committente(0) : Committente(0) = ""
         End If
         If Variabile.txtIntestazione2.TextLength Then
             Lavoro = Variabile.txtIntestazione2.Lines
         Else
-            Lavoro(0) = ""
+            ReDim Lavoro(0) : Lavoro(0) = ""
         End If
         If Variabile.txtIntestazione3.TextLength Then
             Documentazione = Variabile.txtIntestazione3.Lines
         Else
-            Documentazione(0) = ""
+            ReDim Documentazione(0) : Documentazione(0) = ""
         End If
         If Variabile.txtIntestazione4.TextLength Then
             Note = Variabile.txtIntestazione4.Lines
         Else
-            Note(0) = ""
+            ReDim Note(0) : Note(0) = ""
         End If
         Variabile.Dispose()
         InputDatiIntestazione = True
@@ -303,7 +303,7 @@ Partial Module PiaModuloRutine
             File = FreeFile()
             FileOpen(File, FileLetto, OpenMode.Input)
             Input(File, TipologiaPrestazione)
-            If FileLetto = "" Then
+            If FileLetto = gsFileDatiParcella Then
                 If TipologiaPrestazione <> gsParcella Then
                     Attenzione(3, 1)
                     LeggeDatiIntestazione = False

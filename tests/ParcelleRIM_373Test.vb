@@ -113,4 +113,40 @@ Public Class ParcelleRIM_373Test
         Assert.DoesNotContain("ripetizioni, ridotto", Testo)
         Assert.DoesNotContain("RIVALUTAZIONE", Testo)
     End Sub
+
+    <Fact>
+    Public Sub Intestazione_CommittenteSvuotatoNonTieneLeVecchieRighe()
+        ' A client of two lines, cleared on Apri: none of its lines is written again.
+        Programma.Nuova("RIM", Sub()
+                                   Finestre.Prevedi(Of PIA_5_C_Intestazione)(Sub(f)
+                                                                                 f.txtIntestazione1.Text = "Comune di Prova" & vbCrLf & "Via Roma 1"
+                                                                                 f.cmdOK.PerformClick()
+                                                                             End Sub)
+                                   Finestre.Prevedi(Of PIA_5_P_RIM)(Sub(f)
+                                                                       f.PiantaREG4.Valore = 200
+                                                                       f.cmdPROCEDI.PerformClick()
+                                                                   End Sub)
+                               End Sub)
+        Programma.Apri("RIM", Programma.Salvata("RIM"), Sub()
+                                                            Finestre.Prevedi(Of PIA_5_C_Intestazione)(Sub(f)
+                                                                                                          f.txtIntestazione1.Text = ""
+                                                                                                          f.cmdOK.PerformClick()
+                                                                                                      End Sub)
+                                                            Finestre.Prevedi(Of PIA_5_P_RIM)(Sub(f) f.cmdPROCEDI.PerformClick())
+                                                        End Sub)
+        Assert.True(Finestre.TutteEseguite)
+        Assert.Equal({"""RIM""", "0", """""", "0"}, File.ReadAllLines(Programma.Cartella & "$tempPIA").Take(4))
+    End Sub
+
+    <Fact>
+    Public Sub Calcolo_FileDiAltroTipoRifiutato()
+        ' A RIM parcel under a 373 name: CALCOLO 373 says the file is of another type.
+        Dim Altro As String = Programma.Salvata("373")
+        File.Copy(Inserisce(Of PIA_5_P_RIM)("RIM", True, Sub(f)
+                                                              f.PiantaREG4.Valore = 200
+                                                              f.cmdPROCEDI.PerformClick()
+                                                          End Sub), Altro)
+        Programma.Calcola("373", Altro, Eseguito:=False)
+        Assert.Contains("ATTENZIONE n° 3/1", Finestre.Messaggi(0))
+    End Sub
 End Class
