@@ -95,6 +95,8 @@ Module PiaModuloURB
             Integrazioni2 = False : Integrazioni3 = False : Integrazioni4 = False
             PIntegrazioni1 = 0 : PIntegrazioni2 = 0 : PIntegrazioni3 = 0 : PIntegrazioni4 = 0
             CompensoRegolamento = 0 : RimborsoSpese = 0
+            Superficie = 0 : VolumeCostruito = 0 : VolumeProgetto = 0
+            Maggiorazione1 = 0 : Maggiorazione2 = 0 : Riduzione = False
             DataIncarico = #1/1/2003#
             Causale1 = "" : OreP1 = 0 : OreL1 = 0 : OreC1 = 0 : Disagio1 = 0
             Causale2 = "" : OreP2 = 0 : OreL2 = 0 : OreC2 = 0 : Disagio2 = 0
@@ -656,6 +658,8 @@ Module PiaModuloURB
             End If
         Loop
         FileClose(NumeroFile)
+        ' A date on or after the last one in the file takes the last factor.
+        ADEGUAMENTO = Fattore
     End Function
     '
     Private Function Onorario_RimborsoSpese(ByVal OnorarioParcella As Double, ByVal OnorarioComplementare As Double) As Double

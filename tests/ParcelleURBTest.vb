@@ -55,5 +55,22 @@ Public Class ParcelleURBTest
         Dim Testo As String = Programma.Calcola("URB", Programma.Salvata("URB"))
         Assert.Contains("1.084,70", Testo)
         Assert.Empty(Finestre.Messaggi)
+
+        ' A new plan after it starts from empty boxes; an engagement after the last date of
+        ' CFATU.PIA (2010) takes its last factor, 1606,25%.
+        File.Delete(Programma.Salvata("URB"))
+        Dim Vuoti As String = ""
+        Programma.Nuova("URB", Risposte(Sub(f)
+                                            f.Opzione4.Checked = True
+                                            f.cmdOK.PerformClick()
+                                        End Sub,
+                                        Sub(f)
+                                            Vuoti = String.Join(";", f.Superfice.Valore, f.VolumetriaE.Valore, f.VolumetriaP.Valore)
+                                            f.Superfice.Valore = 10 : f.VolumetriaE.Valore = 10000 : f.VolumetriaP.Valore = 10000
+                                            f.DateTimePicker1.Value = New Date(2012, 1, 1)
+                                            f.cmdPROCEDI.PerformClick()
+                                        End Sub))
+        Assert.Equal("0;0;0", Vuoti)
+        Assert.Contains("1606,25%", Programma.Calcola("URB", Programma.Salvata("URB")))
     End Sub
 End Class
