@@ -731,8 +731,8 @@ Module ModuloINF
                             NumeroLotto += 1
 
                             'calcolo esecuzione
-                            'se esiste importo lavori progettati
-                            If Dati(NumeroLotto).N1 <> 0 Then
+                            'se esiste importo lavori diretti
+                            If Dati(NumeroLotto).N4 <> 0 Then
                                 If AliquotaDellePrestazioniSvolte(Classi(Classe_indice), "ESECUZIONE", Dati(NumeroLotto).S4, Nothing, 0) <> 0 Then
                                     PiaRutine_Riutilizzabili.Stampa_Paragrafo(giFileOutput, 9, "TARIFFA : " & Trim(Aliquote(CShort(Dati(NumeroLotto).Tariffa))).Insert(5, "valida "), True)
                                     ' The direction fee uses the class closing amount and the
@@ -741,7 +741,7 @@ Module ModuloINF
                                     'onorario per lavori non progettati
                                     OnorarioLotto_DIRPRO = OnorarioDelLotto_DIRPRO(Classi(Classe_indice), Dati(NumeroLotto).Tariffa, ImportoConclusione(Classe_indice), Dati(NumeroLotto).S4, Dati(NumeroLotto).N4, OnorarioDIR_riferimento - Dati(NumeroLotto).N4, Imp_prog_origin(Classe_indice))
                                 End If
-                            End If              'se lavori progettati = 0
+                            End If              'se lavori diretti = 0
                             ONORARIO_COMBASE_DIR += OnorarioLotto_DIR
                             OnorarioBaseDifficolta += BaseDifficoltaLotto
                             ONORARIO_COMBASE_DIR_PRO += OnorarioLotto_DIRPRO

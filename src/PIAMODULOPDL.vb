@@ -732,7 +732,7 @@ Errore:
                         TotRimborsoTotale = 0
                         Massimale = 0
                         Lotto = Lotto + 1
-                        If Dati(Lotto).N1 Then
+                        If Dati(Lotto).N4 Then
                             If AliquotaDellePrestazioniSvolte(ClasseCategoria(iLotti), "ESECUZIONE", Dati(Lotto).S4, Nothing, 0) Then
                                 Stampa_Paragrafo(giFileOutput, 9, "TARIFFA : " & Trim(NomiDM(CShort(Dati(Lotto).Tariffa))), True)
                                 Importo = OnorarioDelLotto_DIR(ClasseCategoria(iLotti), Dati(Lotto).Tariffa, OnorarioProgettuale(iLotti), Dati(Lotto).S4, Dati(Lotto).N4, TotaleVarIciclo, TotRimborsoTotale)

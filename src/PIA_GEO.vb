@@ -585,7 +585,7 @@ Module PIA_GEO
                             OnorarioDirProLotto = 0
                             OnorarioDirLotto = 0
                             iLotto += 1
-                            If (Dati(iLotto).N1 <> 0) Then
+                            If (Dati(iLotto).N4 <> 0) Then
                                 If AliquotaDellePrestazioniSvolte(StringaColonnaOriginale(i),
                                     "ESECUZIONE", Dati(iLotto).S4, Nothing, 0) <> 0 Then
 

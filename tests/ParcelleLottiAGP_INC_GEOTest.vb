@@ -170,6 +170,42 @@ Public Class ParcelleLottiAGP_INC_GEOTest
         Assert.Equal(8023.74, Programma.Importo(Testo, "TOTALE (Onorari e Compensi)"))
     End Sub
 
+    <Fact>
+    Public Sub GEO_LottoDiAltroPeriodoConSoliLavoriDiretti()
+        ' Un secondo periodo in CFGEO.PIA, con le stesse righe. Classe c: il lotto 1 (periodo 1)
+        ' progetta 516.456,90 e dirige 100.000,00; il lotto 2 (periodo 2) dirige 50.000,00 senza
+        ' lavori di progetto: anche il lotto 2 ha la sua direzione.
+        Dim Righe As List(Of String) = File.ReadAllLines(Programma.Cartella & "CFGEO.PIA").ToList()
+        Righe(1) = """2001 dal 01/01/2001"",""periodo di esempio"""
+        Righe.AddRange(Righe.Skip(5).Take(4).ToList())
+        File.WriteAllLines(Programma.Cartella & "CFGEO.PIA", Righe)
+        Dim Dati As String = Programma.Nuova("GEO", Sub()
+                                                        Programma.Intestazione()
+                                                        Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())
+                                                        Finestre.Prevedi(Of PIA_5_P_GEO)(Sub(f)
+                                                                                             f.cboClasse.SelectedIndex = f.cboClasse.FindStringExact("c")
+                                                                                             f.cboTariffa.SelectedIndex = 0
+                                                                                             f.N1.Valore = 516456.9
+                                                                                             f.PrestazioniLP.PerformClick()
+                                                                                             f.N4.Valore = 100000
+                                                                                             f.PrestazioniLD.PerformClick()
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.cboTariffa.SelectedIndex = 1
+                                                                                             f.N4.Valore = 50000
+                                                                                             f.PrestazioniLD.PerformClick()
+                                                                                             f.SUCCESSIVO.PerformClick()
+                                                                                             f.cmdPROCEDI.PerformClick()
+                                                                                         End Sub)
+                                                        For Volta As Integer = 1 To 3
+                                                            Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                        Next
+                                                    End Sub)
+        Assert.True(Finestre.TutteEseguite, "finestre")
+        ' 0,25 (e+f) x 1,3% x 100.000,00 = 325,00 e x 50.000,00 = 162,50.
+        Dim Testo As String = Programma.Calcola("GEO", Dati)
+        Assert.Equal(325.0 + 162.5, Programma.Importo(Testo, "Onorario Fase Direzione Lavori"))
+    End Sub
+
     ''' <summary>Una form AGP con i lotti dati: classi 1/a, 2/a ..., importi 1000, 2000 ...</summary>
     Private Function FormAGP(ByVal Lotti As Integer) As PIA_5_P_AGP
         Dim f As New PIA_5_P_AGP With {.NumeroLotti = Lotti}

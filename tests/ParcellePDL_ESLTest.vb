@@ -214,6 +214,38 @@ Public Class ParcellePDL_ESLTest
     End Sub
 
     <Fact>
+    Public Sub PDL_LottoDiAltroPeriodoConSoliLavoriDiretti()
+        ' Class I/c designed under tariff 1976 and directed then for 100.000,00 (lot 1); 80.000,00
+        ' more directed under 1987 (lot 2, whose design works box is off): both are directed.
+        Dim Dati As String = Programma.Nuova("PDL", Sub()
+                                                        Intestazione(Nothing)
+                                                        Finestre.Prevedi(Of PIA_5_P_PDL_1)(Sub(f)
+                                                                                               f.ClasseCategoria1.ClasseCategoria = "1/c"
+                                                                                               f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("3")
+                                                                                               f.N1.Valore = 200000
+                                                                                               f.PrestazioniLP.PerformClick()
+                                                                                               f.N4.Valore = 100000
+                                                                                               f.PrestazioniLD.PerformClick()
+                                                                                               f.SUCCESSIVO.PerformClick()
+                                                                                               f.cboTariffa.SelectedIndex = f.cboTariffa.FindString("5")
+                                                                                               f.N4.Valore = 80000
+                                                                                               f.PrestazioniLD.PerformClick()
+                                                                                               f.SUCCESSIVO.PerformClick()
+                                                                                               f.cmdPROCEDI.PerformClick()
+                                                                                           End Sub)
+                                                        For Volta As Integer = 1 To 3
+                                                            Finestre.Prevedi(Of PIA_5_C_Prestazioni)(Sub(f) f.cmdOK.PerformClick())
+                                                        Next
+                                                        Certificato(False, New List(Of String))
+                                                    End Sub)
+        Assert.True(Finestre.TutteEseguite)
+        ' Lot 2 at the 1987 rate for the class amount: 0,35 x 7,34207848% x 80.000,00 = 2.055,78.
+        Dim Rtf As String = Programma.Calcola("PDL", Dati)
+        Assert.Contains("0,35 x 7,34207848% x 80.000,00 =", Rtf)
+        Assert.Equal(1784.53 + 2055.78, Programma.Importo(Rtf, "Onorario Fase Direzione Lavori"), 2)
+    End Sub
+
+    <Fact>
     Public Sub ESL_NuovaSalvataRiapertaECalcolata()
         Dim Letto As New List(Of String)
         Dim Servizi As Action(Of PIA_5_C_Prestazioni) = Sub(f)

@@ -247,10 +247,10 @@ Public Class ParcellePES_SIC_INFTest
     End Sub
 
     <Fact>
-    Public Sub INF_LottoSenzaLavoriProgettatiNonRipeteLaDirezioneDelPrecedente()
+    Public Sub INF_LottoSenzaLavoriProgettatiDirigeIlSuoImporto()
         ' A second period in CFINF.PIA, with the same rows. Class 1: lot 1 in period 1 designs
-        ' and directs 100.000,00; lot 2 in period 2 directs 50.000,00 without designed works,
-        ' so it has no direction fee of its own.
+        ' and directs 100.000,00; lot 2 in period 2 directs 50.000,00 without designed works:
+        ' its direction fee is on its own amount, not a repeat of lot 1's.
         Dim Righe As List(Of String) = File.ReadAllLines(Programma.Cartella & "CFINF.PIA").ToList()
         Righe(1) = """2001 dal 01/01/2001"",""periodo di esempio"""
         Righe.AddRange(Righe.Skip(5).Take(4).ToList())
@@ -276,8 +276,9 @@ Public Class ParcellePES_SIC_INFTest
                                                            Finestre.Prevedi(Of PIA_5_C_ScelteVarie)(Sub(f) f.cmdOK.PerformClick())
                                                        End Sub)
         Dim Testo As String = Programma.Calcola("INF", Salvato)
-        ' Lot 1 only: 0,38 x 5,57679889% (at 150.000,00) x 100.000,00, and its accessory fees.
-        Assert.Equal(2119.18 + 634.98, Programma.Importo(Testo, "Onorario Fase Direzione Lavori"), 2)
+        ' 0,38 x 5,57679889% (at 150.000,00) x 100.000,00 = 2.119,18 and x 50.000,00 = 1.059,59,
+        ' with their accessory fees.
+        Assert.Equal(2119.18 + 1059.59 + 952.48, Programma.Importo(Testo, "Onorario Fase Direzione Lavori"), 2)
     End Sub
 
     <Fact>
