@@ -175,10 +175,7 @@ Public Class ParcelleLottiAGP_INC_GEOTest
         ' Un secondo periodo in CFGEO.PIA, con le stesse righe. Classe c: il lotto 1 (periodo 1)
         ' progetta 516.456,90 e dirige 100.000,00; il lotto 2 (periodo 2) dirige 50.000,00 senza
         ' lavori di progetto: anche il lotto 2 ha la sua direzione.
-        Dim Righe As List(Of String) = File.ReadAllLines(Programma.Cartella & "CFGEO.PIA").ToList()
-        Righe(1) = """2001 dal 01/01/2001"",""periodo di esempio"""
-        Righe.AddRange(Righe.Skip(5).Take(4).ToList())
-        File.WriteAllLines(Programma.Cartella & "CFGEO.PIA", Righe)
+        Programma.SecondoPeriodo("CFGEO.PIA")
         Dim Dati As String = Programma.Nuova("GEO", Sub()
                                                         Programma.Intestazione()
                                                         Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())

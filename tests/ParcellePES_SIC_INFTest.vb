@@ -251,10 +251,7 @@ Public Class ParcellePES_SIC_INFTest
         ' A second period in CFINF.PIA, with the same rows. Class 1: lot 1 in period 1 designs
         ' and directs 100.000,00; lot 2 in period 2 directs 50.000,00 without designed works:
         ' its direction fee is on its own amount, not a repeat of lot 1's.
-        Dim Righe As List(Of String) = File.ReadAllLines(Programma.Cartella & "CFINF.PIA").ToList()
-        Righe(1) = """2001 dal 01/01/2001"",""periodo di esempio"""
-        Righe.AddRange(Righe.Skip(5).Take(4).ToList())
-        File.WriteAllLines(Programma.Cartella & "CFINF.PIA", Righe)
+        Programma.SecondoPeriodo("CFINF.PIA")
         Dim Salvato As String = Programma.Nuova("INF", Sub()
                                                            Programma.Intestazione()
                                                            Finestre.Prevedi(Of PIA_5_C_Tipologia)(Sub(f) f.cmdOK.PerformClick())

@@ -68,6 +68,17 @@ Public Module Programma
                                                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Gives a tariff data file (CFINF.PIA, CFGEO.PIA) a second period, "2001", whose table (a
+    ''' count line and three rows) repeats the first period's.
+    ''' </summary>
+    Public Sub SecondoPeriodo(ByVal FileDati As String)
+        Dim Righe As List(Of String) = File.ReadAllLines(Cartella & FileDati).ToList()
+        Righe(1) = """2001 dal 01/01/2001"",""periodo di esempio"""
+        Righe.AddRange(Righe.Skip(5).Take(4).ToList())
+        File.WriteAllLines(Cartella & FileDati, Righe)
+    End Sub
+
     ''' <summary>The saved parcel of the type that Nuova writes.</summary>
     Public Function Salvata(ByVal Tipo As String) As String
         Return Cartella & "parcelle/" & Tipo & "/PROVA." & Tipo
